@@ -1,0 +1,87 @@
+''' <summary>
+''' Session-wide state shared by every form; values live until the process exits, and nothing here
+''' resets them.
+''' </summary>
+Module Globals
+    ''' <summary>
+    ''' Has no initializer, so this reads DateTime.MinValue until assigned.
+    ''' </summary>
+    Friend startTime As DateTime
+    ''' <summary>
+    ''' Strings start empty rather than Nothing, so concatenation and comparisons work before any
+    ''' form fills them.
+    ''' </summary>
+    Friend text1 As String = String.Empty
+    Friend text2 As String = String.Empty
+    Friend text3 As String = String.Empty
+    Friend text4 As String = String.Empty
+    Friend text5 As String = String.Empty
+    Friend text6 As String = String.Empty
+    Friend text7 As String = String.Empty
+    Friend text8 As String = String.Empty
+    Friend text9 As String = String.Empty
+    Friend text10 As String = String.Empty
+    Friend text11 As String = String.Empty
+    Friend text12 As String = String.Empty
+    Friend text13 As String = String.Empty
+    Friend text14 As String = String.Empty
+    Friend text15 As String = String.Empty
+    Friend text16 As String = String.Empty
+    Friend text17 As String = String.Empty
+    Friend text18 As String = String.Empty
+    Friend text19 As String = String.Empty
+    Friend text20 As String = String.Empty
+    Friend text21 As String = String.Empty
+    Friend text22 As String = String.Empty
+    Friend text23 As String = String.Empty
+    Friend text24 As String = String.Empty
+    Friend text25 As String = String.Empty
+    Friend text26 As String = String.Empty
+    Friend text27 As String = String.Empty
+    Friend text28 As String = String.Empty
+    Friend text29 As String = String.Empty
+    Friend text30 As String = String.Empty
+    Friend flag1 As Boolean = False
+    Friend text31 As String = String.Empty
+    Friend text32 As String = String.Empty
+    Friend text33 As String = String.Empty
+    Friend text34 As String = String.Empty
+    Friend text35 As String = String.Empty
+    Friend text36 As String = String.Empty
+    Friend text37 As String = String.Empty
+    Friend text38 As String = String.Empty
+    Friend text39 As String = String.Empty
+    Friend text40 As String = String.Empty
+    Friend text41 As String = String.Empty
+    Friend text42 As String = String.Empty
+    Friend text43 As String = String.Empty
+    ''' <summary>
+    ''' ArrayList holds Object items, so readers must cast; each list is created once, when the
+    ''' module is first used.
+    ''' </summary>
+    Friend list1 As New ArrayList
+    Friend flag2 As Boolean = False
+    Friend text44 As String = String.Empty
+    Friend text45 As String = String.Empty
+    Friend text46 As String = String.Empty
+    Friend flag3 As Boolean = False
+    Friend text47 As String = String.Empty
+    Friend list2 As New ArrayList
+    Friend list3 As New ArrayList
+    Friend list4 As New ArrayList
+    Friend list5 As New ArrayList
+    Friend list6 As New ArrayList
+    Friend list7 As New ArrayList
+    Friend list8 As New ArrayList
+    Friend list9 As New ArrayList
+    Friend list10 As New ArrayList
+    Friend list11 As New ArrayList
+    Friend list12 As New ArrayList
+    Friend list13 As New ArrayList
+    Friend list14 As New ArrayList
+    Friend list15 As New ArrayList
+    ''' <summary>
+    ''' Created with no columns; columns must exist before any row is added.
+    ''' </summary>
+    Friend table1 As New DataTable
+End Module

@@ -1,0 +1,1638 @@
+Partial Class rR
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rR))
+        Me.MainMenu = New System.Windows.Forms.MenuStrip
+        Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.OptionsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AdvancedSortMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpTopicsMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.GettingStartedMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HowToPrintMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HelpSeparator = New System.Windows.Forms.ToolStripSeparator
+        Me.CheckForUpdatesMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AboutMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.DonateMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpreadsheetTextBox = New System.Windows.Forms.TextBox
+        Me.SpreadsheetLabel = New System.Windows.Forms.Label
+        Me.ReferralFolderLabel = New System.Windows.Forms.Label
+        Me.OutputFolderLabel = New System.Windows.Forms.Label
+        Me.OutputFolderTextBox = New System.Windows.Forms.TextBox
+        Me.BrowseSpreadsheetButton = New System.Windows.Forms.Button
+        Me.BrowseOutputFolderButton = New System.Windows.Forms.Button
+        Me.OpenSpreadsheetDialog = New System.Windows.Forms.OpenFileDialog
+        Me.SortFilesLabel = New System.Windows.Forms.Label
+        Me.FolderNoteLabel = New System.Windows.Forms.Label
+        Me.FolderBrowser = New System.Windows.Forms.FolderBrowserDialog
+        Me.StartButton = New System.Windows.Forms.Button
+        Me.SortWorker = New System.ComponentModel.BackgroundWorker
+        Me.MainTabs = New System.Windows.Forms.TabControl
+        Me.SettingsTab = New System.Windows.Forms.TabPage
+        Me.YearBasisGroup = New System.Windows.Forms.GroupBox
+        Me.YearBasisComboBox = New System.Windows.Forms.ComboBox
+        Me.PatternWarningLabel = New System.Windows.Forms.Label
+        Me.WarningPictureBox = New System.Windows.Forms.PictureBox
+        Me.UnknownFilesGroup = New System.Windows.Forms.GroupBox
+        Me.UnknownNoneRadio = New System.Windows.Forms.RadioButton
+        Me.UnknownMoveRadio = New System.Windows.Forms.RadioButton
+        Me.UnknownDeleteRadio = New System.Windows.Forms.RadioButton
+        Me.IterateGroup = New System.Windows.Forms.GroupBox
+        Me.IterateNoneRadio = New System.Windows.Forms.RadioButton
+        Me.IterateManifestRadio = New System.Windows.Forms.RadioButton
+        Me.IterateDriverRadio = New System.Windows.Forms.RadioButton
+        Me.IterateCustRadio = New System.Windows.Forms.RadioButton
+        Me.IterateFilterTextBox = New System.Windows.Forms.TextBox
+        Me.IterateFilterLabel = New System.Windows.Forms.Label
+        Me.SheetTypeGroup = New System.Windows.Forms.GroupBox
+        Me.FacilityRadio = New System.Windows.Forms.RadioButton
+        Me.FlightSchedulesRadio = New System.Windows.Forms.RadioButton
+        Me.RoutingManifestsRadio = New System.Windows.Forms.RadioButton
+        Me.CustomersRadio = New System.Windows.Forms.RadioButton
+        Me.BookRadio = New System.Windows.Forms.RadioButton
+        Me.FaceSheetFrontRadio = New System.Windows.Forms.RadioButton
+        Me.FaceSheetBackRadio = New System.Windows.Forms.RadioButton
+        Me.LoadingManifestsRadio = New System.Windows.Forms.RadioButton
+        Me.ZipsRadio = New System.Windows.Forms.RadioButton
+        Me.DoubleEnterBooksRadio = New System.Windows.Forms.RadioButton
+        Me.CellsRadio = New System.Windows.Forms.RadioButton
+        Me.ManifestRadio = New System.Windows.Forms.RadioButton
+        Me.ConflictsGroup = New System.Windows.Forms.GroupBox
+        Me.AddExtensionCheckBox = New System.Windows.Forms.CheckBox
+        Me.IgnoreMovedCheckBox = New System.Windows.Forms.CheckBox
+        Me.ImitateExplorerCheckBox = New System.Windows.Forms.CheckBox
+        Me.GoToPersonCheckBox = New System.Windows.Forms.CheckBox
+        Me.DeleteMovedCheckBox = New System.Windows.Forms.CheckBox
+        Me.OverwriteCheckBox = New System.Windows.Forms.CheckBox
+        Me.RenameCheckBox = New System.Windows.Forms.CheckBox
+        Me.MoveFileCheckBox = New System.Windows.Forms.CheckBox
+        Me.RecycleBinCheckBox = New System.Windows.Forms.CheckBox
+        Me.HighlightBookCheckBox = New System.Windows.Forms.CheckBox
+        Me.GoToBookCheckBox = New System.Windows.Forms.CheckBox
+        Me.SkipIdenticalCheckBox = New System.Windows.Forms.CheckBox
+        Me.SettingsSelectAllCheckBox = New System.Windows.Forms.CheckBox
+        Me.UtilitiesTab = New System.Windows.Forms.TabPage
+        Me.PreviousYearLabel = New System.Windows.Forms.Label
+        Me.UtilitiesDatePicker = New System.Windows.Forms.DateTimePicker
+        Me.ConsolidateLabel = New System.Windows.Forms.Label
+        Me.UtilitiesPictureBox = New System.Windows.Forms.PictureBox
+        Me.UtilitiesSelectAllCheckBox = New System.Windows.Forms.CheckBox
+        Me.UtilitiesIterateGroup = New System.Windows.Forms.GroupBox
+        Me.UtilitiesCustRadio = New System.Windows.Forms.RadioButton
+        Me.DatesLabel = New System.Windows.Forms.Label
+        Me.UtilitiesNoneRadio = New System.Windows.Forms.RadioButton
+        Me.UtilitiesManifestRadio = New System.Windows.Forms.RadioButton
+        Me.UtilitiesDriverRadio = New System.Windows.Forms.RadioButton
+        Me.UtilitiesDatesTextBox = New System.Windows.Forms.TextBox
+        Me.UtilitiesSheetGroup = New System.Windows.Forms.GroupBox
+        Me.UtilitiesListRadio = New System.Windows.Forms.RadioButton
+        Me.DriverSheetsRadio = New System.Windows.Forms.RadioButton
+        Me.FaceSheetsRadio = New System.Windows.Forms.RadioButton
+        Me.ManifestSheetsRadio = New System.Windows.Forms.RadioButton
+        Me.UtilitiesDoubleEnterRadio = New System.Windows.Forms.RadioButton
+        Me.SortColumnGroup = New System.Windows.Forms.GroupBox
+        Me.SortNoneRadio = New System.Windows.Forms.RadioButton
+        Me.SortMoveRadio = New System.Windows.Forms.RadioButton
+        Me.SortDeleteRadio = New System.Windows.Forms.RadioButton
+        Me.AbbreviationsGroup = New System.Windows.Forms.GroupBox
+        Me.AbbreviateHotelsCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateMunicipalitiesCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateCountriesCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateStatesCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateSuitesCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateDaysCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateBuildingsCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateCompaniesCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateDirectionsCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateMonthsCheckBox = New System.Windows.Forms.CheckBox
+        Me.AbbreviateStreetsCheckBox = New System.Windows.Forms.CheckBox
+        Me.AddressListTab = New System.Windows.Forms.TabPage
+        Me.LabelOptionsGroup = New System.Windows.Forms.GroupBox
+        Me.IncludePhoneCheckBox = New System.Windows.Forms.CheckBox
+        Me.DateFormatGroup = New System.Windows.Forms.GroupBox
+        Me.DateNumericRadio = New System.Windows.Forms.RadioButton
+        Me.DateLongRadio = New System.Windows.Forms.RadioButton
+        Me.DateShortRadio = New System.Windows.Forms.RadioButton
+        Me.WeightUnitLabel = New System.Windows.Forms.Label
+        Me.TimeFormatGroup = New System.Windows.Forms.GroupBox
+        Me.TimeRangeRadio = New System.Windows.Forms.RadioButton
+        Me.TimeShortRadio = New System.Windows.Forms.RadioButton
+        Me.PhoneUnitLabel = New System.Windows.Forms.Label
+        Me.DatesUnitLabel = New System.Windows.Forms.Label
+        Me.WeightTextBox = New System.Windows.Forms.TextBox
+        Me.WeightLabel = New System.Windows.Forms.Label
+        Me.DatesTextBox = New System.Windows.Forms.TextBox
+        Me.DatesCaptionLabel = New System.Windows.Forms.Label
+        Me.PhoneTextBox = New System.Windows.Forms.TextBox
+        Me.PhoneLabel = New System.Windows.Forms.Label
+        Me.ColumnWidthsCheckBox = New System.Windows.Forms.CheckBox
+        Me.PanelsGroup = New System.Windows.Forms.GroupBox
+        Me.PanelsWithQuantitiesRadio = New System.Windows.Forms.RadioButton
+        Me.PanelsInCellsRadio = New System.Windows.Forms.RadioButton
+        Me.PanelsOwnColumnRadio = New System.Windows.Forms.RadioButton
+        Me.LineLengthTextBox = New System.Windows.Forms.TextBox
+        Me.LineLengthLabel = New System.Windows.Forms.Label
+        Me.LimitLineCheckBox = New System.Windows.Forms.CheckBox
+        Me.FontSizeTextBox = New System.Windows.Forms.TextBox
+        Me.FontSizeLabel = New System.Windows.Forms.Label
+        Me.FontCheckBox = New System.Windows.Forms.CheckBox
+        Me.IncludeNameCheckBox = New System.Windows.Forms.CheckBox
+        Me.ClockTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.StatusLabel = New System.Windows.Forms.Label
+        Me.AutomaticUpdater = New wyDay.Controls.AutomaticUpdater
+        Me.MainMenu.SuspendLayout()
+        Me.MainTabs.SuspendLayout()
+        Me.SettingsTab.SuspendLayout()
+        Me.YearBasisGroup.SuspendLayout()
+        CType(Me.WarningPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.UnknownFilesGroup.SuspendLayout()
+        Me.IterateGroup.SuspendLayout()
+        Me.SheetTypeGroup.SuspendLayout()
+        Me.ConflictsGroup.SuspendLayout()
+        Me.UtilitiesTab.SuspendLayout()
+        CType(Me.UtilitiesPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.UtilitiesIterateGroup.SuspendLayout()
+        Me.UtilitiesSheetGroup.SuspendLayout()
+        Me.SortColumnGroup.SuspendLayout()
+        Me.AbbreviationsGroup.SuspendLayout()
+        Me.AddressListTab.SuspendLayout()
+        Me.LabelOptionsGroup.SuspendLayout()
+        Me.DateFormatGroup.SuspendLayout()
+        Me.TimeFormatGroup.SuspendLayout()
+        Me.PanelsGroup.SuspendLayout()
+        CType(Me.AutomaticUpdater, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'MainMenu
+        '
+        Me.MainMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.OptionsMenuItem, Me.HelpMenuItem})
+        Me.MainMenu.Location = New System.Drawing.Point(0, 0)
+        Me.MainMenu.Name = "MainMenu"
+        Me.MainMenu.Size = New System.Drawing.Size(537, 24)
+        Me.MainMenu.TabIndex = 0
+        Me.MainMenu.Text = "MainMenu"
+        '
+        'FileMenuItem
+        '
+        Me.FileMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitMenuItem})
+        Me.FileMenuItem.Name = "FileMenuItem"
+        Me.FileMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileMenuItem.Text = "&File"
+        '
+        'ExitMenuItem
+        '
+        Me.ExitMenuItem.Name = "ExitMenuItem"
+        Me.ExitMenuItem.Size = New System.Drawing.Size(92, 22)
+        Me.ExitMenuItem.Text = "&Exit"
+        '
+        'OptionsMenuItem
+        '
+        Me.OptionsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AdvancedSortMenuItem})
+        Me.OptionsMenuItem.Name = "OptionsMenuItem"
+        Me.OptionsMenuItem.Size = New System.Drawing.Size(72, 20)
+        Me.OptionsMenuItem.Text = "&Options"
+        '
+        'AdvancedSortMenuItem
+        '
+        Me.AdvancedSortMenuItem.Name = "AdvancedSortMenuItem"
+        Me.AdvancedSortMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.AdvancedSortMenuItem.Text = "&Advanced Sort"
+        '
+        'HelpMenuItem
+        '
+        Me.HelpMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HelpTopicsMenuItem, Me.GettingStartedMenuItem, Me.HowToPrintMenuItem, Me.HelpSeparator, Me.CheckForUpdatesMenuItem, Me.AboutMenuItem, Me.DonateMenuItem})
+        Me.HelpMenuItem.Name = "HelpMenuItem"
+        Me.HelpMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpMenuItem.Text = "Hel&p"
+        '
+        'HelpTopicsMenuItem
+        '
+        Me.HelpTopicsMenuItem.Name = "HelpTopicsMenuItem"
+        Me.HelpTopicsMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.HelpTopicsMenuItem.Text = "Hel&p"
+        '
+        'GettingStartedMenuItem
+        '
+        Me.GettingStartedMenuItem.Name = "GettingStartedMenuItem"
+        Me.GettingStartedMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.GettingStartedMenuItem.Text = "Getting Started"
+        '
+        'HowToPrintMenuItem
+        '
+        Me.HowToPrintMenuItem.Name = "HowToPrintMenuItem"
+        Me.HowToPrintMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.HowToPrintMenuItem.Text = "How to Print"
+        '
+        'HelpSeparator
+        '
+        Me.HelpSeparator.Name = "HelpSeparator"
+        Me.HelpSeparator.Size = New System.Drawing.Size(175, 6)
+        '
+        'CheckForUpdatesMenuItem
+        '
+        Me.CheckForUpdatesMenuItem.Name = "CheckForUpdatesMenuItem"
+        Me.CheckForUpdatesMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.CheckForUpdatesMenuItem.Text = "Check For Updates"
+        '
+        'AboutMenuItem
+        '
+        Me.AboutMenuItem.Name = "AboutMenuItem"
+        Me.AboutMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.AboutMenuItem.Text = "About ElnoLin"
+        Me.AboutMenuItem.Visible = False
+        '
+        'DonateMenuItem
+        '
+        Me.DonateMenuItem.Name = "DonateMenuItem"
+        Me.DonateMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.DonateMenuItem.Text = "Donate"
+        '
+        'SpreadsheetTextBox
+        '
+        Me.SpreadsheetTextBox.AllowDrop = True
+        Me.SpreadsheetTextBox.Location = New System.Drawing.Point(40, 68)
+        Me.SpreadsheetTextBox.Name = "SpreadsheetTextBox"
+        Me.SpreadsheetTextBox.Size = New System.Drawing.Size(436, 20)
+        Me.SpreadsheetTextBox.TabIndex = 2
+        '
+        'SpreadsheetLabel
+        '
+        Me.SpreadsheetLabel.AutoSize = True
+        Me.SpreadsheetLabel.Location = New System.Drawing.Point(27, 52)
+        Me.SpreadsheetLabel.Name = "SpreadsheetLabel"
+        Me.SpreadsheetLabel.Size = New System.Drawing.Size(123, 13)
+        Me.SpreadsheetLabel.TabIndex = 9
+        Me.SpreadsheetLabel.Text = "All Orders Spreadsheet"
+        '
+        'ReferralFolderLabel
+        '
+        Me.ReferralFolderLabel.AutoSize = True
+        Me.ReferralFolderLabel.Location = New System.Drawing.Point(27, 107)
+        Me.ReferralFolderLabel.Name = "ReferralFolderLabel"
+        Me.ReferralFolderLabel.Size = New System.Drawing.Size(226, 13)
+        Me.ReferralFolderLabel.TabIndex = 10
+        Me.ReferralFolderLabel.Text = "Folder to Save Individual Referral Sheets"
+        '
+        'OutputFolderLabel
+        '
+        Me.OutputFolderLabel.AutoSize = True
+        Me.OutputFolderLabel.Location = New System.Drawing.Point(26, 594)
+        Me.OutputFolderLabel.Name = "OutputFolderLabel"
+        Me.OutputFolderLabel.Size = New System.Drawing.Size(165, 13)
+        Me.OutputFolderLabel.TabIndex = 13
+        Me.OutputFolderLabel.Text = "Folder to Save Orders Spreadsheet"
+        '
+        'OutputFolderTextBox
+        '
+        Me.OutputFolderTextBox.Location = New System.Drawing.Point(40, 610)
+        Me.OutputFolderTextBox.Name = "OutputFolderTextBox"
+        Me.OutputFolderTextBox.Size = New System.Drawing.Size(436, 20)
+        Me.OutputFolderTextBox.TabIndex = 12
+        '
+        'BrowseSpreadsheetButton
+        '
+        Me.BrowseSpreadsheetButton.Location = New System.Drawing.Point(482, 65)
+        Me.BrowseSpreadsheetButton.Name = "BrowseSpreadsheetButton"
+        Me.BrowseSpreadsheetButton.Size = New System.Drawing.Size(32, 23)
+        Me.BrowseSpreadsheetButton.TabIndex = 15
+        Me.BrowseSpreadsheetButton.Text = "..."
+        Me.BrowseSpreadsheetButton.UseVisualStyleBackColor = True
+        '
+        'BrowseOutputFolderButton
+        '
+        Me.BrowseOutputFolderButton.Location = New System.Drawing.Point(482, 608)
+        Me.BrowseOutputFolderButton.Name = "BrowseOutputFolderButton"
+        Me.BrowseOutputFolderButton.Size = New System.Drawing.Size(32, 23)
+        Me.BrowseOutputFolderButton.TabIndex = 16
+        Me.BrowseOutputFolderButton.Text = "..."
+        Me.BrowseOutputFolderButton.UseVisualStyleBackColor = True
+        '
+        'OpenSpreadsheetDialog
+        '
+        Me.OpenSpreadsheetDialog.FileName = "sss"
+        '
+        'SortFilesLabel
+        '
+        Me.SortFilesLabel.AutoSize = True
+        Me.SortFilesLabel.ForeColor = System.Drawing.Color.Silver
+        Me.SortFilesLabel.Location = New System.Drawing.Point(12, 639)
+        Me.SortFilesLabel.Name = "SortFilesLabel"
+        Me.SortFilesLabel.Size = New System.Drawing.Size(146, 13)
+        Me.SortFilesLabel.TabIndex = 17
+        Me.SortFilesLabel.Text = "Sort Files and Create Folders"
+        '
+        'FolderNoteLabel
+        '
+        Me.FolderNoteLabel.AutoSize = True
+        Me.FolderNoteLabel.ForeColor = System.Drawing.Color.Silver
+        Me.FolderNoteLabel.Location = New System.Drawing.Point(12, 652)
+        Me.FolderNoteLabel.Name = "FolderNoteLabel"
+        Me.FolderNoteLabel.Size = New System.Drawing.Size(290, 13)
+        Me.FolderNoteLabel.TabIndex = 18
+        Me.FolderNoteLabel.Text = "(will be created in the orders spreadsheet folder, if possible)"
+        '
+        'StartButton
+        '
+        Me.StartButton.Location = New System.Drawing.Point(436, 645)
+        Me.StartButton.Name = "StartButton"
+        Me.StartButton.Size = New System.Drawing.Size(88, 26)
+        Me.StartButton.TabIndex = 26
+        Me.StartButton.Text = "Start"
+        Me.StartButton.UseVisualStyleBackColor = True
+        '
+        'SortWorker
+        '
+        Me.SortWorker.WorkerReportsProgress = True
+        Me.SortWorker.WorkerSupportsCancellation = True
+        '
+        'MainTabs
+        '
+        Me.MainTabs.Controls.Add(Me.SettingsTab)
+        Me.MainTabs.Controls.Add(Me.UtilitiesTab)
+        Me.MainTabs.Controls.Add(Me.AddressListTab)
+        Me.MainTabs.Location = New System.Drawing.Point(29, 123)
+        Me.MainTabs.Name = "MainTabs"
+        Me.MainTabs.SelectedIndex = 0
+        Me.MainTabs.Size = New System.Drawing.Size(485, 456)
+        Me.MainTabs.TabIndex = 27
+        '
+        'SettingsTab
+        '
+        Me.SettingsTab.Controls.Add(Me.YearBasisGroup)
+        Me.SettingsTab.Controls.Add(Me.PatternWarningLabel)
+        Me.SettingsTab.Controls.Add(Me.WarningPictureBox)
+        Me.SettingsTab.Controls.Add(Me.UnknownFilesGroup)
+        Me.SettingsTab.Controls.Add(Me.IterateGroup)
+        Me.SettingsTab.Controls.Add(Me.SheetTypeGroup)
+        Me.SettingsTab.Controls.Add(Me.ConflictsGroup)
+        Me.SettingsTab.Controls.Add(Me.SettingsSelectAllCheckBox)
+        Me.SettingsTab.Location = New System.Drawing.Point(4, 22)
+        Me.SettingsTab.Name = "SettingsTab"
+        Me.SettingsTab.Size = New System.Drawing.Size(477, 430)
+        Me.SettingsTab.TabIndex = 2
+        Me.SettingsTab.Text = "Settings"
+        Me.SettingsTab.UseVisualStyleBackColor = True
+        '
+        'YearBasisGroup
+        '
+        Me.YearBasisGroup.Controls.Add(Me.YearBasisComboBox)
+        Me.YearBasisGroup.Location = New System.Drawing.Point(344, 281)
+        Me.YearBasisGroup.Name = "YearBasisGroup"
+        Me.YearBasisGroup.Size = New System.Drawing.Size(120, 46)
+        Me.YearBasisGroup.TabIndex = 43
+        Me.YearBasisGroup.TabStop = False
+        Me.YearBasisGroup.Text = "Sort on year based on"
+        '
+        'YearBasisComboBox
+        '
+        Me.YearBasisComboBox.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.YearBasisComboBox.FormattingEnabled = True
+        Me.YearBasisComboBox.Location = New System.Drawing.Point(6, 19)
+        Me.YearBasisComboBox.Name = "YearBasisComboBox"
+        Me.YearBasisComboBox.Size = New System.Drawing.Size(108, 21)
+        Me.YearBasisComboBox.TabIndex = 42
+        '
+        'PatternWarningLabel
+        '
+        Me.PatternWarningLabel.AutoSize = True
+        Me.PatternWarningLabel.ForeColor = System.Drawing.Color.DarkGray
+        Me.PatternWarningLabel.Location = New System.Drawing.Point(79, 372)
+        Me.PatternWarningLabel.Name = "PatternWarningLabel"
+        Me.PatternWarningLabel.Size = New System.Drawing.Size(383, 26)
+        Me.PatternWarningLabel.TabIndex = 41
+        Me.PatternWarningLabel.Text = "Some patterns may incorrectly rely on the first row or first column to determine " & _
+            "a name for the entire sheet."
+        '
+        'WarningPictureBox
+        '
+        Me.WarningPictureBox.Image = CType(resources.GetObject("WarningPictureBox.Image"), System.Drawing.Image)
+        Me.WarningPictureBox.Location = New System.Drawing.Point(20, 353)
+        Me.WarningPictureBox.Name = "WarningPictureBox"
+        Me.WarningPictureBox.Size = New System.Drawing.Size(49, 59)
+        Me.WarningPictureBox.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
+        Me.WarningPictureBox.TabIndex = 40
+        Me.WarningPictureBox.TabStop = False
+        '
+        'UnknownFilesGroup
+        '
+        Me.UnknownFilesGroup.Controls.Add(Me.UnknownNoneRadio)
+        Me.UnknownFilesGroup.Controls.Add(Me.UnknownMoveRadio)
+        Me.UnknownFilesGroup.Controls.Add(Me.UnknownDeleteRadio)
+        Me.UnknownFilesGroup.Location = New System.Drawing.Point(344, 17)
+        Me.UnknownFilesGroup.Name = "UnknownFilesGroup"
+        Me.UnknownFilesGroup.Size = New System.Drawing.Size(120, 90)
+        Me.UnknownFilesGroup.TabIndex = 39
+        Me.UnknownFilesGroup.TabStop = False
+        Me.UnknownFilesGroup.Text = "Unknown"
+        '
+        'UnknownNoneRadio
+        '
+        Me.UnknownNoneRadio.AutoSize = True
+        Me.UnknownNoneRadio.Checked = True
+        Me.UnknownNoneRadio.Location = New System.Drawing.Point(6, 65)
+        Me.UnknownNoneRadio.Name = "UnknownNoneRadio"
+        Me.UnknownNoneRadio.Size = New System.Drawing.Size(47, 17)
+        Me.UnknownNoneRadio.TabIndex = 2
+        Me.UnknownNoneRadio.TabStop = True
+        Me.UnknownNoneRadio.Text = "None"
+        Me.UnknownNoneRadio.UseVisualStyleBackColor = True
+        '
+        'UnknownMoveRadio
+        '
+        Me.UnknownMoveRadio.AutoSize = True
+        Me.UnknownMoveRadio.Location = New System.Drawing.Point(6, 42)
+        Me.UnknownMoveRadio.Name = "UnknownMoveRadio"
+        Me.UnknownMoveRadio.Size = New System.Drawing.Size(77, 17)
+        Me.UnknownMoveRadio.TabIndex = 1
+        Me.UnknownMoveRadio.TabStop = True
+        Me.UnknownMoveRadio.Text = "Move File"
+        Me.UnknownMoveRadio.UseVisualStyleBackColor = True
+        '
+        'UnknownDeleteRadio
+        '
+        Me.UnknownDeleteRadio.AutoSize = True
+        Me.UnknownDeleteRadio.Location = New System.Drawing.Point(6, 19)
+        Me.UnknownDeleteRadio.Name = "UnknownDeleteRadio"
+        Me.UnknownDeleteRadio.Size = New System.Drawing.Size(79, 17)
+        Me.UnknownDeleteRadio.TabIndex = 0
+        Me.UnknownDeleteRadio.TabStop = True
+        Me.UnknownDeleteRadio.Text = "Delete File"
+        Me.UnknownDeleteRadio.UseVisualStyleBackColor = True
+        '
+        'IterateGroup
+        '
+        Me.IterateGroup.Controls.Add(Me.IterateNoneRadio)
+        Me.IterateGroup.Controls.Add(Me.IterateManifestRadio)
+        Me.IterateGroup.Controls.Add(Me.IterateDriverRadio)
+        Me.IterateGroup.Controls.Add(Me.IterateCustRadio)
+        Me.IterateGroup.Controls.Add(Me.IterateFilterTextBox)
+        Me.IterateGroup.Controls.Add(Me.IterateFilterLabel)
+        Me.IterateGroup.Location = New System.Drawing.Point(344, 113)
+        Me.IterateGroup.Name = "IterateGroup"
+        Me.IterateGroup.Size = New System.Drawing.Size(120, 143)
+        Me.IterateGroup.TabIndex = 38
+        Me.IterateGroup.TabStop = False
+        Me.IterateGroup.Text = "Iterate through"
+        '
+        'IterateNoneRadio
+        '
+        Me.IterateNoneRadio.AutoSize = True
+        Me.IterateNoneRadio.Checked = True
+        Me.IterateNoneRadio.Location = New System.Drawing.Point(14, 93)
+        Me.IterateNoneRadio.Name = "IterateNoneRadio"
+        Me.IterateNoneRadio.Size = New System.Drawing.Size(47, 17)
+        Me.IterateNoneRadio.TabIndex = 5
+        Me.IterateNoneRadio.TabStop = True
+        Me.IterateNoneRadio.Text = "None"
+        Me.IterateNoneRadio.UseVisualStyleBackColor = True
+        '
+        'IterateManifestRadio
+        '
+        Me.IterateManifestRadio.AutoSize = True
+        Me.IterateManifestRadio.Location = New System.Drawing.Point(14, 70)
+        Me.IterateManifestRadio.Name = "IterateManifestRadio"
+        Me.IterateManifestRadio.Size = New System.Drawing.Size(71, 17)
+        Me.IterateManifestRadio.TabIndex = 4
+        Me.IterateManifestRadio.Text = "Manifest"
+        Me.IterateManifestRadio.UseVisualStyleBackColor = True
+        '
+        'IterateDriverRadio
+        '
+        Me.IterateDriverRadio.AutoSize = True
+        Me.IterateDriverRadio.Location = New System.Drawing.Point(14, 47)
+        Me.IterateDriverRadio.Name = "IterateDriverRadio"
+        Me.IterateDriverRadio.Size = New System.Drawing.Size(65, 17)
+        Me.IterateDriverRadio.TabIndex = 3
+        Me.IterateDriverRadio.Text = "Driver#"
+        Me.IterateDriverRadio.UseVisualStyleBackColor = True
+        '
+        'IterateCustRadio
+        '
+        Me.IterateCustRadio.AutoSize = True
+        Me.IterateCustRadio.Location = New System.Drawing.Point(14, 23)
+        Me.IterateCustRadio.Name = "IterateCustRadio"
+        Me.IterateCustRadio.Size = New System.Drawing.Size(39, 17)
+        Me.IterateCustRadio.TabIndex = 2
+        Me.IterateCustRadio.Text = "Cust"
+        Me.IterateCustRadio.UseVisualStyleBackColor = True
+        '
+        'IterateFilterTextBox
+        '
+        Me.IterateFilterTextBox.Location = New System.Drawing.Point(62, 114)
+        Me.IterateFilterTextBox.Name = "IterateFilterTextBox"
+        Me.IterateFilterTextBox.Size = New System.Drawing.Size(47, 20)
+        Me.IterateFilterTextBox.TabIndex = 1
+        Me.IterateFilterTextBox.Text = "..."
+        '
+        'IterateFilterLabel
+        '
+        Me.IterateFilterLabel.AutoSize = True
+        Me.IterateFilterLabel.Location = New System.Drawing.Point(11, 117)
+        Me.IterateFilterLabel.Name = "IterateFilterLabel"
+        Me.IterateFilterLabel.Size = New System.Drawing.Size(50, 13)
+        Me.IterateFilterLabel.TabIndex = 0
+        Me.IterateFilterLabel.Text = "Filter:"
+        '
+        'SheetTypeGroup
+        '
+        Me.SheetTypeGroup.Controls.Add(Me.FacilityRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.FlightSchedulesRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.RoutingManifestsRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.CustomersRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.BookRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.FaceSheetFrontRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.FaceSheetBackRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.LoadingManifestsRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.ZipsRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.DoubleEnterBooksRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.CellsRadio)
+        Me.SheetTypeGroup.Controls.Add(Me.ManifestRadio)
+        Me.SheetTypeGroup.Location = New System.Drawing.Point(209, 17)
+        Me.SheetTypeGroup.Name = "SheetTypeGroup"
+        Me.SheetTypeGroup.Size = New System.Drawing.Size(129, 310)
+        Me.SheetTypeGroup.TabIndex = 37
+        Me.SheetTypeGroup.TabStop = False
+        Me.SheetTypeGroup.Text = "Iterate through"
+        '
+        'FacilityRadio
+        '
+        Me.FacilityRadio.AutoSize = True
+        Me.FacilityRadio.Location = New System.Drawing.Point(6, 225)
+        Me.FacilityRadio.Name = "FacilityRadio"
+        Me.FacilityRadio.Size = New System.Drawing.Size(69, 17)
+        Me.FacilityRadio.TabIndex = 16
+        Me.FacilityRadio.Text = "Facility"
+        Me.FacilityRadio.UseVisualStyleBackColor = True
+        '
+        'FlightSchedulesRadio
+        '
+        Me.FlightSchedulesRadio.AutoSize = True
+        Me.FlightSchedulesRadio.Location = New System.Drawing.Point(6, 202)
+        Me.FlightSchedulesRadio.Name = "FlightSchedulesRadio"
+        Me.FlightSchedulesRadio.Size = New System.Drawing.Size(113, 17)
+        Me.FlightSchedulesRadio.TabIndex = 10
+        Me.FlightSchedulesRadio.Text = "Flight Schedules"
+        Me.FlightSchedulesRadio.UseVisualStyleBackColor = True
+        '
+        'RoutingManifestsRadio
+        '
+        Me.RoutingManifestsRadio.AutoSize = True
+        Me.RoutingManifestsRadio.Location = New System.Drawing.Point(6, 179)
+        Me.RoutingManifestsRadio.Name = "RoutingManifestsRadio"
+        Me.RoutingManifestsRadio.Size = New System.Drawing.Size(123, 17)
+        Me.RoutingManifestsRadio.TabIndex = 9
+        Me.RoutingManifestsRadio.Text = "Routing Manifests"
+        Me.RoutingManifestsRadio.UseVisualStyleBackColor = True
+        '
+        'CustomersRadio
+        '
+        Me.CustomersRadio.AutoSize = True
+        Me.CustomersRadio.Location = New System.Drawing.Point(6, 156)
+        Me.CustomersRadio.Name = "CustomersRadio"
+        Me.CustomersRadio.Size = New System.Drawing.Size(111, 17)
+        Me.CustomersRadio.TabIndex = 8
+        Me.CustomersRadio.Text = "Customers"
+        Me.CustomersRadio.UseVisualStyleBackColor = True
+        '
+        'BookRadio
+        '
+        Me.BookRadio.AutoSize = True
+        Me.BookRadio.Location = New System.Drawing.Point(6, 133)
+        Me.BookRadio.Name = "BookRadio"
+        Me.BookRadio.Size = New System.Drawing.Size(51, 17)
+        Me.BookRadio.TabIndex = 7
+        Me.BookRadio.Text = "Book"
+        Me.BookRadio.UseVisualStyleBackColor = True
+        '
+        'FaceSheetFrontRadio
+        '
+        Me.FaceSheetFrontRadio.AutoSize = True
+        Me.FaceSheetFrontRadio.Location = New System.Drawing.Point(6, 110)
+        Me.FaceSheetFrontRadio.Name = "FaceSheetFrontRadio"
+        Me.FaceSheetFrontRadio.Size = New System.Drawing.Size(109, 17)
+        Me.FaceSheetFrontRadio.TabIndex = 6
+        Me.FaceSheetFrontRadio.Text = "Face Sheet Front"
+        Me.FaceSheetFrontRadio.UseVisualStyleBackColor = True
+        '
+        'FaceSheetBackRadio
+        '
+        Me.FaceSheetBackRadio.AutoSize = True
+        Me.FaceSheetBackRadio.Location = New System.Drawing.Point(6, 87)
+        Me.FaceSheetBackRadio.Name = "FaceSheetBackRadio"
+        Me.FaceSheetBackRadio.Size = New System.Drawing.Size(109, 17)
+        Me.FaceSheetBackRadio.TabIndex = 5
+        Me.FaceSheetBackRadio.Text = "Face Sheet Back"
+        Me.FaceSheetBackRadio.UseVisualStyleBackColor = True
+        '
+        'LoadingManifestsRadio
+        '
+        Me.LoadingManifestsRadio.AutoSize = True
+        Me.LoadingManifestsRadio.Location = New System.Drawing.Point(6, 292)
+        Me.LoadingManifestsRadio.Name = "LoadingManifestsRadio"
+        Me.LoadingManifestsRadio.Size = New System.Drawing.Size(108, 17)
+        Me.LoadingManifestsRadio.TabIndex = 4
+        Me.LoadingManifestsRadio.TabStop = True
+        Me.LoadingManifestsRadio.Text = "Loading Manifests"
+        Me.LoadingManifestsRadio.UseVisualStyleBackColor = True
+        Me.LoadingManifestsRadio.Visible = False
+        '
+        'ZipsRadio
+        '
+        Me.ZipsRadio.AutoSize = True
+        Me.ZipsRadio.Location = New System.Drawing.Point(6, 64)
+        Me.ZipsRadio.Name = "ZipsRadio"
+        Me.ZipsRadio.Size = New System.Drawing.Size(50, 17)
+        Me.ZipsRadio.TabIndex = 3
+        Me.ZipsRadio.Text = "Zips"
+        Me.ZipsRadio.UseVisualStyleBackColor = True
+        '
+        'DoubleEnterBooksRadio
+        '
+        Me.DoubleEnterBooksRadio.AutoSize = True
+        Me.DoubleEnterBooksRadio.Checked = True
+        Me.DoubleEnterBooksRadio.Location = New System.Drawing.Point(6, 19)
+        Me.DoubleEnterBooksRadio.Name = "DoubleEnterBooksRadio"
+        Me.DoubleEnterBooksRadio.Size = New System.Drawing.Size(123, 17)
+        Me.DoubleEnterBooksRadio.TabIndex = 2
+        Me.DoubleEnterBooksRadio.TabStop = True
+        Me.DoubleEnterBooksRadio.Text = "Double-Enter Books"
+        Me.DoubleEnterBooksRadio.UseVisualStyleBackColor = True
+        '
+        'CellsRadio
+        '
+        Me.CellsRadio.AutoSize = True
+        Me.CellsRadio.Location = New System.Drawing.Point(6, 42)
+        Me.CellsRadio.Name = "CellsRadio"
+        Me.CellsRadio.Size = New System.Drawing.Size(52, 17)
+        Me.CellsRadio.TabIndex = 1
+        Me.CellsRadio.TabStop = True
+        Me.CellsRadio.Text = "Cells"
+        Me.CellsRadio.UseVisualStyleBackColor = True
+        '
+        'ManifestRadio
+        '
+        Me.ManifestRadio.AutoSize = True
+        Me.ManifestRadio.Location = New System.Drawing.Point(6, 272)
+        Me.ManifestRadio.Name = "ManifestRadio"
+        Me.ManifestRadio.Size = New System.Drawing.Size(71, 17)
+        Me.ManifestRadio.TabIndex = 0
+        Me.ManifestRadio.Text = "Manifest"
+        Me.ManifestRadio.UseVisualStyleBackColor = True
+        Me.ManifestRadio.Visible = False
+        '
+        'ConflictsGroup
+        '
+        Me.ConflictsGroup.Controls.Add(Me.AddExtensionCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.IgnoreMovedCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.ImitateExplorerCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.GoToPersonCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.DeleteMovedCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.OverwriteCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.RenameCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.MoveFileCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.RecycleBinCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.HighlightBookCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.GoToBookCheckBox)
+        Me.ConflictsGroup.Controls.Add(Me.SkipIdenticalCheckBox)
+        Me.ConflictsGroup.Location = New System.Drawing.Point(18, 17)
+        Me.ConflictsGroup.Name = "ConflictsGroup"
+        Me.ConflictsGroup.Size = New System.Drawing.Size(185, 291)
+        Me.ConflictsGroup.TabIndex = 27
+        Me.ConflictsGroup.TabStop = False
+        Me.ConflictsGroup.Text = "Options"
+        '
+        'AddExtensionCheckBox
+        '
+        Me.AddExtensionCheckBox.AutoSize = True
+        Me.AddExtensionCheckBox.Location = New System.Drawing.Point(11, 224)
+        Me.AddExtensionCheckBox.Name = "AddExtensionCheckBox"
+        Me.AddExtensionCheckBox.Size = New System.Drawing.Size(172, 17)
+        Me.AddExtensionCheckBox.TabIndex = 11
+        Me.AddExtensionCheckBox.Text = "Add *.* to end of non-book files"
+        Me.AddExtensionCheckBox.UseVisualStyleBackColor = True
+        '
+        'IgnoreMovedCheckBox
+        '
+        Me.IgnoreMovedCheckBox.AutoSize = True
+        Me.IgnoreMovedCheckBox.Location = New System.Drawing.Point(11, 155)
+        Me.IgnoreMovedCheckBox.Name = "IgnoreMovedCheckBox"
+        Me.IgnoreMovedCheckBox.Size = New System.Drawing.Size(169, 17)
+        Me.IgnoreMovedCheckBox.TabIndex = 9
+        Me.IgnoreMovedCheckBox.Text = "Ignore file if already moved here"
+        Me.IgnoreMovedCheckBox.UseVisualStyleBackColor = True
+        '
+        'ImitateExplorerCheckBox
+        '
+        Me.ImitateExplorerCheckBox.AutoSize = True
+        Me.ImitateExplorerCheckBox.Location = New System.Drawing.Point(11, 270)
+        Me.ImitateExplorerCheckBox.Name = "ImitateExplorerCheckBox"
+        Me.ImitateExplorerCheckBox.Size = New System.Drawing.Size(140, 17)
+        Me.ImitateExplorerCheckBox.TabIndex = 8
+        Me.ImitateExplorerCheckBox.Text = "Imitate Windows Explorer"
+        Me.ImitateExplorerCheckBox.UseVisualStyleBackColor = True
+        '
+        'GoToPersonCheckBox
+        '
+        Me.GoToPersonCheckBox.AutoSize = True
+        Me.GoToPersonCheckBox.Location = New System.Drawing.Point(11, 88)
+        Me.GoToPersonCheckBox.Name = "GoToPersonCheckBox"
+        Me.GoToPersonCheckBox.Size = New System.Drawing.Size(139, 17)
+        Me.GoToPersonCheckBox.TabIndex = 10
+        Me.GoToPersonCheckBox.Text = "Go to person if already moved here"
+        Me.GoToPersonCheckBox.UseVisualStyleBackColor = True
+        '
+        'DeleteMovedCheckBox
+        '
+        Me.DeleteMovedCheckBox.AutoSize = True
+        Me.DeleteMovedCheckBox.Location = New System.Drawing.Point(11, 247)
+        Me.DeleteMovedCheckBox.Name = "DeleteMovedCheckBox"
+        Me.DeleteMovedCheckBox.Size = New System.Drawing.Size(159, 17)
+        Me.DeleteMovedCheckBox.TabIndex = 7
+        Me.DeleteMovedCheckBox.Text = "Delete file if already moved here"
+        Me.DeleteMovedCheckBox.UseVisualStyleBackColor = True
+        '
+        'OverwriteCheckBox
+        '
+        Me.OverwriteCheckBox.AutoSize = True
+        Me.OverwriteCheckBox.Location = New System.Drawing.Point(11, 201)
+        Me.OverwriteCheckBox.Name = "OverwriteCheckBox"
+        Me.OverwriteCheckBox.Size = New System.Drawing.Size(149, 17)
+        Me.OverwriteCheckBox.TabIndex = 6
+        Me.OverwriteCheckBox.Text = "Overwrite File with Same Title"
+        Me.OverwriteCheckBox.UseVisualStyleBackColor = True
+        '
+        'RenameCheckBox
+        '
+        Me.RenameCheckBox.AutoSize = True
+        Me.RenameCheckBox.Location = New System.Drawing.Point(11, 178)
+        Me.RenameCheckBox.Name = "RenameCheckBox"
+        Me.RenameCheckBox.Size = New System.Drawing.Size(94, 17)
+        Me.RenameCheckBox.TabIndex = 5
+        Me.RenameCheckBox.Text = "Rename File"
+        Me.RenameCheckBox.UseVisualStyleBackColor = True
+        '
+        'MoveFileCheckBox
+        '
+        Me.MoveFileCheckBox.AutoSize = True
+        Me.MoveFileCheckBox.Location = New System.Drawing.Point(11, 20)
+        Me.MoveFileCheckBox.Name = "MoveFileCheckBox"
+        Me.MoveFileCheckBox.Size = New System.Drawing.Size(86, 17)
+        Me.MoveFileCheckBox.TabIndex = 4
+        Me.MoveFileCheckBox.Text = "Move File"
+        Me.MoveFileCheckBox.UseVisualStyleBackColor = True
+        '
+        'RecycleBinCheckBox
+        '
+        Me.RecycleBinCheckBox.AutoSize = True
+        Me.RecycleBinCheckBox.Location = New System.Drawing.Point(11, 134)
+        Me.RecycleBinCheckBox.Name = "RecycleBinCheckBox"
+        Me.RecycleBinCheckBox.Size = New System.Drawing.Size(118, 17)
+        Me.RecycleBinCheckBox.TabIndex = 0
+        Me.RecycleBinCheckBox.Text = "Send To Recycle Bin"
+        Me.RecycleBinCheckBox.UseVisualStyleBackColor = True
+        '
+        'HighlightBookCheckBox
+        '
+        Me.HighlightBookCheckBox.AutoSize = True
+        Me.HighlightBookCheckBox.Location = New System.Drawing.Point(11, 42)
+        Me.HighlightBookCheckBox.Name = "HighlightBookCheckBox"
+        Me.HighlightBookCheckBox.Size = New System.Drawing.Size(114, 17)
+        Me.HighlightBookCheckBox.TabIndex = 2
+        Me.HighlightBookCheckBox.Text = "Highlight Book File"
+        Me.HighlightBookCheckBox.UseVisualStyleBackColor = True
+        '
+        'GoToBookCheckBox
+        '
+        Me.GoToBookCheckBox.AutoSize = True
+        Me.GoToBookCheckBox.Location = New System.Drawing.Point(11, 111)
+        Me.GoToBookCheckBox.Name = "GoToBookCheckBox"
+        Me.GoToBookCheckBox.Size = New System.Drawing.Size(149, 17)
+        Me.GoToBookCheckBox.TabIndex = 1
+        Me.GoToBookCheckBox.Text = "Go to book file if already open"
+        Me.GoToBookCheckBox.UseVisualStyleBackColor = True
+        '
+        'SkipIdenticalCheckBox
+        '
+        Me.SkipIdenticalCheckBox.AutoSize = True
+        Me.SkipIdenticalCheckBox.Location = New System.Drawing.Point(11, 65)
+        Me.SkipIdenticalCheckBox.Name = "SkipIdenticalCheckBox"
+        Me.SkipIdenticalCheckBox.Size = New System.Drawing.Size(120, 17)
+        Me.SkipIdenticalCheckBox.TabIndex = 3
+        Me.SkipIdenticalCheckBox.Text = "Skip Identical Files"
+        Me.SkipIdenticalCheckBox.UseVisualStyleBackColor = True
+        '
+        'SettingsSelectAllCheckBox
+        '
+        Me.SettingsSelectAllCheckBox.AutoSize = True
+        Me.SettingsSelectAllCheckBox.Location = New System.Drawing.Point(29, 310)
+        Me.SettingsSelectAllCheckBox.Name = "SettingsSelectAllCheckBox"
+        Me.SettingsSelectAllCheckBox.Size = New System.Drawing.Size(148, 17)
+        Me.SettingsSelectAllCheckBox.TabIndex = 11
+        Me.SettingsSelectAllCheckBox.Text = "Selected 0 of 13"
+        Me.SettingsSelectAllCheckBox.UseVisualStyleBackColor = True
+        '
+        'UtilitiesTab
+        '
+        Me.UtilitiesTab.Controls.Add(Me.PreviousYearLabel)
+        Me.UtilitiesTab.Controls.Add(Me.UtilitiesDatePicker)
+        Me.UtilitiesTab.Controls.Add(Me.ConsolidateLabel)
+        Me.UtilitiesTab.Controls.Add(Me.UtilitiesPictureBox)
+        Me.UtilitiesTab.Controls.Add(Me.UtilitiesSelectAllCheckBox)
+        Me.UtilitiesTab.Controls.Add(Me.UtilitiesIterateGroup)
+        Me.UtilitiesTab.Controls.Add(Me.UtilitiesSheetGroup)
+        Me.UtilitiesTab.Controls.Add(Me.SortColumnGroup)
+        Me.UtilitiesTab.Controls.Add(Me.AbbreviationsGroup)
+        Me.UtilitiesTab.Location = New System.Drawing.Point(4, 22)
+        Me.UtilitiesTab.Name = "UtilitiesTab"
+        Me.UtilitiesTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.UtilitiesTab.Size = New System.Drawing.Size(477, 430)
+        Me.UtilitiesTab.TabIndex = 0
+        Me.UtilitiesTab.Text = "Utilities"
+        Me.UtilitiesTab.UseVisualStyleBackColor = True
+        '
+        'PreviousYearLabel
+        '
+        Me.PreviousYearLabel.AutoSize = True
+        Me.PreviousYearLabel.ForeColor = System.Drawing.Color.DarkGray
+        Me.PreviousYearLabel.Location = New System.Drawing.Point(288, 384)
+        Me.PreviousYearLabel.Name = "PreviousYearLabel"
+        Me.PreviousYearLabel.Size = New System.Drawing.Size(167, 13)
+        Me.PreviousYearLabel.TabIndex = 84
+        Me.PreviousYearLabel.Text = "If left blank, it will be the previous year."
+        '
+        'UtilitiesDatePicker
+        '
+        Me.UtilitiesDatePicker.Location = New System.Drawing.Point(18, 319)
+        Me.UtilitiesDatePicker.Name = "UtilitiesDatePicker"
+        Me.UtilitiesDatePicker.Size = New System.Drawing.Size(192, 20)
+        Me.UtilitiesDatePicker.TabIndex = 80
+        '
+        'ConsolidateLabel
+        '
+        Me.ConsolidateLabel.AutoSize = True
+        Me.ConsolidateLabel.ForeColor = System.Drawing.Color.DarkGray
+        Me.ConsolidateLabel.Location = New System.Drawing.Point(124, 371)
+        Me.ConsolidateLabel.Name = "ConsolidateLabel"
+        Me.ConsolidateLabel.Size = New System.Drawing.Size(316, 26)
+        Me.ConsolidateLabel.TabIndex = 83
+        Me.ConsolidateLabel.Text = "Using the above, it will all the orders consolidated into one spreadsheet. It wil" & _
+            "l combine customers and their addresses into one entry and lead time."
+        '
+        'UtilitiesPictureBox
+        '
+        Me.UtilitiesPictureBox.Image = CType(resources.GetObject("UtilitiesPictureBox.Image"), System.Drawing.Image)
+        Me.UtilitiesPictureBox.Location = New System.Drawing.Point(18, 368)
+        Me.UtilitiesPictureBox.Name = "UtilitiesPictureBox"
+        Me.UtilitiesPictureBox.Size = New System.Drawing.Size(100, 29)
+        Me.UtilitiesPictureBox.TabIndex = 82
+        Me.UtilitiesPictureBox.TabStop = False
+        '
+        'UtilitiesSelectAllCheckBox
+        '
+        Me.UtilitiesSelectAllCheckBox.AutoSize = True
+        Me.UtilitiesSelectAllCheckBox.Location = New System.Drawing.Point(42, 294)
+        Me.UtilitiesSelectAllCheckBox.Name = "UtilitiesSelectAllCheckBox"
+        Me.UtilitiesSelectAllCheckBox.Size = New System.Drawing.Size(148, 17)
+        Me.UtilitiesSelectAllCheckBox.TabIndex = 12
+        Me.UtilitiesSelectAllCheckBox.Text = "Selected 0 of 13"
+        Me.UtilitiesSelectAllCheckBox.UseVisualStyleBackColor = True
+        '
+        'UtilitiesIterateGroup
+        '
+        Me.UtilitiesIterateGroup.Controls.Add(Me.UtilitiesCustRadio)
+        Me.UtilitiesIterateGroup.Controls.Add(Me.DatesLabel)
+        Me.UtilitiesIterateGroup.Controls.Add(Me.UtilitiesNoneRadio)
+        Me.UtilitiesIterateGroup.Controls.Add(Me.UtilitiesManifestRadio)
+        Me.UtilitiesIterateGroup.Controls.Add(Me.UtilitiesDriverRadio)
+        Me.UtilitiesIterateGroup.Controls.Add(Me.UtilitiesDatesTextBox)
+        Me.UtilitiesIterateGroup.Location = New System.Drawing.Point(216, 266)
+        Me.UtilitiesIterateGroup.Name = "UtilitiesIterateGroup"
+        Me.UtilitiesIterateGroup.Size = New System.Drawing.Size(238, 73)
+        Me.UtilitiesIterateGroup.TabIndex = 29
+        Me.UtilitiesIterateGroup.TabStop = False
+        Me.UtilitiesIterateGroup.Text = "Iterate through"
+        '
+        'UtilitiesCustRadio
+        '
+        Me.UtilitiesCustRadio.AutoSize = True
+        Me.UtilitiesCustRadio.Location = New System.Drawing.Point(159, 19)
+        Me.UtilitiesCustRadio.Name = "UtilitiesCustRadio"
+        Me.UtilitiesCustRadio.Size = New System.Drawing.Size(39, 17)
+        Me.UtilitiesCustRadio.TabIndex = 5
+        Me.UtilitiesCustRadio.Text = "Cust"
+        Me.UtilitiesCustRadio.UseVisualStyleBackColor = True
+        '
+        'DatesLabel
+        '
+        Me.DatesLabel.AutoSize = True
+        Me.DatesLabel.Location = New System.Drawing.Point(6, 21)
+        Me.DatesLabel.Name = "DatesLabel"
+        Me.DatesLabel.Size = New System.Drawing.Size(41, 13)
+        Me.DatesLabel.TabIndex = 4
+        Me.DatesLabel.Text = "Dates:"
+        '
+        'UtilitiesNoneRadio
+        '
+        Me.UtilitiesNoneRadio.AutoSize = True
+        Me.UtilitiesNoneRadio.Checked = True
+        Me.UtilitiesNoneRadio.Location = New System.Drawing.Point(159, 41)
+        Me.UtilitiesNoneRadio.Name = "UtilitiesNoneRadio"
+        Me.UtilitiesNoneRadio.Size = New System.Drawing.Size(47, 17)
+        Me.UtilitiesNoneRadio.TabIndex = 3
+        Me.UtilitiesNoneRadio.TabStop = True
+        Me.UtilitiesNoneRadio.Text = "None"
+        Me.UtilitiesNoneRadio.UseVisualStyleBackColor = True
+        '
+        'UtilitiesManifestRadio
+        '
+        Me.UtilitiesManifestRadio.AutoSize = True
+        Me.UtilitiesManifestRadio.Location = New System.Drawing.Point(75, 41)
+        Me.UtilitiesManifestRadio.Name = "UtilitiesManifestRadio"
+        Me.UtilitiesManifestRadio.Size = New System.Drawing.Size(71, 17)
+        Me.UtilitiesManifestRadio.TabIndex = 2
+        Me.UtilitiesManifestRadio.Text = "Manifest"
+        Me.UtilitiesManifestRadio.UseVisualStyleBackColor = True
+        '
+        'UtilitiesDriverRadio
+        '
+        Me.UtilitiesDriverRadio.AutoSize = True
+        Me.UtilitiesDriverRadio.Location = New System.Drawing.Point(5, 41)
+        Me.UtilitiesDriverRadio.Name = "UtilitiesDriverRadio"
+        Me.UtilitiesDriverRadio.Size = New System.Drawing.Size(65, 17)
+        Me.UtilitiesDriverRadio.TabIndex = 1
+        Me.UtilitiesDriverRadio.Text = "Driver#"
+        Me.UtilitiesDriverRadio.UseVisualStyleBackColor = True
+        '
+        'UtilitiesDatesTextBox
+        '
+        Me.UtilitiesDatesTextBox.Location = New System.Drawing.Point(53, 18)
+        Me.UtilitiesDatesTextBox.Name = "UtilitiesDatesTextBox"
+        Me.UtilitiesDatesTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.UtilitiesDatesTextBox.TabIndex = 0
+        Me.UtilitiesDatesTextBox.Text = "..."
+        '
+        'UtilitiesSheetGroup
+        '
+        Me.UtilitiesSheetGroup.Controls.Add(Me.UtilitiesListRadio)
+        Me.UtilitiesSheetGroup.Controls.Add(Me.DriverSheetsRadio)
+        Me.UtilitiesSheetGroup.Controls.Add(Me.FaceSheetsRadio)
+        Me.UtilitiesSheetGroup.Controls.Add(Me.ManifestSheetsRadio)
+        Me.UtilitiesSheetGroup.Controls.Add(Me.UtilitiesDoubleEnterRadio)
+        Me.UtilitiesSheetGroup.Location = New System.Drawing.Point(216, 114)
+        Me.UtilitiesSheetGroup.Name = "UtilitiesSheetGroup"
+        Me.UtilitiesSheetGroup.Size = New System.Drawing.Size(238, 150)
+        Me.UtilitiesSheetGroup.TabIndex = 28
+        Me.UtilitiesSheetGroup.TabStop = False
+        Me.UtilitiesSheetGroup.Text = "Iterate through"
+        '
+        'UtilitiesListRadio
+        '
+        Me.UtilitiesListRadio.AutoSize = True
+        Me.UtilitiesListRadio.Location = New System.Drawing.Point(20, 115)
+        Me.UtilitiesListRadio.Name = "UtilitiesListRadio"
+        Me.UtilitiesListRadio.Size = New System.Drawing.Size(84, 17)
+        Me.UtilitiesListRadio.TabIndex = 6
+        Me.UtilitiesListRadio.Text = "Utilities List"
+        Me.UtilitiesListRadio.UseVisualStyleBackColor = True
+        '
+        'DriverSheetsRadio
+        '
+        Me.DriverSheetsRadio.AutoSize = True
+        Me.DriverSheetsRadio.Location = New System.Drawing.Point(20, 92)
+        Me.DriverSheetsRadio.Name = "DriverSheetsRadio"
+        Me.DriverSheetsRadio.Size = New System.Drawing.Size(85, 17)
+        Me.DriverSheetsRadio.TabIndex = 5
+        Me.DriverSheetsRadio.Text = "Driver Sheets"
+        Me.DriverSheetsRadio.UseVisualStyleBackColor = True
+        '
+        'FaceSheetsRadio
+        '
+        Me.FaceSheetsRadio.AutoSize = True
+        Me.FaceSheetsRadio.Location = New System.Drawing.Point(20, 69)
+        Me.FaceSheetsRadio.Name = "FaceSheetsRadio"
+        Me.FaceSheetsRadio.Size = New System.Drawing.Size(91, 17)
+        Me.FaceSheetsRadio.TabIndex = 4
+        Me.FaceSheetsRadio.Text = "Face Sheets"
+        Me.FaceSheetsRadio.UseVisualStyleBackColor = True
+        '
+        'ManifestSheetsRadio
+        '
+        Me.ManifestSheetsRadio.AutoSize = True
+        Me.ManifestSheetsRadio.Location = New System.Drawing.Point(20, 46)
+        Me.ManifestSheetsRadio.Name = "ManifestSheetsRadio"
+        Me.ManifestSheetsRadio.Size = New System.Drawing.Size(111, 17)
+        Me.ManifestSheetsRadio.TabIndex = 3
+        Me.ManifestSheetsRadio.Text = "Manifest Sheets"
+        Me.ManifestSheetsRadio.UseVisualStyleBackColor = True
+        '
+        'UtilitiesDoubleEnterRadio
+        '
+        Me.UtilitiesDoubleEnterRadio.AutoSize = True
+        Me.UtilitiesDoubleEnterRadio.Checked = True
+        Me.UtilitiesDoubleEnterRadio.Location = New System.Drawing.Point(20, 23)
+        Me.UtilitiesDoubleEnterRadio.Name = "UtilitiesDoubleEnterRadio"
+        Me.UtilitiesDoubleEnterRadio.Size = New System.Drawing.Size(123, 17)
+        Me.UtilitiesDoubleEnterRadio.TabIndex = 0
+        Me.UtilitiesDoubleEnterRadio.TabStop = True
+        Me.UtilitiesDoubleEnterRadio.Text = "Double-Enter Books"
+        Me.UtilitiesDoubleEnterRadio.UseVisualStyleBackColor = True
+        '
+        'SortColumnGroup
+        '
+        Me.SortColumnGroup.Controls.Add(Me.SortNoneRadio)
+        Me.SortColumnGroup.Controls.Add(Me.SortMoveRadio)
+        Me.SortColumnGroup.Controls.Add(Me.SortDeleteRadio)
+        Me.SortColumnGroup.Location = New System.Drawing.Point(216, 17)
+        Me.SortColumnGroup.Name = "SortColumnGroup"
+        Me.SortColumnGroup.Size = New System.Drawing.Size(238, 91)
+        Me.SortColumnGroup.TabIndex = 27
+        Me.SortColumnGroup.TabStop = False
+        Me.SortColumnGroup.Text = "Sort on column"
+        '
+        'SortNoneRadio
+        '
+        Me.SortNoneRadio.AutoSize = True
+        Me.SortNoneRadio.Checked = True
+        Me.SortNoneRadio.Location = New System.Drawing.Point(20, 65)
+        Me.SortNoneRadio.Name = "SortNoneRadio"
+        Me.SortNoneRadio.Size = New System.Drawing.Size(47, 17)
+        Me.SortNoneRadio.TabIndex = 2
+        Me.SortNoneRadio.TabStop = True
+        Me.SortNoneRadio.Text = "None"
+        Me.SortNoneRadio.UseVisualStyleBackColor = True
+        '
+        'SortMoveRadio
+        '
+        Me.SortMoveRadio.AutoSize = True
+        Me.SortMoveRadio.Location = New System.Drawing.Point(20, 42)
+        Me.SortMoveRadio.Name = "SortMoveRadio"
+        Me.SortMoveRadio.Size = New System.Drawing.Size(77, 17)
+        Me.SortMoveRadio.TabIndex = 1
+        Me.SortMoveRadio.Text = "Move File"
+        Me.SortMoveRadio.UseVisualStyleBackColor = True
+        '
+        'SortDeleteRadio
+        '
+        Me.SortDeleteRadio.AutoSize = True
+        Me.SortDeleteRadio.Location = New System.Drawing.Point(20, 19)
+        Me.SortDeleteRadio.Name = "SortDeleteRadio"
+        Me.SortDeleteRadio.Size = New System.Drawing.Size(79, 17)
+        Me.SortDeleteRadio.TabIndex = 0
+        Me.SortDeleteRadio.Text = "Delete File"
+        Me.SortDeleteRadio.UseVisualStyleBackColor = True
+        '
+        'AbbreviationsGroup
+        '
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateHotelsCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateMunicipalitiesCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateCountriesCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateStatesCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateSuitesCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateDaysCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateBuildingsCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateCompaniesCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateDirectionsCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateMonthsCheckBox)
+        Me.AbbreviationsGroup.Controls.Add(Me.AbbreviateStreetsCheckBox)
+        Me.AbbreviationsGroup.Location = New System.Drawing.Point(18, 17)
+        Me.AbbreviationsGroup.Name = "AbbreviationsGroup"
+        Me.AbbreviationsGroup.Size = New System.Drawing.Size(192, 274)
+        Me.AbbreviationsGroup.TabIndex = 26
+        Me.AbbreviationsGroup.TabStop = False
+        Me.AbbreviationsGroup.Text = "Options"
+        '
+        'AbbreviateHotelsCheckBox
+        '
+        Me.AbbreviateHotelsCheckBox.AutoSize = True
+        Me.AbbreviateHotelsCheckBox.Location = New System.Drawing.Point(24, 65)
+        Me.AbbreviateHotelsCheckBox.Name = "AbbreviateHotelsCheckBox"
+        Me.AbbreviateHotelsCheckBox.Size = New System.Drawing.Size(117, 17)
+        Me.AbbreviateHotelsCheckBox.TabIndex = 25
+        Me.AbbreviateHotelsCheckBox.Text = "Abbreviate Hotels"
+        Me.AbbreviateHotelsCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateMunicipalitiesCheckBox
+        '
+        Me.AbbreviateMunicipalitiesCheckBox.AutoSize = True
+        Me.AbbreviateMunicipalitiesCheckBox.Location = New System.Drawing.Point(24, 180)
+        Me.AbbreviateMunicipalitiesCheckBox.Name = "AbbreviateMunicipalitiesCheckBox"
+        Me.AbbreviateMunicipalitiesCheckBox.Size = New System.Drawing.Size(147, 17)
+        Me.AbbreviateMunicipalitiesCheckBox.TabIndex = 14
+        Me.AbbreviateMunicipalitiesCheckBox.Text = "Abbreviate Municipalities"
+        Me.AbbreviateMunicipalitiesCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateCountriesCheckBox
+        '
+        Me.AbbreviateCountriesCheckBox.AutoSize = True
+        Me.AbbreviateCountriesCheckBox.Location = New System.Drawing.Point(24, 157)
+        Me.AbbreviateCountriesCheckBox.Name = "AbbreviateCountriesCheckBox"
+        Me.AbbreviateCountriesCheckBox.Size = New System.Drawing.Size(135, 17)
+        Me.AbbreviateCountriesCheckBox.TabIndex = 13
+        Me.AbbreviateCountriesCheckBox.Text = "Abbreviate Countries"
+        Me.AbbreviateCountriesCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateStatesCheckBox
+        '
+        Me.AbbreviateStatesCheckBox.AutoSize = True
+        Me.AbbreviateStatesCheckBox.Location = New System.Drawing.Point(24, 135)
+        Me.AbbreviateStatesCheckBox.Name = "AbbreviateStatesCheckBox"
+        Me.AbbreviateStatesCheckBox.Size = New System.Drawing.Size(147, 17)
+        Me.AbbreviateStatesCheckBox.TabIndex = 11
+        Me.AbbreviateStatesCheckBox.Text = "Abbreviate States/Provinces"
+        Me.AbbreviateStatesCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateSuitesCheckBox
+        '
+        Me.AbbreviateSuitesCheckBox.AutoSize = True
+        Me.AbbreviateSuitesCheckBox.Location = New System.Drawing.Point(24, 249)
+        Me.AbbreviateSuitesCheckBox.Name = "AbbreviateSuitesCheckBox"
+        Me.AbbreviateSuitesCheckBox.Size = New System.Drawing.Size(135, 17)
+        Me.AbbreviateSuitesCheckBox.TabIndex = 8
+        Me.AbbreviateSuitesCheckBox.Text = "Abbreviate Suites"
+        Me.AbbreviateSuitesCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateDaysCheckBox
+        '
+        Me.AbbreviateDaysCheckBox.AutoSize = True
+        Me.AbbreviateDaysCheckBox.Location = New System.Drawing.Point(24, 42)
+        Me.AbbreviateDaysCheckBox.Name = "AbbreviateDaysCheckBox"
+        Me.AbbreviateDaysCheckBox.Size = New System.Drawing.Size(92, 17)
+        Me.AbbreviateDaysCheckBox.TabIndex = 1
+        Me.AbbreviateDaysCheckBox.Text = "Abbreviate Days"
+        Me.AbbreviateDaysCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateBuildingsCheckBox
+        '
+        Me.AbbreviateBuildingsCheckBox.AutoSize = True
+        Me.AbbreviateBuildingsCheckBox.Location = New System.Drawing.Point(24, 227)
+        Me.AbbreviateBuildingsCheckBox.Name = "AbbreviateBuildingsCheckBox"
+        Me.AbbreviateBuildingsCheckBox.Size = New System.Drawing.Size(159, 17)
+        Me.AbbreviateBuildingsCheckBox.TabIndex = 7
+        Me.AbbreviateBuildingsCheckBox.Text = "Abbreviate Building Names"
+        Me.AbbreviateBuildingsCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateCompaniesCheckBox
+        '
+        Me.AbbreviateCompaniesCheckBox.AutoSize = True
+        Me.AbbreviateCompaniesCheckBox.Location = New System.Drawing.Point(24, 88)
+        Me.AbbreviateCompaniesCheckBox.Name = "AbbreviateCompaniesCheckBox"
+        Me.AbbreviateCompaniesCheckBox.Size = New System.Drawing.Size(135, 17)
+        Me.AbbreviateCompaniesCheckBox.TabIndex = 3
+        Me.AbbreviateCompaniesCheckBox.Text = "Abbreviate Companies"
+        Me.AbbreviateCompaniesCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateDirectionsCheckBox
+        '
+        Me.AbbreviateDirectionsCheckBox.AutoSize = True
+        Me.AbbreviateDirectionsCheckBox.Location = New System.Drawing.Point(24, 203)
+        Me.AbbreviateDirectionsCheckBox.Name = "AbbreviateDirectionsCheckBox"
+        Me.AbbreviateDirectionsCheckBox.Size = New System.Drawing.Size(172, 17)
+        Me.AbbreviateDirectionsCheckBox.TabIndex = 6
+        Me.AbbreviateDirectionsCheckBox.Text = "Abbreviate Compass Directions"
+        Me.AbbreviateDirectionsCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateMonthsCheckBox
+        '
+        Me.AbbreviateMonthsCheckBox.AutoSize = True
+        Me.AbbreviateMonthsCheckBox.Location = New System.Drawing.Point(24, 19)
+        Me.AbbreviateMonthsCheckBox.Name = "AbbreviateMonthsCheckBox"
+        Me.AbbreviateMonthsCheckBox.Size = New System.Drawing.Size(102, 17)
+        Me.AbbreviateMonthsCheckBox.TabIndex = 4
+        Me.AbbreviateMonthsCheckBox.Text = "Abbreviate Months"
+        Me.AbbreviateMonthsCheckBox.UseVisualStyleBackColor = True
+        '
+        'AbbreviateStreetsCheckBox
+        '
+        Me.AbbreviateStreetsCheckBox.AutoSize = True
+        Me.AbbreviateStreetsCheckBox.Location = New System.Drawing.Point(24, 112)
+        Me.AbbreviateStreetsCheckBox.Name = "AbbreviateStreetsCheckBox"
+        Me.AbbreviateStreetsCheckBox.Size = New System.Drawing.Size(159, 17)
+        Me.AbbreviateStreetsCheckBox.TabIndex = 5
+        Me.AbbreviateStreetsCheckBox.Text = "Abbreviate Street Suffixes"
+        Me.AbbreviateStreetsCheckBox.UseVisualStyleBackColor = True
+        '
+        'AddressListTab
+        '
+        Me.AddressListTab.Controls.Add(Me.LabelOptionsGroup)
+        Me.AddressListTab.Location = New System.Drawing.Point(4, 22)
+        Me.AddressListTab.Name = "AddressListTab"
+        Me.AddressListTab.Padding = New System.Windows.Forms.Padding(3)
+        Me.AddressListTab.Size = New System.Drawing.Size(477, 430)
+        Me.AddressListTab.TabIndex = 1
+        Me.AddressListTab.Text = "Address List"
+        Me.AddressListTab.UseVisualStyleBackColor = True
+        '
+        'LabelOptionsGroup
+        '
+        Me.LabelOptionsGroup.Controls.Add(Me.IncludePhoneCheckBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.DateFormatGroup)
+        Me.LabelOptionsGroup.Controls.Add(Me.WeightUnitLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.TimeFormatGroup)
+        Me.LabelOptionsGroup.Controls.Add(Me.PhoneUnitLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.DatesUnitLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.WeightTextBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.WeightLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.DatesTextBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.DatesCaptionLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.PhoneTextBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.PhoneLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.ColumnWidthsCheckBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.PanelsGroup)
+        Me.LabelOptionsGroup.Controls.Add(Me.LineLengthTextBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.LineLengthLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.LimitLineCheckBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.FontSizeTextBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.FontSizeLabel)
+        Me.LabelOptionsGroup.Controls.Add(Me.FontCheckBox)
+        Me.LabelOptionsGroup.Controls.Add(Me.IncludeNameCheckBox)
+        Me.LabelOptionsGroup.Location = New System.Drawing.Point(11, 6)
+        Me.LabelOptionsGroup.Name = "LabelOptionsGroup"
+        Me.LabelOptionsGroup.Size = New System.Drawing.Size(460, 386)
+        Me.LabelOptionsGroup.TabIndex = 62
+        Me.LabelOptionsGroup.TabStop = False
+        Me.LabelOptionsGroup.Text = "Label Options"
+        '
+        'IncludePhoneCheckBox
+        '
+        Me.IncludePhoneCheckBox.AutoSize = True
+        Me.IncludePhoneCheckBox.Location = New System.Drawing.Point(18, 46)
+        Me.IncludePhoneCheckBox.Name = "IncludePhoneCheckBox"
+        Me.IncludePhoneCheckBox.Size = New System.Drawing.Size(150, 17)
+        Me.IncludePhoneCheckBox.TabIndex = 109
+        Me.IncludePhoneCheckBox.Text = "Include Telephone Number"
+        Me.IncludePhoneCheckBox.UseVisualStyleBackColor = True
+        '
+        'DateFormatGroup
+        '
+        Me.DateFormatGroup.Controls.Add(Me.DateNumericRadio)
+        Me.DateFormatGroup.Controls.Add(Me.DateLongRadio)
+        Me.DateFormatGroup.Controls.Add(Me.DateShortRadio)
+        Me.DateFormatGroup.Location = New System.Drawing.Point(18, 268)
+        Me.DateFormatGroup.Name = "DateFormatGroup"
+        Me.DateFormatGroup.Size = New System.Drawing.Size(435, 50)
+        Me.DateFormatGroup.TabIndex = 92
+        Me.DateFormatGroup.TabStop = False
+        Me.DateFormatGroup.Text = "Date Format"
+        '
+        'DateNumericRadio
+        '
+        Me.DateNumericRadio.AutoSize = True
+        Me.DateNumericRadio.Location = New System.Drawing.Point(332, 19)
+        Me.DateNumericRadio.Name = "DateNumericRadio"
+        Me.DateNumericRadio.Size = New System.Drawing.Size(78, 17)
+        Me.DateNumericRadio.TabIndex = 2
+        Me.DateNumericRadio.TabStop = True
+        Me.DateNumericRadio.Text = "2008/08/08"
+        Me.DateNumericRadio.UseVisualStyleBackColor = True
+        '
+        'DateLongRadio
+        '
+        Me.DateLongRadio.AutoSize = True
+        Me.DateLongRadio.Location = New System.Drawing.Point(110, 19)
+        Me.DateLongRadio.Name = "DateLongRadio"
+        Me.DateLongRadio.Size = New System.Drawing.Size(216, 17)
+        Me.DateLongRadio.TabIndex = 1
+        Me.DateLongRadio.TabStop = True
+        Me.DateLongRadio.Text = "Friday, August 8, 2008 (Tuesdays removed)"
+        Me.DateLongRadio.UseVisualStyleBackColor = True
+        '
+        'DateShortRadio
+        '
+        Me.DateShortRadio.AutoSize = True
+        Me.DateShortRadio.Checked = True
+        Me.DateShortRadio.Location = New System.Drawing.Point(6, 19)
+        Me.DateShortRadio.Name = "DateShortRadio"
+        Me.DateShortRadio.Size = New System.Drawing.Size(84, 17)
+        Me.DateShortRadio.TabIndex = 0
+        Me.DateShortRadio.TabStop = True
+        Me.DateShortRadio.Text = "Default"
+        Me.DateShortRadio.UseVisualStyleBackColor = True
+        '
+        'WeightUnitLabel
+        '
+        Me.WeightUnitLabel.AutoSize = True
+        Me.WeightUnitLabel.Location = New System.Drawing.Point(411, 185)
+        Me.WeightUnitLabel.Name = "WeightUnitLabel"
+        Me.WeightUnitLabel.Size = New System.Drawing.Size(12, 13)
+        Me.WeightUnitLabel.TabIndex = 108
+        Me.WeightUnitLabel.Text = " "
+        '
+        'TimeFormatGroup
+        '
+        Me.TimeFormatGroup.Controls.Add(Me.TimeRangeRadio)
+        Me.TimeFormatGroup.Controls.Add(Me.TimeShortRadio)
+        Me.TimeFormatGroup.Location = New System.Drawing.Point(18, 324)
+        Me.TimeFormatGroup.Name = "TimeFormatGroup"
+        Me.TimeFormatGroup.Size = New System.Drawing.Size(435, 47)
+        Me.TimeFormatGroup.TabIndex = 91
+        Me.TimeFormatGroup.TabStop = False
+        Me.TimeFormatGroup.Text = "Time Format"
+        '
+        'TimeRangeRadio
+        '
+        Me.TimeRangeRadio.AutoSize = True
+        Me.TimeRangeRadio.Location = New System.Drawing.Point(110, 19)
+        Me.TimeRangeRadio.Name = "TimeRangeRadio"
+        Me.TimeRangeRadio.Size = New System.Drawing.Size(114, 17)
+        Me.TimeRangeRadio.TabIndex = 1
+        Me.TimeRangeRadio.TabStop = True
+        Me.TimeRangeRadio.Text = "3:00 PM to 5:15 PM"
+        Me.TimeRangeRadio.UseVisualStyleBackColor = True
+        '
+        'TimeShortRadio
+        '
+        Me.TimeShortRadio.AutoSize = True
+        Me.TimeShortRadio.Checked = True
+        Me.TimeShortRadio.Location = New System.Drawing.Point(6, 19)
+        Me.TimeShortRadio.Name = "TimeShortRadio"
+        Me.TimeShortRadio.Size = New System.Drawing.Size(84, 17)
+        Me.TimeShortRadio.TabIndex = 0
+        Me.TimeShortRadio.TabStop = True
+        Me.TimeShortRadio.Text = "Default"
+        Me.TimeShortRadio.UseVisualStyleBackColor = True
+        '
+        'PhoneUnitLabel
+        '
+        Me.PhoneUnitLabel.AutoSize = True
+        Me.PhoneUnitLabel.Location = New System.Drawing.Point(146, 184)
+        Me.PhoneUnitLabel.Name = "PhoneUnitLabel"
+        Me.PhoneUnitLabel.Size = New System.Drawing.Size(12, 13)
+        Me.PhoneUnitLabel.TabIndex = 107
+        Me.PhoneUnitLabel.Text = " "
+        '
+        'DatesUnitLabel
+        '
+        Me.DatesUnitLabel.AutoSize = True
+        Me.DatesUnitLabel.Location = New System.Drawing.Point(278, 185)
+        Me.DatesUnitLabel.Name = "DatesUnitLabel"
+        Me.DatesUnitLabel.Size = New System.Drawing.Size(12, 13)
+        Me.DatesUnitLabel.TabIndex = 106
+        Me.DatesUnitLabel.Text = " "
+        '
+        'WeightTextBox
+        '
+        Me.WeightTextBox.Location = New System.Drawing.Point(351, 185)
+        Me.WeightTextBox.Name = "WeightTextBox"
+        Me.WeightTextBox.Size = New System.Drawing.Size(54, 20)
+        Me.WeightTextBox.TabIndex = 105
+        '
+        'WeightLabel
+        '
+        Me.WeightLabel.AutoSize = True
+        Me.WeightLabel.Location = New System.Drawing.Point(311, 188)
+        Me.WeightLabel.Name = "WeightLabel"
+        Me.WeightLabel.Size = New System.Drawing.Size(38, 13)
+        Me.WeightLabel.TabIndex = 104
+        Me.WeightLabel.Text = "Weight"
+        '
+        'DatesTextBox
+        '
+        Me.DatesTextBox.Location = New System.Drawing.Point(218, 185)
+        Me.DatesTextBox.Name = "DatesTextBox"
+        Me.DatesTextBox.Size = New System.Drawing.Size(54, 20)
+        Me.DatesTextBox.TabIndex = 103
+        '
+        'DatesCaptionLabel
+        '
+        Me.DatesCaptionLabel.AutoSize = True
+        Me.DatesCaptionLabel.Location = New System.Drawing.Point(177, 188)
+        Me.DatesCaptionLabel.Name = "DatesCaptionLabel"
+        Me.DatesCaptionLabel.Size = New System.Drawing.Size(35, 13)
+        Me.DatesCaptionLabel.TabIndex = 102
+        Me.DatesCaptionLabel.Text = "Dates"
+        '
+        'PhoneTextBox
+        '
+        Me.PhoneTextBox.Location = New System.Drawing.Point(89, 185)
+        Me.PhoneTextBox.Name = "PhoneTextBox"
+        Me.PhoneTextBox.Size = New System.Drawing.Size(54, 20)
+        Me.PhoneTextBox.TabIndex = 101
+        '
+        'PhoneLabel
+        '
+        Me.PhoneLabel.AutoSize = True
+        Me.PhoneLabel.Location = New System.Drawing.Point(44, 188)
+        Me.PhoneLabel.Name = "PhoneLabel"
+        Me.PhoneLabel.Size = New System.Drawing.Size(40, 13)
+        Me.PhoneLabel.TabIndex = 100
+        Me.PhoneLabel.Text = "Phone"
+        '
+        'ColumnWidthsCheckBox
+        '
+        Me.ColumnWidthsCheckBox.AutoSize = True
+        Me.ColumnWidthsCheckBox.Location = New System.Drawing.Point(18, 168)
+        Me.ColumnWidthsCheckBox.Name = "ColumnWidthsCheckBox"
+        Me.ColumnWidthsCheckBox.Size = New System.Drawing.Size(147, 17)
+        Me.ColumnWidthsCheckBox.TabIndex = 99
+        Me.ColumnWidthsCheckBox.Text = "Set Column Widths"
+        Me.ColumnWidthsCheckBox.UseVisualStyleBackColor = True
+        '
+        'PanelsGroup
+        '
+        Me.PanelsGroup.Controls.Add(Me.PanelsWithQuantitiesRadio)
+        Me.PanelsGroup.Controls.Add(Me.PanelsInCellsRadio)
+        Me.PanelsGroup.Controls.Add(Me.PanelsOwnColumnRadio)
+        Me.PanelsGroup.Location = New System.Drawing.Point(18, 215)
+        Me.PanelsGroup.Name = "PanelsGroup"
+        Me.PanelsGroup.Size = New System.Drawing.Size(435, 47)
+        Me.PanelsGroup.TabIndex = 98
+        Me.PanelsGroup.TabStop = False
+        Me.PanelsGroup.Text = "Panels Will Be Entered"
+        '
+        'PanelsWithQuantitiesRadio
+        '
+        Me.PanelsWithQuantitiesRadio.AutoSize = True
+        Me.PanelsWithQuantitiesRadio.Location = New System.Drawing.Point(145, 19)
+        Me.PanelsWithQuantitiesRadio.Name = "PanelsWithQuantitiesRadio"
+        Me.PanelsWithQuantitiesRadio.Size = New System.Drawing.Size(141, 17)
+        Me.PanelsWithQuantitiesRadio.TabIndex = 2
+        Me.PanelsWithQuantitiesRadio.TabStop = True
+        Me.PanelsWithQuantitiesRadio.Text = "With the book quantities"
+        Me.PanelsWithQuantitiesRadio.UseVisualStyleBackColor = True
+        '
+        'PanelsInCellsRadio
+        '
+        Me.PanelsInCellsRadio.AutoSize = True
+        Me.PanelsInCellsRadio.Location = New System.Drawing.Point(292, 19)
+        Me.PanelsInCellsRadio.Name = "PanelsInCellsRadio"
+        Me.PanelsInCellsRadio.Size = New System.Drawing.Size(137, 17)
+        Me.PanelsInCellsRadio.TabIndex = 1
+        Me.PanelsInCellsRadio.TabStop = True
+        Me.PanelsInCellsRadio.Text = "In the referral sheet cells"
+        Me.PanelsInCellsRadio.UseVisualStyleBackColor = True
+        '
+        'PanelsOwnColumnRadio
+        '
+        Me.PanelsOwnColumnRadio.AutoSize = True
+        Me.PanelsOwnColumnRadio.Checked = True
+        Me.PanelsOwnColumnRadio.Location = New System.Drawing.Point(6, 19)
+        Me.PanelsOwnColumnRadio.Name = "PanelsOwnColumnRadio"
+        Me.PanelsOwnColumnRadio.Size = New System.Drawing.Size(133, 17)
+        Me.PanelsOwnColumnRadio.TabIndex = 0
+        Me.PanelsOwnColumnRadio.TabStop = True
+        Me.PanelsOwnColumnRadio.Text = "On their own column"
+        Me.PanelsOwnColumnRadio.UseVisualStyleBackColor = True
+        '
+        'LineLengthTextBox
+        '
+        Me.LineLengthTextBox.Location = New System.Drawing.Point(89, 143)
+        Me.LineLengthTextBox.Name = "LineLengthTextBox"
+        Me.LineLengthTextBox.Size = New System.Drawing.Size(54, 20)
+        Me.LineLengthTextBox.TabIndex = 97
+        '
+        'LineLengthLabel
+        '
+        Me.LineLengthLabel.AutoSize = True
+        Me.LineLengthLabel.Location = New System.Drawing.Point(37, 146)
+        Me.LineLengthLabel.Name = "LineLengthLabel"
+        Me.LineLengthLabel.Size = New System.Drawing.Size(46, 13)
+        Me.LineLengthLabel.TabIndex = 96
+        Me.LineLengthLabel.Text = "Length"
+        '
+        'LimitLineCheckBox
+        '
+        Me.LimitLineCheckBox.AutoSize = True
+        Me.LimitLineCheckBox.Location = New System.Drawing.Point(18, 123)
+        Me.LimitLineCheckBox.Name = "LimitLineCheckBox"
+        Me.LimitLineCheckBox.Size = New System.Drawing.Size(169, 17)
+        Me.LimitLineCheckBox.TabIndex = 95
+        Me.LimitLineCheckBox.Text = "Limit Characters Per Line"
+        Me.LimitLineCheckBox.UseVisualStyleBackColor = True
+        '
+        'FontSizeTextBox
+        '
+        Me.FontSizeTextBox.Location = New System.Drawing.Point(90, 96)
+        Me.FontSizeTextBox.Name = "FontSizeTextBox"
+        Me.FontSizeTextBox.Size = New System.Drawing.Size(54, 20)
+        Me.FontSizeTextBox.TabIndex = 94
+        '
+        'FontSizeLabel
+        '
+        Me.FontSizeLabel.AutoSize = True
+        Me.FontSizeLabel.Location = New System.Drawing.Point(36, 99)
+        Me.FontSizeLabel.Name = "FontSizeLabel"
+        Me.FontSizeLabel.Size = New System.Drawing.Size(48, 13)
+        Me.FontSizeLabel.TabIndex = 93
+        Me.FontSizeLabel.Text = "Size"
+        '
+        'FontCheckBox
+        '
+        Me.FontCheckBox.AutoSize = True
+        Me.FontCheckBox.Location = New System.Drawing.Point(18, 79)
+        Me.FontCheckBox.Name = "FontCheckBox"
+        Me.FontCheckBox.Size = New System.Drawing.Size(49, 17)
+        Me.FontCheckBox.TabIndex = 92
+        Me.FontCheckBox.Text = "Font"
+        Me.FontCheckBox.UseVisualStyleBackColor = True
+        '
+        'IncludeNameCheckBox
+        '
+        Me.IncludeNameCheckBox.AutoSize = True
+        Me.IncludeNameCheckBox.Location = New System.Drawing.Point(18, 19)
+        Me.IncludeNameCheckBox.Name = "IncludeNameCheckBox"
+        Me.IncludeNameCheckBox.Size = New System.Drawing.Size(119, 17)
+        Me.IncludeNameCheckBox.TabIndex = 75
+        Me.IncludeNameCheckBox.Text = "Include Full Name"
+        Me.IncludeNameCheckBox.UseVisualStyleBackColor = True
+        '
+        'ClockTimer
+        '
+        Me.ClockTimer.Enabled = True
+        Me.ClockTimer.Interval = 1000
+        '
+        'StatusLabel
+        '
+        Me.StatusLabel.AutoSize = True
+        Me.StatusLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StatusLabel.Location = New System.Drawing.Point(19, 641)
+        Me.StatusLabel.Name = "StatusLabel"
+        Me.StatusLabel.Size = New System.Drawing.Size(0, 13)
+        Me.StatusLabel.TabIndex = 28
+        '
+        'AutomaticUpdater
+        '
+        Me.AutomaticUpdater.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AutomaticUpdater.ContainerForm = Me
+        Me.AutomaticUpdater.DaysBetweenChecks = 7
+        Me.AutomaticUpdater.GUID = "1f0aedf3-a156-4088-ada9-1c61c41f6e00"
+        Me.AutomaticUpdater.Location = New System.Drawing.Point(509, 33)
+        Me.AutomaticUpdater.Name = "AutomaticUpdater"
+        Me.AutomaticUpdater.Size = New System.Drawing.Size(16, 16)
+        Me.AutomaticUpdater.TabIndex = 30
+        Me.AutomaticUpdater.ToolStripItem = Me.GettingStartedMenuItem
+        Me.AutomaticUpdater.wyUpdateCommandline = Nothing
+        Me.AutomaticUpdater.wyUpdateLocation = "http://updates.example/courier/version.txt"
+        '
+        'rR
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(537, 678)
+        Me.Controls.Add(Me.AutomaticUpdater)
+        Me.Controls.Add(Me.StatusLabel)
+        Me.Controls.Add(Me.MainTabs)
+        Me.Controls.Add(Me.StartButton)
+        Me.Controls.Add(Me.FolderNoteLabel)
+        Me.Controls.Add(Me.SortFilesLabel)
+        Me.Controls.Add(Me.BrowseOutputFolderButton)
+        Me.Controls.Add(Me.BrowseSpreadsheetButton)
+        Me.Controls.Add(Me.OutputFolderLabel)
+        Me.Controls.Add(Me.OutputFolderTextBox)
+        Me.Controls.Add(Me.ReferralFolderLabel)
+        Me.Controls.Add(Me.SpreadsheetLabel)
+        Me.Controls.Add(Me.SpreadsheetTextBox)
+        Me.Controls.Add(Me.MainMenu)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MainMenuStrip = Me.MainMenu
+        Me.MaximizeBox = False
+        Me.Name = "rR"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "ElnoLin"
+        Me.MainMenu.ResumeLayout(False)
+        Me.MainMenu.PerformLayout()
+        Me.MainTabs.ResumeLayout(False)
+        Me.SettingsTab.ResumeLayout(False)
+        Me.SettingsTab.PerformLayout()
+        Me.YearBasisGroup.ResumeLayout(False)
+        CType(Me.WarningPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.UnknownFilesGroup.ResumeLayout(False)
+        Me.UnknownFilesGroup.PerformLayout()
+        Me.IterateGroup.ResumeLayout(False)
+        Me.IterateGroup.PerformLayout()
+        Me.SheetTypeGroup.ResumeLayout(False)
+        Me.SheetTypeGroup.PerformLayout()
+        Me.ConflictsGroup.ResumeLayout(False)
+        Me.ConflictsGroup.PerformLayout()
+        Me.UtilitiesTab.ResumeLayout(False)
+        Me.UtilitiesTab.PerformLayout()
+        CType(Me.UtilitiesPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.UtilitiesIterateGroup.ResumeLayout(False)
+        Me.UtilitiesIterateGroup.PerformLayout()
+        Me.UtilitiesSheetGroup.ResumeLayout(False)
+        Me.UtilitiesSheetGroup.PerformLayout()
+        Me.SortColumnGroup.ResumeLayout(False)
+        Me.SortColumnGroup.PerformLayout()
+        Me.AbbreviationsGroup.ResumeLayout(False)
+        Me.AbbreviationsGroup.PerformLayout()
+        Me.AddressListTab.ResumeLayout(False)
+        Me.LabelOptionsGroup.ResumeLayout(False)
+        Me.LabelOptionsGroup.PerformLayout()
+        Me.DateFormatGroup.ResumeLayout(False)
+        Me.DateFormatGroup.PerformLayout()
+        Me.TimeFormatGroup.ResumeLayout(False)
+        Me.TimeFormatGroup.PerformLayout()
+        Me.PanelsGroup.ResumeLayout(False)
+        Me.PanelsGroup.PerformLayout()
+        CType(Me.AutomaticUpdater, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+End Class
