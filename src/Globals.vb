@@ -84,4 +84,21 @@ Module Globals
     ''' Created with no columns; columns must exist before any row is added.
     ''' </summary>
     Friend table1 As New DataTable
+    ''' <summary>
+    ''' Export file column chosen for each shipping field (NewFields), and the columns of the
+    ''' export file the main window last read.
+    ''' </summary>
+    Friend Name As String = String.Empty
+    Friend Company As String = String.Empty
+    Friend Street1 As String = String.Empty
+    Friend Street2 As String = String.Empty
+    Friend City As String = String.Empty
+    Friend State As String = String.Empty
+    Friend Zip As String = String.Empty
+    Friend Country As String = String.Empty
+    Friend Weight As String = String.Empty
+    Friend Len As String = String.Empty
+    Friend Wid As String = String.Empty
+    Friend Height As String = String.Empty
+    Friend ExportNames As New ArrayList
 End Module

@@ -45,5 +45,25 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property cl_splash_200_70() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("cl_splash_200_70", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Looks up a localized resource of type System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property COURIER_SPLASH() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("COURIER_SPLASH", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
