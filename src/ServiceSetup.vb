@@ -47,7 +47,7 @@ Public Class ServiceSetup
     End Sub
 
 
-    Private Sub ServiceSetup_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub ServiceSetup_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         Dim stpath As String '(full path)
         stpath = Application.StartupPath()
@@ -84,7 +84,7 @@ Public Class ServiceSetup
     End Sub
 
     'Setting pane
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim stpath As String '(full path)
         stpath = Application.StartupPath()
 

@@ -1,0 +1,125 @@
+' Stand-in for System.Data.OleDb, which Mono does not implement. It is compiled into the program (a type
+' in source wins over the framework's) and hands every call on to SQLite through Mono.Data.Sqlite. The
+' Access files the code names are SQLite files here: a file that does not exist yet is made from the
+' schema script of the same name plus ".sql" beside it. Like OleDb, parameters bind by position.
+Imports System.Text.RegularExpressions
+Imports Mono.Data.Sqlite
+
+Namespace Global.System.Data.OleDb
+
+    Public Class OleDbConnection
+        Implements IDisposable
+
+        Public Property ConnectionString As String
+        Friend Sqlite As SqliteConnection
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(connectionString As String)
+            Me.ConnectionString = connectionString
+        End Sub
+
+        Public Sub Open()
+            Dim source = Regex.Match(ConnectionString, "Data Source\s*=\s*'?([^';]*)", RegexOptions.IgnoreCase).Groups(1).Value.Trim().Replace("\", "/")
+            Dim isNew = Not IO.File.Exists(source)
+            If isNew AndAlso Not IO.File.Exists(source & ".sql") Then
+                Throw New IO.FileNotFoundException("Could not find file '" & source & "'.", source)
+            End If
+            Sqlite = New SqliteConnection("Data Source=" & source)
+            Sqlite.Open()
+            If isNew Then
+                Using create As New SqliteCommand(IO.File.ReadAllText(source & ".sql"), Sqlite)
+                    create.ExecuteNonQuery()
+                End Using
+            End If
+        End Sub
+
+        Public Sub Close()
+            If Sqlite IsNot Nothing Then Sqlite.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
+        End Sub
+    End Class
+
+    Public Class OleDbParameterCollection
+        Friend ReadOnly Values As New List(Of Object)
+
+        ' The name is kept by OleDb but plays no part in binding: the n-th value fills the n-th placeholder.
+        Public Function AddWithValue(parameterName As String, value As Object) As Object
+            Values.Add(value)
+            Return value
+        End Function
+    End Class
+
+    Public Class OleDbCommand
+        Implements IDisposable
+
+        Public Property CommandText As String
+        Public Property Connection As OleDbConnection
+        Public ReadOnly Property Parameters As New OleDbParameterCollection
+
+        Public Sub New(cmdText As String, connection As OleDbConnection)
+            CommandText = cmdText
+            Me.Connection = connection
+        End Sub
+
+        ' Each "?" or "@name" outside a quoted string is one placeholder, filled in order; Access's
+        ' "SELECT TOP n" becomes SQLite's "LIMIT n".
+        Friend Function Prepared() As SqliteCommand
+            Dim n = 0
+            Dim sql = Regex.Replace(CommandText, "'[^']*'|\?|@\w+", Function(m) If(m.Value.StartsWith("'"), m.Value, "@p" & Threading.Interlocked.Increment(n)))
+            Dim top = Regex.Match(sql, "^\s*SELECT\s+TOP\s+(\d+)\s+", RegexOptions.IgnoreCase)
+            If top.Success Then sql = "SELECT " & sql.Substring(top.Length).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
+            Dim command As New SqliteCommand(sql, Connection.Sqlite)
+            For i = 0 To Math.Min(n, Parameters.Values.Count) - 1
+                command.Parameters.AddWithValue("@p" & (i + 1), Parameters.Values(i))
+            Next
+            Return command
+        End Function
+
+        Public Function ExecuteNonQuery() As Integer
+            Using command = Prepared()
+                Return command.ExecuteNonQuery()
+            End Using
+        End Function
+
+        Public Function ExecuteReader(Optional behavior As CommandBehavior = CommandBehavior.Default) As OleDbDataReader
+            Return New OleDbDataReader(Prepared().ExecuteReader(behavior))
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
+
+    Public Class OleDbDataReader
+        Implements IDisposable
+
+        Private ReadOnly reader As SqliteDataReader
+
+        Friend Sub New(reader As SqliteDataReader)
+            Me.reader = reader
+        End Sub
+
+        Public Function Read() As Boolean
+            Return reader.Read()
+        End Function
+
+        Default Public ReadOnly Property Item(name As String) As Object
+            Get
+                Return reader(name)
+            End Get
+        End Property
+
+        Public Sub Close()
+            reader.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Close()
+        End Sub
+    End Class
+
+End Namespace
