@@ -67,7 +67,7 @@ Public Class Form3
         Dim hsize As Integer = 128
         Dim dserial As String = String.Empty
         Try
-            Dim tmp As String = EMS_Pass.isValid(serial, username, pass, csalt, crounds, alg, hsize)
+            Dim tmp As String = Crypto.Cipher.Decrypt(serial, pass, csalt, alg, crounds, username, hsize)
             dserial = tmp
         Catch ex As Exception
             MessageBox.Show("Error Occured Validating Serial: " + ex.Message.ToString)
@@ -111,7 +111,7 @@ Public Class Form3
         ' Create the key before SetValue writes into it.
         My.Computer.Registry.CurrentUser.CreateSubKey("Software\CourierTracker")
         ' The registry stores a hash of the expiry date, not the serial itself.
-        Dim str_validated_serial As String = EMS_Pass.genPass(ndserial_date.ToShortDateString, username, pass, csalt, crounds, alg, hsize)
+        Dim str_validated_serial As String = Crypto.Cipher.Encrypt(ndserial_date.ToShortDateString, pass, csalt, alg, crounds, username, hsize)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CourierTracker", "SN", str_validated_serial)
         Dim appPath As String = Application.StartupPath
         Dim Runes As New OleDb.OleDbConnection()

@@ -101,4 +101,13 @@ Module Globals
     Friend Wid As String = String.Empty
     Friend Height As String = String.Empty
     Friend ExportNames As New ArrayList
+    ''' <summary>
+    ''' The version shown and checked on the activation screen (Form3): this machine's id.
+    ''' </summary>
+    Friend ReadOnly Property cversion As String
+        Get
+            Return AppGlobals.MachineId
+        End Get
+    End Property
+    Friend file_contents As String = String.Empty
 End Module

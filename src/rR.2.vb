@@ -34,20 +34,21 @@ Partial Public Class rR
         Shared_WTs.Show()
     End Sub
 
-    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SaveFileDialog1.Filter = "CSV Files|*.csv"
+    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseSpreadsheetButton.Click
+        OpenSpreadsheetDialog.Filter = "CSV Files|*.csv"
         ' Clearing the name stops a previous choice from showing again. It also means a cancelled
         ' dialog leaves FileName empty.
-        SaveFileDialog1.FileName = String.Empty
-        SaveFileDialog1.Title = "Select a file to Export"
-        SaveFileDialog1.ShowDialog()
-        txtBrowse.Text = SaveFileDialog1.FileName
+        OpenSpreadsheetDialog.FileName = String.Empty
+        OpenSpreadsheetDialog.Title = "Select a file to Export"
+        OpenSpreadsheetDialog.ShowDialog()
+        SpreadsheetTextBox.Text = OpenSpreadsheetDialog.FileName
         Try
-            Me.strSOURCE_FILE = txtBrowse.Text
+            Me.FILEPATH = SpreadsheetTextBox.Text
             ' An empty FileName, from a cancelled dialog, makes GetDirectoryName throw. The folder
             ' and name fields then keep their earlier values.
-            Me.strSOURCE_FOLDER = Path.GetDirectoryName(Me.strSOURCE_FILE)
-            Me.strFILE_NAME = Path.GetFileName(Me.strSOURCE_FILE)
+            Me.FOLDER = Path.GetDirectoryName(Me.FILEPATH)
+            Me.FILENAME = Path.GetFileName(Me.FILEPATH)
+            LoadExportNames()
         Catch ex As Exception
             ' This is the message thrown for an empty path. It is ignored so that cancelling the
             ' dialog shows no error.
@@ -58,8 +59,8 @@ Partial Public Class rR
             End If
         End Try
         ' After a cancel this shows the folder from the previous selection, because
-        ' strSOURCE_FOLDER was not reassigned.
-        txtSaveExcelLocation.Text = strSOURCE_FOLDER
+        ' FOLDER was not reassigned.
+        OutputFolderTextBox.Text = FOLDER
     End Sub
 
     Private Sub btnSaveExcelLocation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -14,9 +14,9 @@ Partial Public Class rR
     ''' rrList23, rrDescList and rrListServiceType have to be created before GetRateListRate2 meets
     ''' an error reply, since it calls Add on them.
     ''' </summary>
-    Private rrList23 As ArrayList
-    Private rrDescList As ArrayList
-    Private rrListServiceType As ArrayList
+    Private rrList23 As New ArrayList
+    Private rrDescList As New ArrayList
+    Private rrListServiceType As New ArrayList
     Private manualCheck1 As Decimal
     Private manualCheck2 As Decimal
     Private manualCheck3 As Decimal
@@ -261,7 +261,7 @@ Partial Public Class rR
 
         request.TransactionDetail = New TransactionDetail()
         ' The transaction is tagged with the current identity's name.
-        request.TransactionDetail.CustomerTransactionId = SessionHelper.CurrentIdentity().Name.ToString()
+        request.TransactionDetail.CustomerTransactionId = My.User.Name.ToString()
 
         request.Version = New VersionId()
         ' Both the value and its Specified flag must be set, or the XML serializer leaves the
@@ -372,15 +372,15 @@ Partial Public Class rR
 
         ' REGULAR_PICKUP is already set above, so the residential box changes nothing here; the
         ' drop-off check runs after it, so REQUEST_COURIER wins when both are set.
-        If Me.cbxResidential.Checked Then
+        If Me.radioResidential.Checked Then
             request.RequestedShipment.DropoffType = DropoffType.REGULAR_PICKUP
         End If
 
-        If Me.rbDropOff.Checked Then
+        If Me.RadioOccasionialPickup.Checked Then
             request.RequestedShipment.DropoffType = DropoffType.REQUEST_COURIER
         End If
 
-        If Me.cbSaturdayDelivery.Checked Then
+        If Me.CheckSaturday.Checked Then
             request.RequestedShipment.SpecialServicesRequested = New ShipmentSpecialServicesRequested()
             request.RequestedShipment.SpecialServicesRequested.SpecialServiceTypes = New ShipmentSpecialServiceType() {ShipmentSpecialServiceType.SATURDAY_DELIVERY}
         End If
@@ -419,7 +419,7 @@ Partial Public Class rR
         request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail = New CodDetail()
         request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail.CollectionType = CodCollectionType.GUARANTEED_FUNDS
         request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail.CodCollectionAmount = New Money()
-        request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail.CodCollectionAmount.Amount = CDec(Me.txtCODAmount.Text)
+        request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail.CodCollectionAmount.Amount = CDec(Me.txtCODCollect.Text)
         request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail.CodCollectionAmount.AmountSpecified = True
         request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail.CodCollectionAmount.Currency = "USD"
 
@@ -436,7 +436,7 @@ Partial Public Class rR
 
         request.RequestedShipment.SpecialServicesRequested.CodDetail = New CodDetail()
         request.RequestedShipment.SpecialServicesRequested.CodDetail.CodCollectionAmount = New Money()
-        request.RequestedShipment.SpecialServicesRequested.CodDetail.CodCollectionAmount.Amount = CDec(Me.txtCODAmount.Text)
+        request.RequestedShipment.SpecialServicesRequested.CodDetail.CodCollectionAmount.Amount = CDec(Me.txtCODCollect.Text)
         request.RequestedShipment.SpecialServicesRequested.CodDetail.CodCollectionAmount.AmountSpecified = True
         request.RequestedShipment.SpecialServicesRequested.CodDetail.CodCollectionAmount.Currency = "USD"
         request.RequestedShipment.SpecialServicesRequested.CodDetail.CollectionType = CodCollectionType.GUARANTEED_FUNDS
@@ -484,7 +484,7 @@ Partial Public Class rR
     ''' </summary>
     Public Sub SetCOD(ByRef request As RateRequest, ByVal rateservice As String)
 
-        If Me.cbxCODFee.Checked Then
+        If Me.checkCOD.Checked Then
             If rateservice = "FEDEX_GROUND" Or rateservice = "GROUND_HOME_DELIVERY" Then
                 CODGround(request)
             Else

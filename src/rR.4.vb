@@ -22,27 +22,27 @@ Partial Public Class rR
         ' The weight is sent as pounds exactly as given, with no unit conversion.
         request.RequestedShipment.RequestedPackageLineItems(0).Weight.Units = FedExWebReference.WeightUnits.LB
 
-        If Me.CheckBox1.Checked = True Then
+        If Me.checkExceed100.Checked = True Then
             '---------------------------
             '---FedEx Insured Value
             '---------------------------
             request.RequestedShipment.RequestedPackageLineItems(0).InsuredValue = New FedExWebReference.Money()
             ' Without this flag the SOAP serializer leaves Amount out of the request.
             request.RequestedShipment.RequestedPackageLineItems(0).InsuredValue.AmountSpecified = True
-            request.RequestedShipment.RequestedPackageLineItems(0).InsuredValue.Amount = Me.TextBox1.Text
+            request.RequestedShipment.RequestedPackageLineItems(0).InsuredValue.Amount = Me.txtValue.Text
             request.RequestedShipment.RequestedPackageLineItems(0).InsuredValue.Currency = "USD"
         End If
         '---------------------------
         '---FedEx Special Services Requested
         '---------------------------
         '---Adult Signature---
-        If Me.CheckBox4.Checked Then
+        If Me.radioAdultSignature.Checked Then
             request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested = New FedExWebReference.PackageSpecialServicesRequested()
             request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.SignatureOptionDetail = New FedExWebReference.SignatureOptionDetail()
             request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.SignatureOptionDetail.OptionType = FedExWebReference.SignatureOptionType.ADULT
         End If
         '---Direct Signature---
-        If Me.CheckBox5.Checked Then
+        If Me.radioSignature.Checked Then
             ' This creates a fresh object, so if both boxes are checked, DIRECT overwrites ADULT.
             request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested = New FedExWebReference.PackageSpecialServicesRequested()
             request.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.SignatureOptionDetail = New FedExWebReference.SignatureOptionDetail()
@@ -65,13 +65,13 @@ Partial Public Class rR
         '---------------------------
         '---FedEx Dimensions
         '---------------------------
-        If Me.RadioButton2.Checked Then
+        If Me.checkDimensions.Checked Then
             ' This runs after the yourPackaging block, so when both apply, the form's text boxes
             ' overwrite the len, width and height arguments.
             request.RequestedShipment.RequestedPackageLineItems(0).Dimensions = New FedExWebReference.Dimensions()
-            request.RequestedShipment.RequestedPackageLineItems(0).Dimensions.Length = CStr(CType(Me.TextBox4.Text, Decimal))
-            request.RequestedShipment.RequestedPackageLineItems(0).Dimensions.Width = CStr(CType(Me.TextBox3.Text, Decimal))
-            request.RequestedShipment.RequestedPackageLineItems(0).Dimensions.Height = CStr(CType(Me.TextBox2.Text, Decimal))
+            request.RequestedShipment.RequestedPackageLineItems(0).Dimensions.Length = CStr(CType(Me.txtDimensionLength.Text, Decimal))
+            request.RequestedShipment.RequestedPackageLineItems(0).Dimensions.Width = CStr(CType(Me.txtDimensionWidth.Text, Decimal))
+            request.RequestedShipment.RequestedPackageLineItems(0).Dimensions.Height = CStr(CType(Me.txtDimensionHeight.Text, Decimal))
             request.RequestedShipment.RequestedPackageLineItems(0).Dimensions.Units = FedExWebReference.LinearUnits.IN
         End If
 
@@ -82,7 +82,7 @@ Partial Public Class rR
         Application.Restart()
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
         Application.Exit()
     End Sub
 
@@ -96,9 +96,9 @@ Partial Public Class rR
     Private Sub rR_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Saved settings are not applied while the application is closing for an install.
-        If Form1.ClosingForInstall Then
+        If AutomaticUpdater.ClosingForInstall Then
         Else
-            SetupInterfaceFromSettings()
+            CheckFirstTime()
         End If
     End Sub
 End Class

@@ -206,7 +206,7 @@ Partial Public Class rR
 
                     If currentDate > ExpDate Then
                         Me.Enabled = False
-                        My.Forms.frmActivation.Show()
+                        My.Forms.Form3.Show()
                     Else
                         Dim NewExpDate As String
 
@@ -254,7 +254,7 @@ Partial Public Class rR
                     act_ = Crypto.Cipher.Decrypt(memberNo, "PLACEHOLDER_PASSPHRASE", "PLACEHOLDER_SALT", "PLACEHOLDER_HASH_ALGORITHM", 7, "PLACEHOLDER_INIT_VECTOR", 128)
                 Catch ex As Exception
                     Me.Enabled = False
-                    My.Forms.frmActivation.Show()
+                    My.Forms.Form3.Show()
                 End Try
 
                 key = act_.Substring(0, act_.Length - 1)
@@ -273,7 +273,7 @@ Partial Public Class rR
 
                 If currentDate > AppGlobals.ExpiryDate Then
                     Me.Enabled = False
-                    My.Forms.frmActivation.Show()
+                    My.Forms.Form3.Show()
                 End If
                 Dim lengthkey As Integer = key.Length
                 Dim ProcessorId As String = DD.Substring(0, 4) + "-" + DD.Substring(4, 4) + "-" + DD.Substring(8, 4)
@@ -287,7 +287,7 @@ Partial Public Class rR
                 ElseIf ((ProcessorId.Substring(5, 4) = AppGlobals.MachineId.Substring(5, 4)) And (ProcessorId.Substring(10, 4) = AppGlobals.MachineId.Substring(10, 4))) Then
                 Else
                     Me.Enabled = False
-                    My.Forms.frmActivation.Show()
+                    My.Forms.Form3.Show()
                 End If
             End If
 
@@ -296,10 +296,10 @@ Partial Public Class rR
             ' the activation form is shown.
             If ex.Message.ToString.ToLower.Contains("invalid") Then
                 Me.Enabled = False
-                My.Forms.frmActivation.Show()
+                My.Forms.Form3.Show()
             End If
             Me.Enabled = False
-            My.Forms.frmActivation.Show()
+            My.Forms.Form3.Show()
         End Try
 
         Try
@@ -579,7 +579,7 @@ Partial Public Class rR
                 If IsDBNull(dr("chosen_new")) Then
                 Else
                     If dr("chosen_new").ToString().Trim() = "old" Then
-                        tabMain.SelectedTab = tabPageOld
+                        MainTabs.SelectedTab = tabPageOld
                     End If
                 End If
 
@@ -652,7 +652,7 @@ Partial Public Class rR
         ' example, with currentDate on day 10, an expiry on day 15 shows the label, but an expiry
         ' on day 17 does not.
         If (Date.Compare(currentDate.AddDays(7), AppGlobals.ExpiryDate) > 0) And (Date.Compare(AppGlobals.ExpiryDate, currentDate) >= 0) Then
-            lblReview.Text = " Review of the Update Job Sheet ( expiry date: " & AppGlobals.ExpiryDate.ToShortDateString & " " & ")"
+            StatusLabel.Text = " Review of the Update Job Sheet ( expiry date: " & AppGlobals.ExpiryDate.ToShortDateString & " " & ")"
         End If
 
         ' LoadJobSheet runs last, after all the setting fields and controls above have been

@@ -12,16 +12,16 @@ Partial Public Class rR
     Dim vv, vx As Boolean
     Dim vy, vz, wa As String
 
-    Dim wb, wc As DataTable
+    Dim wb, wc As New DataTable
 
-    Dim wd, we, wf, wg, wh, wi, wj, wk As ArrayList
-    Dim wl As ArrayList
-    Dim wm, wn, wo, wp, wq As ArrayList
+    Dim wd, we, wf, wg, wh, wi, wj, wk As New ArrayList
+    Dim wl As New ArrayList
+    Dim wm, wn, wo, wp, wq As New ArrayList
 
     Dim wr, ws As Decimal
-    Dim wt, wu, wv, ww, wx, wy, wz, xa, xb, xc, xd, xe, xf, xg, xh, xi, xj, xk, xl, xm, xn, xo, xp, xq As ArrayList
-    Dim xr, xs, xt, xu, xv, xw, xx, xy, xz, ya, yb, yc, yd, ye, yf, yg, yh, yi As ArrayList
-    Dim yj, yk, yl, ym, yn, yo, yp, yq, yr, ys As ArrayList
+    Dim wt, wu, wv, ww, wx, wy, wz, xa, xb, xc, xd, xe, xf, xg, xh, xi, xj, xk, xl, xm, xn, xo, xp, xq As New ArrayList
+    Dim xr, xs, xt, xu, xv, xw, xx, xy, xz, ya, yb, yc, yd, ye, yf, yg, yh, yi As New ArrayList
+    Dim yj, yk, yl, ym, yn, yo, yp, yq, yr, ys As New ArrayList
 
     Dim yt, yu, yv, yw, yx, yy, yz, za, zb, zd, ze, zf, zg, zh, zi, zj, zk, zl, zm, zn, zo, zp, zq, zr, zs, zt, zu, zv, zw, zx, zy, aaa, aab, aac, aad, aae, aaf, aag, aah, aai, aaj, aak, aal, aam, aar, aas, aat, aau, aav, aaw, aax, aay, aaz, aba, abb, abc As Decimal
 

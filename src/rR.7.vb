@@ -12,7 +12,7 @@ Partial Class rR
     ''' string. A multi-file drop is ignored. Any other exception, such as a drop with no files, is
     ''' swallowed by the outer Catch.
     ''' </summary>
-    Private Sub FileDragDrop(ByVal e As Object, ByVal D As System.Windows.Forms.DragEventArgs)
+    Private Sub FileDragDrop(ByVal e As Object, ByVal D As System.Windows.Forms.DragEventArgs) Handles SpreadsheetTextBox.DragDrop
         Try
             If D.Data.GetDataPresent(System.Windows.Forms.DataFormats.FileDrop) Then
                 Dim ed As String() = DirectCast(D.Data.GetData(System.Windows.Forms.DataFormats.FileDrop), String())
@@ -21,18 +21,19 @@ Partial Class rR
                 Else
 
                     If ed(0).ToLower.Contains(l.dw(-364706806)) Then
-                        txtBrowse.Text = ed(0)
+                        SpreadsheetTextBox.Text = ed(0)
                         Try
-                            FILEPATH = txtBrowse.Text
+                            FILEPATH = SpreadsheetTextBox.Text
                             ' If the path cannot be split, the error is shown but FOLDER keeps its
                             ' previous value, and TextBox3 still receives it below.
                             FOLDER = Path.GetDirectoryName(FILEPATH)
                             FILENAME = Path.GetFileName(FILEPATH)
+                            LoadExportNames()
                         Catch ex As Exception
                             MessageBox.Show(ex.Message.ToString, l.dw(-364686298), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
 
-                        TextBox3.Text = FOLDER
+                        OutputFolderTextBox.Text = FOLDER
                     End If
                 End If
             End If
@@ -40,7 +41,7 @@ Partial Class rR
 
         End Try
     End Sub
-    Private Sub FileDragEnter(ByVal e As Object, ByVal D As System.Windows.Forms.DragEventArgs)
+    Private Sub FileDragEnter(ByVal e As Object, ByVal D As System.Windows.Forms.DragEventArgs) Handles SpreadsheetTextBox.DragEnter
 
         ' DragDrop is only raised when Effect is not None, so FileDragDrop never sees drags that
         ' carry no file list.
@@ -54,74 +55,74 @@ Partial Class rR
     Private Sub RegisterOnline_Click(sender As System.Object, e As System.EventArgs)
         ' Every occurrence of the l.dw separator is removed from c.aj before it is appended to the
         ' string passed to Process.Start.
-        Process.Start(l.dw(-364683155) + c.aj.Replace(l.dw(-364682653), String.Empty))
+        Process.Start(l.dw(-364683155) + AppGlobals.MachineId.Replace(l.dw(-364682653), String.Empty))
     End Sub
 
     ''' <summary>
     ''' Each image or watermark choice clears MouseNone when checked, so "none" and a picture are
     ''' never selected together.
     ''' </summary>
-    Private Sub MouseImg_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub MouseImg_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles MouseImg.CheckedChanged
         If MouseImg.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub BearNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub BearNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles BearNone.CheckedChanged
         If BearNone.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub BirdNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub BirdNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles BirdNone.CheckedChanged
         If BirdNone.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub CatNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub CatNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles CatNone.CheckedChanged
         If CatNone.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub ClownfishNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ClownfishNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ClownfishNone.CheckedChanged
         If ClownfishNone.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub Doge_CheckedChanged(sender As System.Object, e As System.EventArgs)
-        If ClownfishNone.Checked Then
+    Private Sub Doge_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Doge.CheckedChanged
+        If Doge.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub DolphinNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub DolphinNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles DolphinNone.CheckedChanged
         If DolphinNone.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub FishNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub FishNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles FishNone.CheckedChanged
         If FishNone.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub KittyImg_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub KittyImg_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles KittyImg.CheckedChanged
         If KittyImg.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub MonkeyNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub MonkeyNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles MonkeyNone.CheckedChanged
         If MonkeyNone.Checked Then
             MouseNone.Checked = False
         End If
     End Sub
 
-    Private Sub PandaNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PandaNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles PandaNone.CheckedChanged
         If PandaNone.Checked Then
             MouseNone.Checked = False
         End If
@@ -131,7 +132,7 @@ Partial Class rR
     ''' Clearing the other boxes here raises their CheckedChanged handlers, but those only act when
     ''' checked, so this does not loop back into MouseNone.
     ''' </summary>
-    Private Sub MouseNone_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub MouseNone_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles MouseNone.CheckedChanged
         If MouseNone.Checked Then
             MouseImg.Checked = False
             BearNone.Checked = False
@@ -164,8 +165,8 @@ Partial Class rR
         My.Forms.aqe.Show()
     End Sub
 
-    Private Sub BrowseBtn_Click(sender As Object, e As System.EventArgs)
-        acv()
+    Private Sub BrowseBtn_Click(sender As Object, e As System.EventArgs) Handles BrowseBtn.Click
+        acw()
     End Sub
 
     Private Sub OpenWebPage_Click(sender As Object, e As System.EventArgs)
@@ -229,7 +230,7 @@ Partial Class rR
             ComboBox5.SelectedItem = ComboBox5.Items(0)
         End If
     End Sub
-    Private Sub Watermarkcheck_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub Watermarkcheck_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles Watermarkcheck.CheckedChanged
         If Watermarkcheck.Checked Then
             MouseNone.Checked = False
         End If
@@ -295,13 +296,13 @@ Partial Class rR
     ''' <summary>
     ''' Checking NormalMover clears WatermarkChecker, keeping the two choices exclusive.
     ''' </summary>
-    Private Sub NormalMover_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub NormalMover_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles NormalMover.CheckedChanged
         If NormalMover.Checked Then
             WatermarkChecker.Checked = False
         End If
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(sender As Object, e As System.EventArgs)
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As System.EventArgs) Handles LinkLabel1.LinkClicked
         My.Forms.apy.Show()
     End Sub
 End Class

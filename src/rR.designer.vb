@@ -1563,9 +1563,1056 @@ Partial Class rR
         Me.AutomaticUpdater.Name = "AutomaticUpdater"
         Me.AutomaticUpdater.Size = New System.Drawing.Size(16, 16)
         Me.AutomaticUpdater.TabIndex = 30
-        Me.AutomaticUpdater.ToolStripItem = Me.GettingStartedMenuItem
+        Me.AutomaticUpdater.ToolStripItem = Me.CheckForUpdatesMenuItem
         Me.AutomaticUpdater.wyUpdateCommandline = Nothing
         Me.AutomaticUpdater.wyUpdateLocation = "http://updates.example/courier/version.txt"
+        ' The FedEx options, the job sheet, the UPS rate options and the pictures: controls that
+        ' the code uses and that no designer part built.
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.radioAuto = New System.Windows.Forms.RadioButton
+        Me.radioResidential = New System.Windows.Forms.RadioButton
+        Me.radioCommercial = New System.Windows.Forms.RadioButton
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox
+        Me.radioRegularPickup = New System.Windows.Forms.RadioButton
+        Me.RadioOccasionialPickup = New System.Windows.Forms.RadioButton
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox
+        Me.radioNoSignature = New System.Windows.Forms.RadioButton
+        Me.radioSignature = New System.Windows.Forms.RadioButton
+        Me.radioAdultSignature = New System.Windows.Forms.RadioButton
+        Me.CheckSaturday = New System.Windows.Forms.CheckBox
+        Me.checkCOD = New System.Windows.Forms.CheckBox
+        Me.txtCODCollect = New System.Windows.Forms.TextBox
+        Me.checkExceed100 = New System.Windows.Forms.CheckBox
+        Me.txtValue = New System.Windows.Forms.TextBox
+        Me.checkDimensions = New System.Windows.Forms.CheckBox
+        Me.txtDimensionLength = New System.Windows.Forms.TextBox
+        Me.txtDimensionWidth = New System.Windows.Forms.TextBox
+        Me.txtDimensionHeight = New System.Windows.Forms.TextBox
+        Me.JobSheetTab = New System.Windows.Forms.TabPage
+        Me.txtAccount1 = New System.Windows.Forms.TextBox
+        Me.ExcludeGroup = New System.Windows.Forms.GroupBox
+        Me.rbExcludeName = New System.Windows.Forms.RadioButton
+        Me.rbExcludePrefix = New System.Windows.Forms.RadioButton
+        Me.rbExcludeHouseNo = New System.Windows.Forms.RadioButton
+        Me.rbExcludeNewest = New System.Windows.Forms.RadioButton
+        Me.FooterPhoneGroup = New System.Windows.Forms.GroupBox
+        Me.rbFooterPhoneUs = New System.Windows.Forms.RadioButton
+        Me.rbFooterPhoneLocal = New System.Windows.Forms.RadioButton
+        Me.LogoGroup = New System.Windows.Forms.GroupBox
+        Me.rbLogoYes = New System.Windows.Forms.RadioButton
+        Me.rbLogoNo = New System.Windows.Forms.RadioButton
+        Me.rbLogoPe = New System.Windows.Forms.RadioButton
+        Me.tabPageOld = New System.Windows.Forms.TabPage
+        Me.txtAccount2 = New System.Windows.Forms.TextBox
+        Me.ExcludeGroup2 = New System.Windows.Forms.GroupBox
+        Me.rbExcludeName2 = New System.Windows.Forms.RadioButton
+        Me.rbExcludePrefix2 = New System.Windows.Forms.RadioButton
+        Me.rbExcludeHouseNo2 = New System.Windows.Forms.RadioButton
+        Me.rbExcludeNewest2 = New System.Windows.Forms.RadioButton
+        Me.UpsRateTab = New System.Windows.Forms.TabPage
+        Me.__nb56f51d34faa9224876d9cd6 = New System.Windows.Forms.CheckBox
+        Me.__n0c1c9834399b35eb419513bd = New System.Windows.Forms.CheckBox
+        Me.__n55a1ccfcd6970912a506db07 = New System.Windows.Forms.CheckBox
+        Me.__n34076af207f959f0a3b08650 = New System.Windows.Forms.CheckBox
+        Me.__n5304e0d40fe0fc9cc62b1019 = New System.Windows.Forms.CheckBox
+        Me.__n244dd52fc749bab4bcedadbb = New System.Windows.Forms.CheckBox
+        Me.__n4121206ecdab9362fe099453 = New System.Windows.Forms.TextBox
+        Me.__nf8bc3c1bdcd75648d56b18b4 = New System.Windows.Forms.TextBox
+        Me.__n6511238d5076cf7c8a828b12 = New System.Windows.Forms.TextBox
+        Me.__n2044ceb4efae82bd5e0361af = New System.Windows.Forms.CheckBox
+        Me.__nf650a220e2a5ead5ddeaba39 = New System.Windows.Forms.CheckBox
+        Me.__n3609e86e30c5a5b25f6a7659 = New System.Windows.Forms.CheckBox
+        Me.__n6dfa3ab5f8ebc7a6db76777b = New System.Windows.Forms.CheckBox
+        Me.__nc09b516b37a93ebab6dd484a = New System.Windows.Forms.CheckBox
+        Me.__nfe941df1147175d532b6ffc3 = New System.Windows.Forms.CheckBox
+        Me.__n0e4a37d2f830abe9b9494c58 = New System.Windows.Forms.CheckBox
+        Me.__needeccbea64470c785a00225 = New System.Windows.Forms.CheckBox
+        Me.__n347ef2977e2b0b98fee647e8 = New System.Windows.Forms.CheckBox
+        Me.__n84dafba38439e915a16674c8 = New System.Windows.Forms.CheckBox
+        Me.__n0c355341c4bf3ad2447cfb8b = New System.Windows.Forms.CheckBox
+        Me.__n4d9a63d93622350e0243b95e = New System.Windows.Forms.CheckBox
+        Me.__n9fd4c7267411c4ac680a26ed = New System.Windows.Forms.CheckBox
+        Me.__n8eb594f0f2a086eadb98ce66 = New System.Windows.Forms.CheckBox
+        Me.__n2073afd4511719f52ebd23b7 = New System.Windows.Forms.CheckBox
+        Me.__n729af4c0a07af7c33b29955f = New System.Windows.Forms.CheckBox
+        Me.__n3cb211d338ddd9bfe56347c3 = New System.Windows.Forms.TextBox
+        Me.__n12cbadaf17b2525bd5fa8728 = New System.Windows.Forms.TextBox
+        Me.__n55e2e1158d2dfb275623ca27 = New System.Windows.Forms.CheckBox
+        Me.PicturesTab = New System.Windows.Forms.TabPage
+        Me.MouseNone = New System.Windows.Forms.CheckBox
+        Me.MouseImg = New System.Windows.Forms.CheckBox
+        Me.BearNone = New System.Windows.Forms.CheckBox
+        Me.BirdNone = New System.Windows.Forms.CheckBox
+        Me.CatNone = New System.Windows.Forms.CheckBox
+        Me.ClownfishNone = New System.Windows.Forms.CheckBox
+        Me.Doge = New System.Windows.Forms.CheckBox
+        Me.DolphinNone = New System.Windows.Forms.CheckBox
+        Me.FishNone = New System.Windows.Forms.CheckBox
+        Me.KittyImg = New System.Windows.Forms.CheckBox
+        Me.MonkeyNone = New System.Windows.Forms.CheckBox
+        Me.PandaNone = New System.Windows.Forms.CheckBox
+        Me.Watermarkcheck = New System.Windows.Forms.CheckBox
+        Me.NoneImg = New System.Windows.Forms.CheckBox
+        Me.NormalMover = New System.Windows.Forms.CheckBox
+        Me.WatermarkChecker = New System.Windows.Forms.CheckBox
+        Me.BrowseBtn = New System.Windows.Forms.Button
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
+        Me.ComboBox5 = New System.Windows.Forms.ComboBox
+        Me.TabPage1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.JobSheetTab.SuspendLayout()
+        Me.ExcludeGroup.SuspendLayout()
+        Me.FooterPhoneGroup.SuspendLayout()
+        Me.LogoGroup.SuspendLayout()
+        Me.tabPageOld.SuspendLayout()
+        Me.ExcludeGroup2.SuspendLayout()
+        Me.UpsRateTab.SuspendLayout()
+        Me.PicturesTab.SuspendLayout()
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Controls.Add(Me.GroupBox2)
+        Me.TabPage1.Controls.Add(Me.GroupBox7)
+        Me.TabPage1.Controls.Add(Me.GroupBox10)
+        Me.TabPage1.Controls.Add(Me.CheckSaturday)
+        Me.TabPage1.Controls.Add(Me.checkCOD)
+        Me.TabPage1.Controls.Add(Me.txtCODCollect)
+        Me.TabPage1.Controls.Add(Me.checkExceed100)
+        Me.TabPage1.Controls.Add(Me.txtValue)
+        Me.TabPage1.Controls.Add(Me.checkDimensions)
+        Me.TabPage1.Controls.Add(Me.txtDimensionLength)
+        Me.TabPage1.Controls.Add(Me.txtDimensionWidth)
+        Me.TabPage1.Controls.Add(Me.txtDimensionHeight)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Size = New System.Drawing.Size(477, 430)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "FedEx"
+        Me.TabPage1.UseVisualStyleBackColor = True
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.radioAuto)
+        Me.GroupBox2.Controls.Add(Me.radioResidential)
+        Me.GroupBox2.Controls.Add(Me.radioCommercial)
+        Me.GroupBox2.Location = New System.Drawing.Point(12, 12)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(210, 95)
+        Me.GroupBox2.TabIndex = 1
+        Me.GroupBox2.Text = "Destination"
+        '
+        'radioAuto
+        '
+        Me.radioAuto.AutoSize = True
+        Me.radioAuto.Location = New System.Drawing.Point(12, 20)
+        Me.radioAuto.Name = "radioAuto"
+        Me.radioAuto.Size = New System.Drawing.Size(120, 17)
+        Me.radioAuto.TabIndex = 2
+        Me.radioAuto.Text = "Auto"
+        Me.radioAuto.UseVisualStyleBackColor = True
+        '
+        'radioResidential
+        '
+        Me.radioResidential.AutoSize = True
+        Me.radioResidential.Location = New System.Drawing.Point(12, 43)
+        Me.radioResidential.Name = "radioResidential"
+        Me.radioResidential.Size = New System.Drawing.Size(120, 17)
+        Me.radioResidential.TabIndex = 3
+        Me.radioResidential.Text = "Residential"
+        Me.radioResidential.UseVisualStyleBackColor = True
+        '
+        'radioCommercial
+        '
+        Me.radioCommercial.AutoSize = True
+        Me.radioCommercial.Location = New System.Drawing.Point(12, 66)
+        Me.radioCommercial.Name = "radioCommercial"
+        Me.radioCommercial.Size = New System.Drawing.Size(120, 17)
+        Me.radioCommercial.TabIndex = 4
+        Me.radioCommercial.Text = "Commercial"
+        Me.radioCommercial.UseVisualStyleBackColor = True
+        '
+        'GroupBox7
+        '
+        Me.GroupBox7.Controls.Add(Me.radioRegularPickup)
+        Me.GroupBox7.Controls.Add(Me.RadioOccasionialPickup)
+        Me.GroupBox7.Location = New System.Drawing.Point(240, 12)
+        Me.GroupBox7.Name = "GroupBox7"
+        Me.GroupBox7.Size = New System.Drawing.Size(220, 72)
+        Me.GroupBox7.TabIndex = 5
+        Me.GroupBox7.Text = "Pickup"
+        '
+        'radioRegularPickup
+        '
+        Me.radioRegularPickup.AutoSize = True
+        Me.radioRegularPickup.Location = New System.Drawing.Point(12, 20)
+        Me.radioRegularPickup.Name = "radioRegularPickup"
+        Me.radioRegularPickup.Size = New System.Drawing.Size(150, 17)
+        Me.radioRegularPickup.TabIndex = 6
+        Me.radioRegularPickup.Text = "Regular Pickup"
+        Me.radioRegularPickup.UseVisualStyleBackColor = True
+        '
+        'RadioOccasionialPickup
+        '
+        Me.RadioOccasionialPickup.AutoSize = True
+        Me.RadioOccasionialPickup.Location = New System.Drawing.Point(12, 43)
+        Me.RadioOccasionialPickup.Name = "RadioOccasionialPickup"
+        Me.RadioOccasionialPickup.Size = New System.Drawing.Size(190, 17)
+        Me.RadioOccasionialPickup.TabIndex = 7
+        Me.RadioOccasionialPickup.Text = "Occasional Pickup (Request Courier)"
+        Me.RadioOccasionialPickup.UseVisualStyleBackColor = True
+        '
+        'GroupBox10
+        '
+        Me.GroupBox10.Controls.Add(Me.radioNoSignature)
+        Me.GroupBox10.Controls.Add(Me.radioSignature)
+        Me.GroupBox10.Controls.Add(Me.radioAdultSignature)
+        Me.GroupBox10.Location = New System.Drawing.Point(12, 118)
+        Me.GroupBox10.Name = "GroupBox10"
+        Me.GroupBox10.Size = New System.Drawing.Size(210, 95)
+        Me.GroupBox10.TabIndex = 8
+        Me.GroupBox10.Text = "Signature"
+        '
+        'radioNoSignature
+        '
+        Me.radioNoSignature.AutoSize = True
+        Me.radioNoSignature.Location = New System.Drawing.Point(12, 20)
+        Me.radioNoSignature.Name = "radioNoSignature"
+        Me.radioNoSignature.Size = New System.Drawing.Size(150, 17)
+        Me.radioNoSignature.TabIndex = 9
+        Me.radioNoSignature.Text = "No Signature"
+        Me.radioNoSignature.UseVisualStyleBackColor = True
+        '
+        'radioSignature
+        '
+        Me.radioSignature.AutoSize = True
+        Me.radioSignature.Location = New System.Drawing.Point(12, 43)
+        Me.radioSignature.Name = "radioSignature"
+        Me.radioSignature.Size = New System.Drawing.Size(150, 17)
+        Me.radioSignature.TabIndex = 10
+        Me.radioSignature.Text = "Direct Signature"
+        Me.radioSignature.UseVisualStyleBackColor = True
+        '
+        'radioAdultSignature
+        '
+        Me.radioAdultSignature.AutoSize = True
+        Me.radioAdultSignature.Location = New System.Drawing.Point(12, 66)
+        Me.radioAdultSignature.Name = "radioAdultSignature"
+        Me.radioAdultSignature.Size = New System.Drawing.Size(150, 17)
+        Me.radioAdultSignature.TabIndex = 11
+        Me.radioAdultSignature.Text = "Adult Signature"
+        Me.radioAdultSignature.UseVisualStyleBackColor = True
+        '
+        'CheckSaturday
+        '
+        Me.CheckSaturday.AutoSize = True
+        Me.CheckSaturday.Location = New System.Drawing.Point(240, 100)
+        Me.CheckSaturday.Name = "CheckSaturday"
+        Me.CheckSaturday.Size = New System.Drawing.Size(150, 17)
+        Me.CheckSaturday.TabIndex = 12
+        Me.CheckSaturday.Text = "Saturday Delivery"
+        Me.CheckSaturday.UseVisualStyleBackColor = True
+        '
+        'checkCOD
+        '
+        Me.checkCOD.AutoSize = True
+        Me.checkCOD.Location = New System.Drawing.Point(240, 128)
+        Me.checkCOD.Name = "checkCOD"
+        Me.checkCOD.Size = New System.Drawing.Size(110, 17)
+        Me.checkCOD.TabIndex = 13
+        Me.checkCOD.Text = "COD Amount"
+        Me.checkCOD.UseVisualStyleBackColor = True
+        '
+        'txtCODCollect
+        '
+        Me.txtCODCollect.Location = New System.Drawing.Point(360, 126)
+        Me.txtCODCollect.Name = "txtCODCollect"
+        Me.txtCODCollect.Size = New System.Drawing.Size(100, 20)
+        Me.txtCODCollect.TabIndex = 14
+        '
+        'checkExceed100
+        '
+        Me.checkExceed100.AutoSize = True
+        Me.checkExceed100.Location = New System.Drawing.Point(240, 156)
+        Me.checkExceed100.Name = "checkExceed100"
+        Me.checkExceed100.Size = New System.Drawing.Size(110, 17)
+        Me.checkExceed100.TabIndex = 15
+        Me.checkExceed100.Text = "Insured Value"
+        Me.checkExceed100.UseVisualStyleBackColor = True
+        '
+        'txtValue
+        '
+        Me.txtValue.Location = New System.Drawing.Point(360, 154)
+        Me.txtValue.Name = "txtValue"
+        Me.txtValue.Size = New System.Drawing.Size(100, 20)
+        Me.txtValue.TabIndex = 16
+        '
+        'checkDimensions
+        '
+        Me.checkDimensions.AutoSize = True
+        Me.checkDimensions.Location = New System.Drawing.Point(12, 228)
+        Me.checkDimensions.Name = "checkDimensions"
+        Me.checkDimensions.Size = New System.Drawing.Size(200, 17)
+        Me.checkDimensions.TabIndex = 17
+        Me.checkDimensions.Text = "Dimensions (L x W x H, in)"
+        Me.checkDimensions.UseVisualStyleBackColor = True
+        '
+        'txtDimensionLength
+        '
+        Me.txtDimensionLength.Location = New System.Drawing.Point(12, 251)
+        Me.txtDimensionLength.Name = "txtDimensionLength"
+        Me.txtDimensionLength.Size = New System.Drawing.Size(60, 20)
+        Me.txtDimensionLength.TabIndex = 18
+        '
+        'txtDimensionWidth
+        '
+        Me.txtDimensionWidth.Location = New System.Drawing.Point(82, 251)
+        Me.txtDimensionWidth.Name = "txtDimensionWidth"
+        Me.txtDimensionWidth.Size = New System.Drawing.Size(60, 20)
+        Me.txtDimensionWidth.TabIndex = 19
+        '
+        'txtDimensionHeight
+        '
+        Me.txtDimensionHeight.Location = New System.Drawing.Point(152, 251)
+        Me.txtDimensionHeight.Name = "txtDimensionHeight"
+        Me.txtDimensionHeight.Size = New System.Drawing.Size(60, 20)
+        Me.txtDimensionHeight.TabIndex = 20
+        '
+        'JobSheetTab
+        '
+        Me.JobSheetTab.Controls.Add(Me.txtAccount1)
+        Me.JobSheetTab.Controls.Add(Me.ExcludeGroup)
+        Me.JobSheetTab.Controls.Add(Me.FooterPhoneGroup)
+        Me.JobSheetTab.Controls.Add(Me.LogoGroup)
+        Me.JobSheetTab.Location = New System.Drawing.Point(4, 22)
+        Me.JobSheetTab.Name = "JobSheetTab"
+        Me.JobSheetTab.Size = New System.Drawing.Size(477, 430)
+        Me.JobSheetTab.TabIndex = 21
+        Me.JobSheetTab.Text = "Job Sheet"
+        Me.JobSheetTab.UseVisualStyleBackColor = True
+        '
+        'txtAccount1
+        '
+        Me.txtAccount1.Location = New System.Drawing.Point(12, 12)
+        Me.txtAccount1.Name = "txtAccount1"
+        Me.txtAccount1.Size = New System.Drawing.Size(150, 20)
+        Me.txtAccount1.TabIndex = 22
+        '
+        'ExcludeGroup
+        '
+        Me.ExcludeGroup.Controls.Add(Me.rbExcludeName)
+        Me.ExcludeGroup.Controls.Add(Me.rbExcludePrefix)
+        Me.ExcludeGroup.Controls.Add(Me.rbExcludeHouseNo)
+        Me.ExcludeGroup.Controls.Add(Me.rbExcludeNewest)
+        Me.ExcludeGroup.Location = New System.Drawing.Point(12, 44)
+        Me.ExcludeGroup.Name = "ExcludeGroup"
+        Me.ExcludeGroup.Size = New System.Drawing.Size(440, 118)
+        Me.ExcludeGroup.TabIndex = 23
+        Me.ExcludeGroup.Text = "New Address"
+        '
+        'rbExcludeName
+        '
+        Me.rbExcludeName.AutoSize = True
+        Me.rbExcludeName.Location = New System.Drawing.Point(12, 20)
+        Me.rbExcludeName.Name = "rbExcludeName"
+        Me.rbExcludeName.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludeName.TabIndex = 24
+        Me.rbExcludeName.Text = "Exclude Name"
+        Me.rbExcludeName.UseVisualStyleBackColor = True
+        '
+        'rbExcludePrefix
+        '
+        Me.rbExcludePrefix.AutoSize = True
+        Me.rbExcludePrefix.Location = New System.Drawing.Point(12, 43)
+        Me.rbExcludePrefix.Name = "rbExcludePrefix"
+        Me.rbExcludePrefix.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludePrefix.TabIndex = 25
+        Me.rbExcludePrefix.Text = "Exclude Prefix House No + Street"
+        Me.rbExcludePrefix.UseVisualStyleBackColor = True
+        '
+        'rbExcludeHouseNo
+        '
+        Me.rbExcludeHouseNo.AutoSize = True
+        Me.rbExcludeHouseNo.Location = New System.Drawing.Point(12, 66)
+        Me.rbExcludeHouseNo.Name = "rbExcludeHouseNo"
+        Me.rbExcludeHouseNo.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludeHouseNo.TabIndex = 26
+        Me.rbExcludeHouseNo.Text = "Exclude House No + 1 Street Prefix"
+        Me.rbExcludeHouseNo.UseVisualStyleBackColor = True
+        '
+        'rbExcludeNewest
+        '
+        Me.rbExcludeNewest.AutoSize = True
+        Me.rbExcludeNewest.Location = New System.Drawing.Point(12, 89)
+        Me.rbExcludeNewest.Name = "rbExcludeNewest"
+        Me.rbExcludeNewest.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludeNewest.TabIndex = 27
+        Me.rbExcludeNewest.Text = "Exclude Newest House No + 1 Street Prefix"
+        Me.rbExcludeNewest.UseVisualStyleBackColor = True
+        '
+        'FooterPhoneGroup
+        '
+        Me.FooterPhoneGroup.Controls.Add(Me.rbFooterPhoneUs)
+        Me.FooterPhoneGroup.Controls.Add(Me.rbFooterPhoneLocal)
+        Me.FooterPhoneGroup.Location = New System.Drawing.Point(12, 172)
+        Me.FooterPhoneGroup.Name = "FooterPhoneGroup"
+        Me.FooterPhoneGroup.Size = New System.Drawing.Size(210, 72)
+        Me.FooterPhoneGroup.TabIndex = 28
+        Me.FooterPhoneGroup.Text = "Footer Phone"
+        '
+        'rbFooterPhoneUs
+        '
+        Me.rbFooterPhoneUs.AutoSize = True
+        Me.rbFooterPhoneUs.Location = New System.Drawing.Point(12, 20)
+        Me.rbFooterPhoneUs.Name = "rbFooterPhoneUs"
+        Me.rbFooterPhoneUs.Size = New System.Drawing.Size(100, 17)
+        Me.rbFooterPhoneUs.TabIndex = 29
+        Me.rbFooterPhoneUs.Text = "US"
+        Me.rbFooterPhoneUs.UseVisualStyleBackColor = True
+        '
+        'rbFooterPhoneLocal
+        '
+        Me.rbFooterPhoneLocal.AutoSize = True
+        Me.rbFooterPhoneLocal.Location = New System.Drawing.Point(12, 43)
+        Me.rbFooterPhoneLocal.Name = "rbFooterPhoneLocal"
+        Me.rbFooterPhoneLocal.Size = New System.Drawing.Size(100, 17)
+        Me.rbFooterPhoneLocal.TabIndex = 30
+        Me.rbFooterPhoneLocal.Text = "Local"
+        Me.rbFooterPhoneLocal.UseVisualStyleBackColor = True
+        '
+        'LogoGroup
+        '
+        Me.LogoGroup.Controls.Add(Me.rbLogoYes)
+        Me.LogoGroup.Controls.Add(Me.rbLogoNo)
+        Me.LogoGroup.Controls.Add(Me.rbLogoPe)
+        Me.LogoGroup.Location = New System.Drawing.Point(240, 172)
+        Me.LogoGroup.Name = "LogoGroup"
+        Me.LogoGroup.Size = New System.Drawing.Size(210, 95)
+        Me.LogoGroup.TabIndex = 31
+        Me.LogoGroup.Text = "Logo"
+        '
+        'rbLogoYes
+        '
+        Me.rbLogoYes.AutoSize = True
+        Me.rbLogoYes.Location = New System.Drawing.Point(12, 20)
+        Me.rbLogoYes.Name = "rbLogoYes"
+        Me.rbLogoYes.Size = New System.Drawing.Size(100, 17)
+        Me.rbLogoYes.TabIndex = 32
+        Me.rbLogoYes.Text = "Yes"
+        Me.rbLogoYes.UseVisualStyleBackColor = True
+        '
+        'rbLogoNo
+        '
+        Me.rbLogoNo.AutoSize = True
+        Me.rbLogoNo.Location = New System.Drawing.Point(12, 43)
+        Me.rbLogoNo.Name = "rbLogoNo"
+        Me.rbLogoNo.Size = New System.Drawing.Size(100, 17)
+        Me.rbLogoNo.TabIndex = 33
+        Me.rbLogoNo.Text = "No"
+        Me.rbLogoNo.UseVisualStyleBackColor = True
+        '
+        'rbLogoPe
+        '
+        Me.rbLogoPe.AutoSize = True
+        Me.rbLogoPe.Location = New System.Drawing.Point(12, 66)
+        Me.rbLogoPe.Name = "rbLogoPe"
+        Me.rbLogoPe.Size = New System.Drawing.Size(100, 17)
+        Me.rbLogoPe.TabIndex = 34
+        Me.rbLogoPe.Text = "PE"
+        Me.rbLogoPe.UseVisualStyleBackColor = True
+        '
+        'tabPageOld
+        '
+        Me.tabPageOld.Controls.Add(Me.txtAccount2)
+        Me.tabPageOld.Controls.Add(Me.ExcludeGroup2)
+        Me.tabPageOld.Location = New System.Drawing.Point(4, 22)
+        Me.tabPageOld.Name = "tabPageOld"
+        Me.tabPageOld.Size = New System.Drawing.Size(477, 430)
+        Me.tabPageOld.TabIndex = 35
+        Me.tabPageOld.Text = "Job Sheet (Old)"
+        Me.tabPageOld.UseVisualStyleBackColor = True
+        '
+        'txtAccount2
+        '
+        Me.txtAccount2.Location = New System.Drawing.Point(12, 12)
+        Me.txtAccount2.Name = "txtAccount2"
+        Me.txtAccount2.Size = New System.Drawing.Size(150, 20)
+        Me.txtAccount2.TabIndex = 36
+        '
+        'ExcludeGroup2
+        '
+        Me.ExcludeGroup2.Controls.Add(Me.rbExcludeName2)
+        Me.ExcludeGroup2.Controls.Add(Me.rbExcludePrefix2)
+        Me.ExcludeGroup2.Controls.Add(Me.rbExcludeHouseNo2)
+        Me.ExcludeGroup2.Controls.Add(Me.rbExcludeNewest2)
+        Me.ExcludeGroup2.Location = New System.Drawing.Point(12, 44)
+        Me.ExcludeGroup2.Name = "ExcludeGroup2"
+        Me.ExcludeGroup2.Size = New System.Drawing.Size(440, 118)
+        Me.ExcludeGroup2.TabIndex = 37
+        Me.ExcludeGroup2.Text = "New Address"
+        '
+        'rbExcludeName2
+        '
+        Me.rbExcludeName2.AutoSize = True
+        Me.rbExcludeName2.Location = New System.Drawing.Point(12, 20)
+        Me.rbExcludeName2.Name = "rbExcludeName2"
+        Me.rbExcludeName2.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludeName2.TabIndex = 38
+        Me.rbExcludeName2.Text = "Exclude Name"
+        Me.rbExcludeName2.UseVisualStyleBackColor = True
+        '
+        'rbExcludePrefix2
+        '
+        Me.rbExcludePrefix2.AutoSize = True
+        Me.rbExcludePrefix2.Location = New System.Drawing.Point(12, 43)
+        Me.rbExcludePrefix2.Name = "rbExcludePrefix2"
+        Me.rbExcludePrefix2.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludePrefix2.TabIndex = 39
+        Me.rbExcludePrefix2.Text = "Exclude Prefix House No + Street"
+        Me.rbExcludePrefix2.UseVisualStyleBackColor = True
+        '
+        'rbExcludeHouseNo2
+        '
+        Me.rbExcludeHouseNo2.AutoSize = True
+        Me.rbExcludeHouseNo2.Location = New System.Drawing.Point(12, 66)
+        Me.rbExcludeHouseNo2.Name = "rbExcludeHouseNo2"
+        Me.rbExcludeHouseNo2.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludeHouseNo2.TabIndex = 40
+        Me.rbExcludeHouseNo2.Text = "Exclude House No + 1 Street Prefix"
+        Me.rbExcludeHouseNo2.UseVisualStyleBackColor = True
+        '
+        'rbExcludeNewest2
+        '
+        Me.rbExcludeNewest2.AutoSize = True
+        Me.rbExcludeNewest2.Location = New System.Drawing.Point(12, 89)
+        Me.rbExcludeNewest2.Name = "rbExcludeNewest2"
+        Me.rbExcludeNewest2.Size = New System.Drawing.Size(300, 17)
+        Me.rbExcludeNewest2.TabIndex = 41
+        Me.rbExcludeNewest2.Text = "Exclude Newest House No + 1 Street Prefix"
+        Me.rbExcludeNewest2.UseVisualStyleBackColor = True
+        '
+        'UpsRateTab
+        '
+        Me.UpsRateTab.Controls.Add(Me.__nb56f51d34faa9224876d9cd6)
+        Me.UpsRateTab.Controls.Add(Me.__n0c1c9834399b35eb419513bd)
+        Me.UpsRateTab.Controls.Add(Me.__n55a1ccfcd6970912a506db07)
+        Me.UpsRateTab.Controls.Add(Me.__n34076af207f959f0a3b08650)
+        Me.UpsRateTab.Controls.Add(Me.__n5304e0d40fe0fc9cc62b1019)
+        Me.UpsRateTab.Controls.Add(Me.__n244dd52fc749bab4bcedadbb)
+        Me.UpsRateTab.Controls.Add(Me.__n4121206ecdab9362fe099453)
+        Me.UpsRateTab.Controls.Add(Me.__nf8bc3c1bdcd75648d56b18b4)
+        Me.UpsRateTab.Controls.Add(Me.__n6511238d5076cf7c8a828b12)
+        Me.UpsRateTab.Controls.Add(Me.__n2044ceb4efae82bd5e0361af)
+        Me.UpsRateTab.Controls.Add(Me.__nf650a220e2a5ead5ddeaba39)
+        Me.UpsRateTab.Controls.Add(Me.__n3609e86e30c5a5b25f6a7659)
+        Me.UpsRateTab.Controls.Add(Me.__n6dfa3ab5f8ebc7a6db76777b)
+        Me.UpsRateTab.Controls.Add(Me.__nc09b516b37a93ebab6dd484a)
+        Me.UpsRateTab.Controls.Add(Me.__nfe941df1147175d532b6ffc3)
+        Me.UpsRateTab.Controls.Add(Me.__n0e4a37d2f830abe9b9494c58)
+        Me.UpsRateTab.Controls.Add(Me.__needeccbea64470c785a00225)
+        Me.UpsRateTab.Controls.Add(Me.__n347ef2977e2b0b98fee647e8)
+        Me.UpsRateTab.Controls.Add(Me.__n84dafba38439e915a16674c8)
+        Me.UpsRateTab.Controls.Add(Me.__n0c355341c4bf3ad2447cfb8b)
+        Me.UpsRateTab.Controls.Add(Me.__n4d9a63d93622350e0243b95e)
+        Me.UpsRateTab.Controls.Add(Me.__n9fd4c7267411c4ac680a26ed)
+        Me.UpsRateTab.Controls.Add(Me.__n8eb594f0f2a086eadb98ce66)
+        Me.UpsRateTab.Controls.Add(Me.__n2073afd4511719f52ebd23b7)
+        Me.UpsRateTab.Controls.Add(Me.__n729af4c0a07af7c33b29955f)
+        Me.UpsRateTab.Controls.Add(Me.__n3cb211d338ddd9bfe56347c3)
+        Me.UpsRateTab.Controls.Add(Me.__n12cbadaf17b2525bd5fa8728)
+        Me.UpsRateTab.Controls.Add(Me.__n55e2e1158d2dfb275623ca27)
+        Me.UpsRateTab.Location = New System.Drawing.Point(4, 22)
+        Me.UpsRateTab.Name = "UpsRateTab"
+        Me.UpsRateTab.Size = New System.Drawing.Size(477, 430)
+        Me.UpsRateTab.TabIndex = 42
+        Me.UpsRateTab.Text = "UPS Rate Options"
+        Me.UpsRateTab.UseVisualStyleBackColor = True
+        '
+        '__nb56f51d34faa9224876d9cd6
+        '
+        Me.__nb56f51d34faa9224876d9cd6.AutoSize = True
+        Me.__nb56f51d34faa9224876d9cd6.Location = New System.Drawing.Point(12, 12)
+        Me.__nb56f51d34faa9224876d9cd6.Name = "__nb56f51d34faa9224876d9cd6"
+        Me.__nb56f51d34faa9224876d9cd6.Size = New System.Drawing.Size(20, 17)
+        Me.__nb56f51d34faa9224876d9cd6.TabIndex = 43
+        Me.__nb56f51d34faa9224876d9cd6.UseVisualStyleBackColor = True
+        '
+        '__n0c1c9834399b35eb419513bd
+        '
+        Me.__n0c1c9834399b35eb419513bd.AutoSize = True
+        Me.__n0c1c9834399b35eb419513bd.Location = New System.Drawing.Point(127, 12)
+        Me.__n0c1c9834399b35eb419513bd.Name = "__n0c1c9834399b35eb419513bd"
+        Me.__n0c1c9834399b35eb419513bd.Size = New System.Drawing.Size(20, 17)
+        Me.__n0c1c9834399b35eb419513bd.TabIndex = 44
+        Me.__n0c1c9834399b35eb419513bd.UseVisualStyleBackColor = True
+        '
+        '__n55a1ccfcd6970912a506db07
+        '
+        Me.__n55a1ccfcd6970912a506db07.AutoSize = True
+        Me.__n55a1ccfcd6970912a506db07.Location = New System.Drawing.Point(242, 12)
+        Me.__n55a1ccfcd6970912a506db07.Name = "__n55a1ccfcd6970912a506db07"
+        Me.__n55a1ccfcd6970912a506db07.Size = New System.Drawing.Size(20, 17)
+        Me.__n55a1ccfcd6970912a506db07.TabIndex = 45
+        Me.__n55a1ccfcd6970912a506db07.UseVisualStyleBackColor = True
+        '
+        '__n34076af207f959f0a3b08650
+        '
+        Me.__n34076af207f959f0a3b08650.AutoSize = True
+        Me.__n34076af207f959f0a3b08650.Location = New System.Drawing.Point(357, 12)
+        Me.__n34076af207f959f0a3b08650.Name = "__n34076af207f959f0a3b08650"
+        Me.__n34076af207f959f0a3b08650.Size = New System.Drawing.Size(20, 17)
+        Me.__n34076af207f959f0a3b08650.TabIndex = 46
+        Me.__n34076af207f959f0a3b08650.UseVisualStyleBackColor = True
+        '
+        '__n5304e0d40fe0fc9cc62b1019
+        '
+        Me.__n5304e0d40fe0fc9cc62b1019.AutoSize = True
+        Me.__n5304e0d40fe0fc9cc62b1019.Location = New System.Drawing.Point(12, 40)
+        Me.__n5304e0d40fe0fc9cc62b1019.Name = "__n5304e0d40fe0fc9cc62b1019"
+        Me.__n5304e0d40fe0fc9cc62b1019.Size = New System.Drawing.Size(20, 17)
+        Me.__n5304e0d40fe0fc9cc62b1019.TabIndex = 47
+        Me.__n5304e0d40fe0fc9cc62b1019.UseVisualStyleBackColor = True
+        '
+        '__n244dd52fc749bab4bcedadbb
+        '
+        Me.__n244dd52fc749bab4bcedadbb.AutoSize = True
+        Me.__n244dd52fc749bab4bcedadbb.Location = New System.Drawing.Point(127, 40)
+        Me.__n244dd52fc749bab4bcedadbb.Name = "__n244dd52fc749bab4bcedadbb"
+        Me.__n244dd52fc749bab4bcedadbb.Size = New System.Drawing.Size(20, 17)
+        Me.__n244dd52fc749bab4bcedadbb.TabIndex = 48
+        Me.__n244dd52fc749bab4bcedadbb.UseVisualStyleBackColor = True
+        '
+        '__n4121206ecdab9362fe099453
+        '
+        Me.__n4121206ecdab9362fe099453.Location = New System.Drawing.Point(242, 40)
+        Me.__n4121206ecdab9362fe099453.Name = "__n4121206ecdab9362fe099453"
+        Me.__n4121206ecdab9362fe099453.Size = New System.Drawing.Size(100, 20)
+        Me.__n4121206ecdab9362fe099453.TabIndex = 49
+        '
+        '__nf8bc3c1bdcd75648d56b18b4
+        '
+        Me.__nf8bc3c1bdcd75648d56b18b4.Location = New System.Drawing.Point(357, 40)
+        Me.__nf8bc3c1bdcd75648d56b18b4.Name = "__nf8bc3c1bdcd75648d56b18b4"
+        Me.__nf8bc3c1bdcd75648d56b18b4.Size = New System.Drawing.Size(100, 20)
+        Me.__nf8bc3c1bdcd75648d56b18b4.TabIndex = 50
+        '
+        '__n6511238d5076cf7c8a828b12
+        '
+        Me.__n6511238d5076cf7c8a828b12.Location = New System.Drawing.Point(12, 68)
+        Me.__n6511238d5076cf7c8a828b12.Name = "__n6511238d5076cf7c8a828b12"
+        Me.__n6511238d5076cf7c8a828b12.Size = New System.Drawing.Size(100, 20)
+        Me.__n6511238d5076cf7c8a828b12.TabIndex = 51
+        '
+        '__n2044ceb4efae82bd5e0361af
+        '
+        Me.__n2044ceb4efae82bd5e0361af.AutoSize = True
+        Me.__n2044ceb4efae82bd5e0361af.Location = New System.Drawing.Point(127, 68)
+        Me.__n2044ceb4efae82bd5e0361af.Name = "__n2044ceb4efae82bd5e0361af"
+        Me.__n2044ceb4efae82bd5e0361af.Size = New System.Drawing.Size(20, 17)
+        Me.__n2044ceb4efae82bd5e0361af.TabIndex = 52
+        Me.__n2044ceb4efae82bd5e0361af.UseVisualStyleBackColor = True
+        '
+        '__nf650a220e2a5ead5ddeaba39
+        '
+        Me.__nf650a220e2a5ead5ddeaba39.AutoSize = True
+        Me.__nf650a220e2a5ead5ddeaba39.Location = New System.Drawing.Point(242, 68)
+        Me.__nf650a220e2a5ead5ddeaba39.Name = "__nf650a220e2a5ead5ddeaba39"
+        Me.__nf650a220e2a5ead5ddeaba39.Size = New System.Drawing.Size(20, 17)
+        Me.__nf650a220e2a5ead5ddeaba39.TabIndex = 53
+        Me.__nf650a220e2a5ead5ddeaba39.UseVisualStyleBackColor = True
+        '
+        '__n3609e86e30c5a5b25f6a7659
+        '
+        Me.__n3609e86e30c5a5b25f6a7659.AutoSize = True
+        Me.__n3609e86e30c5a5b25f6a7659.Location = New System.Drawing.Point(357, 68)
+        Me.__n3609e86e30c5a5b25f6a7659.Name = "__n3609e86e30c5a5b25f6a7659"
+        Me.__n3609e86e30c5a5b25f6a7659.Size = New System.Drawing.Size(20, 17)
+        Me.__n3609e86e30c5a5b25f6a7659.TabIndex = 54
+        Me.__n3609e86e30c5a5b25f6a7659.UseVisualStyleBackColor = True
+        '
+        '__n6dfa3ab5f8ebc7a6db76777b
+        '
+        Me.__n6dfa3ab5f8ebc7a6db76777b.AutoSize = True
+        Me.__n6dfa3ab5f8ebc7a6db76777b.Location = New System.Drawing.Point(12, 96)
+        Me.__n6dfa3ab5f8ebc7a6db76777b.Name = "__n6dfa3ab5f8ebc7a6db76777b"
+        Me.__n6dfa3ab5f8ebc7a6db76777b.Size = New System.Drawing.Size(20, 17)
+        Me.__n6dfa3ab5f8ebc7a6db76777b.TabIndex = 55
+        Me.__n6dfa3ab5f8ebc7a6db76777b.UseVisualStyleBackColor = True
+        '
+        '__nc09b516b37a93ebab6dd484a
+        '
+        Me.__nc09b516b37a93ebab6dd484a.AutoSize = True
+        Me.__nc09b516b37a93ebab6dd484a.Location = New System.Drawing.Point(127, 96)
+        Me.__nc09b516b37a93ebab6dd484a.Name = "__nc09b516b37a93ebab6dd484a"
+        Me.__nc09b516b37a93ebab6dd484a.Size = New System.Drawing.Size(20, 17)
+        Me.__nc09b516b37a93ebab6dd484a.TabIndex = 56
+        Me.__nc09b516b37a93ebab6dd484a.UseVisualStyleBackColor = True
+        '
+        '__nfe941df1147175d532b6ffc3
+        '
+        Me.__nfe941df1147175d532b6ffc3.AutoSize = True
+        Me.__nfe941df1147175d532b6ffc3.Location = New System.Drawing.Point(242, 96)
+        Me.__nfe941df1147175d532b6ffc3.Name = "__nfe941df1147175d532b6ffc3"
+        Me.__nfe941df1147175d532b6ffc3.Size = New System.Drawing.Size(20, 17)
+        Me.__nfe941df1147175d532b6ffc3.TabIndex = 57
+        Me.__nfe941df1147175d532b6ffc3.UseVisualStyleBackColor = True
+        '
+        '__n0e4a37d2f830abe9b9494c58
+        '
+        Me.__n0e4a37d2f830abe9b9494c58.AutoSize = True
+        Me.__n0e4a37d2f830abe9b9494c58.Location = New System.Drawing.Point(357, 96)
+        Me.__n0e4a37d2f830abe9b9494c58.Name = "__n0e4a37d2f830abe9b9494c58"
+        Me.__n0e4a37d2f830abe9b9494c58.Size = New System.Drawing.Size(20, 17)
+        Me.__n0e4a37d2f830abe9b9494c58.TabIndex = 58
+        Me.__n0e4a37d2f830abe9b9494c58.UseVisualStyleBackColor = True
+        '
+        '__needeccbea64470c785a00225
+        '
+        Me.__needeccbea64470c785a00225.AutoSize = True
+        Me.__needeccbea64470c785a00225.Location = New System.Drawing.Point(12, 124)
+        Me.__needeccbea64470c785a00225.Name = "__needeccbea64470c785a00225"
+        Me.__needeccbea64470c785a00225.Size = New System.Drawing.Size(20, 17)
+        Me.__needeccbea64470c785a00225.TabIndex = 59
+        Me.__needeccbea64470c785a00225.UseVisualStyleBackColor = True
+        '
+        '__n347ef2977e2b0b98fee647e8
+        '
+        Me.__n347ef2977e2b0b98fee647e8.AutoSize = True
+        Me.__n347ef2977e2b0b98fee647e8.Location = New System.Drawing.Point(127, 124)
+        Me.__n347ef2977e2b0b98fee647e8.Name = "__n347ef2977e2b0b98fee647e8"
+        Me.__n347ef2977e2b0b98fee647e8.Size = New System.Drawing.Size(20, 17)
+        Me.__n347ef2977e2b0b98fee647e8.TabIndex = 60
+        Me.__n347ef2977e2b0b98fee647e8.UseVisualStyleBackColor = True
+        '
+        '__n84dafba38439e915a16674c8
+        '
+        Me.__n84dafba38439e915a16674c8.AutoSize = True
+        Me.__n84dafba38439e915a16674c8.Location = New System.Drawing.Point(242, 124)
+        Me.__n84dafba38439e915a16674c8.Name = "__n84dafba38439e915a16674c8"
+        Me.__n84dafba38439e915a16674c8.Size = New System.Drawing.Size(20, 17)
+        Me.__n84dafba38439e915a16674c8.TabIndex = 61
+        Me.__n84dafba38439e915a16674c8.UseVisualStyleBackColor = True
+        '
+        '__n0c355341c4bf3ad2447cfb8b
+        '
+        Me.__n0c355341c4bf3ad2447cfb8b.AutoSize = True
+        Me.__n0c355341c4bf3ad2447cfb8b.Location = New System.Drawing.Point(357, 124)
+        Me.__n0c355341c4bf3ad2447cfb8b.Name = "__n0c355341c4bf3ad2447cfb8b"
+        Me.__n0c355341c4bf3ad2447cfb8b.Size = New System.Drawing.Size(20, 17)
+        Me.__n0c355341c4bf3ad2447cfb8b.TabIndex = 62
+        Me.__n0c355341c4bf3ad2447cfb8b.UseVisualStyleBackColor = True
+        '
+        '__n4d9a63d93622350e0243b95e
+        '
+        Me.__n4d9a63d93622350e0243b95e.AutoSize = True
+        Me.__n4d9a63d93622350e0243b95e.Location = New System.Drawing.Point(12, 152)
+        Me.__n4d9a63d93622350e0243b95e.Name = "__n4d9a63d93622350e0243b95e"
+        Me.__n4d9a63d93622350e0243b95e.Size = New System.Drawing.Size(20, 17)
+        Me.__n4d9a63d93622350e0243b95e.TabIndex = 63
+        Me.__n4d9a63d93622350e0243b95e.UseVisualStyleBackColor = True
+        '
+        '__n9fd4c7267411c4ac680a26ed
+        '
+        Me.__n9fd4c7267411c4ac680a26ed.AutoSize = True
+        Me.__n9fd4c7267411c4ac680a26ed.Location = New System.Drawing.Point(127, 152)
+        Me.__n9fd4c7267411c4ac680a26ed.Name = "__n9fd4c7267411c4ac680a26ed"
+        Me.__n9fd4c7267411c4ac680a26ed.Size = New System.Drawing.Size(20, 17)
+        Me.__n9fd4c7267411c4ac680a26ed.TabIndex = 64
+        Me.__n9fd4c7267411c4ac680a26ed.UseVisualStyleBackColor = True
+        '
+        '__n8eb594f0f2a086eadb98ce66
+        '
+        Me.__n8eb594f0f2a086eadb98ce66.AutoSize = True
+        Me.__n8eb594f0f2a086eadb98ce66.Location = New System.Drawing.Point(242, 152)
+        Me.__n8eb594f0f2a086eadb98ce66.Name = "__n8eb594f0f2a086eadb98ce66"
+        Me.__n8eb594f0f2a086eadb98ce66.Size = New System.Drawing.Size(20, 17)
+        Me.__n8eb594f0f2a086eadb98ce66.TabIndex = 65
+        Me.__n8eb594f0f2a086eadb98ce66.UseVisualStyleBackColor = True
+        '
+        '__n2073afd4511719f52ebd23b7
+        '
+        Me.__n2073afd4511719f52ebd23b7.AutoSize = True
+        Me.__n2073afd4511719f52ebd23b7.Location = New System.Drawing.Point(357, 152)
+        Me.__n2073afd4511719f52ebd23b7.Name = "__n2073afd4511719f52ebd23b7"
+        Me.__n2073afd4511719f52ebd23b7.Size = New System.Drawing.Size(20, 17)
+        Me.__n2073afd4511719f52ebd23b7.TabIndex = 66
+        Me.__n2073afd4511719f52ebd23b7.UseVisualStyleBackColor = True
+        '
+        '__n729af4c0a07af7c33b29955f
+        '
+        Me.__n729af4c0a07af7c33b29955f.AutoSize = True
+        Me.__n729af4c0a07af7c33b29955f.Location = New System.Drawing.Point(12, 180)
+        Me.__n729af4c0a07af7c33b29955f.Name = "__n729af4c0a07af7c33b29955f"
+        Me.__n729af4c0a07af7c33b29955f.Size = New System.Drawing.Size(20, 17)
+        Me.__n729af4c0a07af7c33b29955f.TabIndex = 67
+        Me.__n729af4c0a07af7c33b29955f.UseVisualStyleBackColor = True
+        '
+        '__n3cb211d338ddd9bfe56347c3
+        '
+        Me.__n3cb211d338ddd9bfe56347c3.Location = New System.Drawing.Point(127, 180)
+        Me.__n3cb211d338ddd9bfe56347c3.Name = "__n3cb211d338ddd9bfe56347c3"
+        Me.__n3cb211d338ddd9bfe56347c3.Size = New System.Drawing.Size(100, 20)
+        Me.__n3cb211d338ddd9bfe56347c3.TabIndex = 68
+        '
+        '__n12cbadaf17b2525bd5fa8728
+        '
+        Me.__n12cbadaf17b2525bd5fa8728.Location = New System.Drawing.Point(242, 180)
+        Me.__n12cbadaf17b2525bd5fa8728.Name = "__n12cbadaf17b2525bd5fa8728"
+        Me.__n12cbadaf17b2525bd5fa8728.Size = New System.Drawing.Size(100, 20)
+        Me.__n12cbadaf17b2525bd5fa8728.TabIndex = 69
+        '
+        '__n55e2e1158d2dfb275623ca27
+        '
+        Me.__n55e2e1158d2dfb275623ca27.AutoSize = True
+        Me.__n55e2e1158d2dfb275623ca27.Location = New System.Drawing.Point(357, 180)
+        Me.__n55e2e1158d2dfb275623ca27.Name = "__n55e2e1158d2dfb275623ca27"
+        Me.__n55e2e1158d2dfb275623ca27.Size = New System.Drawing.Size(20, 17)
+        Me.__n55e2e1158d2dfb275623ca27.TabIndex = 70
+        Me.__n55e2e1158d2dfb275623ca27.UseVisualStyleBackColor = True
+        '
+        'PicturesTab
+        '
+        Me.PicturesTab.Controls.Add(Me.MouseNone)
+        Me.PicturesTab.Controls.Add(Me.MouseImg)
+        Me.PicturesTab.Controls.Add(Me.BearNone)
+        Me.PicturesTab.Controls.Add(Me.BirdNone)
+        Me.PicturesTab.Controls.Add(Me.CatNone)
+        Me.PicturesTab.Controls.Add(Me.ClownfishNone)
+        Me.PicturesTab.Controls.Add(Me.Doge)
+        Me.PicturesTab.Controls.Add(Me.DolphinNone)
+        Me.PicturesTab.Controls.Add(Me.FishNone)
+        Me.PicturesTab.Controls.Add(Me.KittyImg)
+        Me.PicturesTab.Controls.Add(Me.MonkeyNone)
+        Me.PicturesTab.Controls.Add(Me.PandaNone)
+        Me.PicturesTab.Controls.Add(Me.Watermarkcheck)
+        Me.PicturesTab.Controls.Add(Me.NoneImg)
+        Me.PicturesTab.Controls.Add(Me.NormalMover)
+        Me.PicturesTab.Controls.Add(Me.WatermarkChecker)
+        Me.PicturesTab.Controls.Add(Me.BrowseBtn)
+        Me.PicturesTab.Controls.Add(Me.LinkLabel1)
+        Me.PicturesTab.Controls.Add(Me.ComboBox5)
+        Me.PicturesTab.Location = New System.Drawing.Point(4, 22)
+        Me.PicturesTab.Name = "PicturesTab"
+        Me.PicturesTab.Size = New System.Drawing.Size(477, 430)
+        Me.PicturesTab.TabIndex = 71
+        Me.PicturesTab.Text = "Pictures"
+        Me.PicturesTab.UseVisualStyleBackColor = True
+        '
+        'MouseNone
+        '
+        Me.MouseNone.AutoSize = True
+        Me.MouseNone.Location = New System.Drawing.Point(12, 12)
+        Me.MouseNone.Name = "MouseNone"
+        Me.MouseNone.Size = New System.Drawing.Size(140, 17)
+        Me.MouseNone.TabIndex = 72
+        Me.MouseNone.Text = "None"
+        Me.MouseNone.UseVisualStyleBackColor = True
+        '
+        'MouseImg
+        '
+        Me.MouseImg.AutoSize = True
+        Me.MouseImg.Location = New System.Drawing.Point(162, 12)
+        Me.MouseImg.Name = "MouseImg"
+        Me.MouseImg.Size = New System.Drawing.Size(140, 17)
+        Me.MouseImg.TabIndex = 73
+        Me.MouseImg.Text = "Mouse"
+        Me.MouseImg.UseVisualStyleBackColor = True
+        '
+        'BearNone
+        '
+        Me.BearNone.AutoSize = True
+        Me.BearNone.Location = New System.Drawing.Point(312, 12)
+        Me.BearNone.Name = "BearNone"
+        Me.BearNone.Size = New System.Drawing.Size(140, 17)
+        Me.BearNone.TabIndex = 74
+        Me.BearNone.Text = "Bear"
+        Me.BearNone.UseVisualStyleBackColor = True
+        '
+        'BirdNone
+        '
+        Me.BirdNone.AutoSize = True
+        Me.BirdNone.Location = New System.Drawing.Point(12, 38)
+        Me.BirdNone.Name = "BirdNone"
+        Me.BirdNone.Size = New System.Drawing.Size(140, 17)
+        Me.BirdNone.TabIndex = 75
+        Me.BirdNone.Text = "Bird"
+        Me.BirdNone.UseVisualStyleBackColor = True
+        '
+        'CatNone
+        '
+        Me.CatNone.AutoSize = True
+        Me.CatNone.Location = New System.Drawing.Point(162, 38)
+        Me.CatNone.Name = "CatNone"
+        Me.CatNone.Size = New System.Drawing.Size(140, 17)
+        Me.CatNone.TabIndex = 76
+        Me.CatNone.Text = "Cat"
+        Me.CatNone.UseVisualStyleBackColor = True
+        '
+        'ClownfishNone
+        '
+        Me.ClownfishNone.AutoSize = True
+        Me.ClownfishNone.Location = New System.Drawing.Point(312, 38)
+        Me.ClownfishNone.Name = "ClownfishNone"
+        Me.ClownfishNone.Size = New System.Drawing.Size(140, 17)
+        Me.ClownfishNone.TabIndex = 77
+        Me.ClownfishNone.Text = "Clownfish"
+        Me.ClownfishNone.UseVisualStyleBackColor = True
+        '
+        'Doge
+        '
+        Me.Doge.AutoSize = True
+        Me.Doge.Location = New System.Drawing.Point(12, 64)
+        Me.Doge.Name = "Doge"
+        Me.Doge.Size = New System.Drawing.Size(140, 17)
+        Me.Doge.TabIndex = 78
+        Me.Doge.Text = "Doge"
+        Me.Doge.UseVisualStyleBackColor = True
+        '
+        'DolphinNone
+        '
+        Me.DolphinNone.AutoSize = True
+        Me.DolphinNone.Location = New System.Drawing.Point(162, 64)
+        Me.DolphinNone.Name = "DolphinNone"
+        Me.DolphinNone.Size = New System.Drawing.Size(140, 17)
+        Me.DolphinNone.TabIndex = 79
+        Me.DolphinNone.Text = "Dolphin"
+        Me.DolphinNone.UseVisualStyleBackColor = True
+        '
+        'FishNone
+        '
+        Me.FishNone.AutoSize = True
+        Me.FishNone.Location = New System.Drawing.Point(312, 64)
+        Me.FishNone.Name = "FishNone"
+        Me.FishNone.Size = New System.Drawing.Size(140, 17)
+        Me.FishNone.TabIndex = 80
+        Me.FishNone.Text = "Fish"
+        Me.FishNone.UseVisualStyleBackColor = True
+        '
+        'KittyImg
+        '
+        Me.KittyImg.AutoSize = True
+        Me.KittyImg.Location = New System.Drawing.Point(12, 90)
+        Me.KittyImg.Name = "KittyImg"
+        Me.KittyImg.Size = New System.Drawing.Size(140, 17)
+        Me.KittyImg.TabIndex = 81
+        Me.KittyImg.Text = "Kitty"
+        Me.KittyImg.UseVisualStyleBackColor = True
+        '
+        'MonkeyNone
+        '
+        Me.MonkeyNone.AutoSize = True
+        Me.MonkeyNone.Location = New System.Drawing.Point(162, 90)
+        Me.MonkeyNone.Name = "MonkeyNone"
+        Me.MonkeyNone.Size = New System.Drawing.Size(140, 17)
+        Me.MonkeyNone.TabIndex = 82
+        Me.MonkeyNone.Text = "Monkey"
+        Me.MonkeyNone.UseVisualStyleBackColor = True
+        '
+        'PandaNone
+        '
+        Me.PandaNone.AutoSize = True
+        Me.PandaNone.Location = New System.Drawing.Point(312, 90)
+        Me.PandaNone.Name = "PandaNone"
+        Me.PandaNone.Size = New System.Drawing.Size(140, 17)
+        Me.PandaNone.TabIndex = 83
+        Me.PandaNone.Text = "Panda"
+        Me.PandaNone.UseVisualStyleBackColor = True
+        '
+        'Watermarkcheck
+        '
+        Me.Watermarkcheck.AutoSize = True
+        Me.Watermarkcheck.Location = New System.Drawing.Point(12, 116)
+        Me.Watermarkcheck.Name = "Watermarkcheck"
+        Me.Watermarkcheck.Size = New System.Drawing.Size(140, 17)
+        Me.Watermarkcheck.TabIndex = 84
+        Me.Watermarkcheck.Text = "Watermark"
+        Me.Watermarkcheck.UseVisualStyleBackColor = True
+        '
+        'NoneImg
+        '
+        Me.NoneImg.AutoSize = True
+        Me.NoneImg.Location = New System.Drawing.Point(162, 116)
+        Me.NoneImg.Name = "NoneImg"
+        Me.NoneImg.Size = New System.Drawing.Size(140, 17)
+        Me.NoneImg.TabIndex = 85
+        Me.NoneImg.Text = "No Image"
+        Me.NoneImg.UseVisualStyleBackColor = True
+        '
+        'NormalMover
+        '
+        Me.NormalMover.AutoSize = True
+        Me.NormalMover.Location = New System.Drawing.Point(312, 116)
+        Me.NormalMover.Name = "NormalMover"
+        Me.NormalMover.Size = New System.Drawing.Size(140, 17)
+        Me.NormalMover.TabIndex = 86
+        Me.NormalMover.Text = "Normal Mover"
+        Me.NormalMover.UseVisualStyleBackColor = True
+        '
+        'WatermarkChecker
+        '
+        Me.WatermarkChecker.AutoSize = True
+        Me.WatermarkChecker.Location = New System.Drawing.Point(12, 142)
+        Me.WatermarkChecker.Name = "WatermarkChecker"
+        Me.WatermarkChecker.Size = New System.Drawing.Size(140, 17)
+        Me.WatermarkChecker.TabIndex = 87
+        Me.WatermarkChecker.Text = "Watermark Mover"
+        Me.WatermarkChecker.UseVisualStyleBackColor = True
+        '
+        'BrowseBtn
+        '
+        Me.BrowseBtn.Location = New System.Drawing.Point(12, 180)
+        Me.BrowseBtn.Name = "BrowseBtn"
+        Me.BrowseBtn.Size = New System.Drawing.Size(100, 23)
+        Me.BrowseBtn.TabIndex = 88
+        Me.BrowseBtn.Text = "Browse..."
+        Me.BrowseBtn.UseVisualStyleBackColor = True
+        '
+        'LinkLabel1
+        '
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Location = New System.Drawing.Point(130, 185)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(120, 13)
+        Me.LinkLabel1.TabIndex = 89
+        Me.LinkLabel1.Text = "More Pictures"
+        '
+        'ComboBox5
+        '
+        Me.ComboBox5.Location = New System.Drawing.Point(12, 215)
+        Me.ComboBox5.Name = "ComboBox5"
+        Me.ComboBox5.Size = New System.Drawing.Size(200, 21)
+        Me.ComboBox5.TabIndex = 90
+        Me.MainTabs.Controls.Add(Me.TabPage1)
+        Me.MainTabs.Controls.Add(Me.JobSheetTab)
+        Me.MainTabs.Controls.Add(Me.tabPageOld)
+        Me.MainTabs.Controls.Add(Me.UpsRateTab)
+        Me.MainTabs.Controls.Add(Me.PicturesTab)
+        Me.PicturesTab.ResumeLayout(False)
+        Me.PicturesTab.PerformLayout()
+        Me.UpsRateTab.ResumeLayout(False)
+        Me.UpsRateTab.PerformLayout()
+        Me.ExcludeGroup2.ResumeLayout(False)
+        Me.ExcludeGroup2.PerformLayout()
+        Me.tabPageOld.ResumeLayout(False)
+        Me.tabPageOld.PerformLayout()
+        Me.LogoGroup.ResumeLayout(False)
+        Me.LogoGroup.PerformLayout()
+        Me.FooterPhoneGroup.ResumeLayout(False)
+        Me.FooterPhoneGroup.PerformLayout()
+        Me.ExcludeGroup.ResumeLayout(False)
+        Me.ExcludeGroup.PerformLayout()
+        Me.JobSheetTab.ResumeLayout(False)
+        Me.JobSheetTab.PerformLayout()
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox7.PerformLayout()
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox2.PerformLayout()
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
         '
         'rR
         '
@@ -1635,4 +2682,213 @@ Partial Class rR
 
     End Sub
 
+    Friend WithEvents MainMenu As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdvancedSortMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpTopicsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GettingStartedMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HowToPrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CheckForUpdatesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DonateMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpreadsheetTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SpreadsheetLabel As System.Windows.Forms.Label
+    Friend WithEvents ReferralFolderLabel As System.Windows.Forms.Label
+    Friend WithEvents OutputFolderLabel As System.Windows.Forms.Label
+    Friend WithEvents OutputFolderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents BrowseSpreadsheetButton As System.Windows.Forms.Button
+    Friend WithEvents BrowseOutputFolderButton As System.Windows.Forms.Button
+    Friend WithEvents OpenSpreadsheetDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SortFilesLabel As System.Windows.Forms.Label
+    Friend WithEvents FolderNoteLabel As System.Windows.Forms.Label
+    Friend WithEvents FolderBrowser As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents StartButton As System.Windows.Forms.Button
+    Friend WithEvents SortWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents MainTabs As System.Windows.Forms.TabControl
+    Friend WithEvents SettingsTab As System.Windows.Forms.TabPage
+    Friend WithEvents YearBasisGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents YearBasisComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents PatternWarningLabel As System.Windows.Forms.Label
+    Friend WithEvents WarningPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents UnknownFilesGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents UnknownNoneRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents UnknownMoveRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents UnknownDeleteRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents IterateGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents IterateNoneRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents IterateManifestRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents IterateDriverRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents IterateCustRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents IterateFilterTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents IterateFilterLabel As System.Windows.Forms.Label
+    Friend WithEvents SheetTypeGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents FacilityRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FlightSchedulesRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents RoutingManifestsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents CustomersRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents BookRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FaceSheetFrontRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FaceSheetBackRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents LoadingManifestsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ZipsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents DoubleEnterBooksRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents CellsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ManifestRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ConflictsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents AddExtensionCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents IgnoreMovedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ImitateExplorerCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GoToPersonCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DeleteMovedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents OverwriteCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents RenameCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents MoveFileCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents RecycleBinCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents HighlightBookCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GoToBookCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SkipIdenticalCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SettingsSelectAllCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents UtilitiesTab As System.Windows.Forms.TabPage
+    Friend WithEvents PreviousYearLabel As System.Windows.Forms.Label
+    Friend WithEvents UtilitiesDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ConsolidateLabel As System.Windows.Forms.Label
+    Friend WithEvents UtilitiesPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents UtilitiesSelectAllCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents UtilitiesIterateGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents UtilitiesCustRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents DatesLabel As System.Windows.Forms.Label
+    Friend WithEvents UtilitiesNoneRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents UtilitiesManifestRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents UtilitiesDriverRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents UtilitiesDatesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents UtilitiesSheetGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents UtilitiesListRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents DriverSheetsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents FaceSheetsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ManifestSheetsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents UtilitiesDoubleEnterRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents SortColumnGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SortNoneRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents SortMoveRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents SortDeleteRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents AbbreviationsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents AbbreviateHotelsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateMunicipalitiesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateCountriesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateStatesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateSuitesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateDaysCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateBuildingsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateCompaniesCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateDirectionsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateMonthsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AbbreviateStreetsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AddressListTab As System.Windows.Forms.TabPage
+    Friend WithEvents LabelOptionsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents IncludePhoneCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents DateFormatGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents DateNumericRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents DateLongRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents DateShortRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents WeightUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents TimeFormatGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents TimeRangeRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents TimeShortRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents PhoneUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents DatesUnitLabel As System.Windows.Forms.Label
+    Friend WithEvents WeightTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents WeightLabel As System.Windows.Forms.Label
+    Friend WithEvents DatesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DatesCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents PhoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PhoneLabel As System.Windows.Forms.Label
+    Friend WithEvents ColumnWidthsCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents PanelsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents PanelsWithQuantitiesRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelsInCellsRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents PanelsOwnColumnRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents LineLengthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LineLengthLabel As System.Windows.Forms.Label
+    Friend WithEvents LimitLineCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents FontSizeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FontSizeLabel As System.Windows.Forms.Label
+    Friend WithEvents FontCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents IncludeNameCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents ClockTimer As System.Windows.Forms.Timer
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents AutomaticUpdater As wyDay.Controls.AutomaticUpdater
+    Friend WithEvents JobSheetTab As System.Windows.Forms.TabPage
+    Friend WithEvents txtAccount1 As System.Windows.Forms.TextBox
+    Friend WithEvents ExcludeGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents rbExcludeName As System.Windows.Forms.RadioButton
+    Friend WithEvents rbExcludePrefix As System.Windows.Forms.RadioButton
+    Friend WithEvents rbExcludeHouseNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rbExcludeNewest As System.Windows.Forms.RadioButton
+    Friend WithEvents FooterPhoneGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents rbFooterPhoneUs As System.Windows.Forms.RadioButton
+    Friend WithEvents rbFooterPhoneLocal As System.Windows.Forms.RadioButton
+    Friend WithEvents LogoGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents rbLogoYes As System.Windows.Forms.RadioButton
+    Friend WithEvents rbLogoNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rbLogoPe As System.Windows.Forms.RadioButton
+    Friend WithEvents tabPageOld As System.Windows.Forms.TabPage
+    Friend WithEvents txtAccount2 As System.Windows.Forms.TextBox
+    Friend WithEvents ExcludeGroup2 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbExcludeName2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbExcludePrefix2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbExcludeHouseNo2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbExcludeNewest2 As System.Windows.Forms.RadioButton
+    Friend WithEvents UpsRateTab As System.Windows.Forms.TabPage
+    Friend WithEvents __nb56f51d34faa9224876d9cd6 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n0c1c9834399b35eb419513bd As System.Windows.Forms.CheckBox
+    Friend WithEvents __n55a1ccfcd6970912a506db07 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n34076af207f959f0a3b08650 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n5304e0d40fe0fc9cc62b1019 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n244dd52fc749bab4bcedadbb As System.Windows.Forms.CheckBox
+    Friend WithEvents __n4121206ecdab9362fe099453 As System.Windows.Forms.TextBox
+    Friend WithEvents __nf8bc3c1bdcd75648d56b18b4 As System.Windows.Forms.TextBox
+    Friend WithEvents __n6511238d5076cf7c8a828b12 As System.Windows.Forms.TextBox
+    Friend WithEvents __n2044ceb4efae82bd5e0361af As System.Windows.Forms.CheckBox
+    Friend WithEvents __nf650a220e2a5ead5ddeaba39 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n3609e86e30c5a5b25f6a7659 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n6dfa3ab5f8ebc7a6db76777b As System.Windows.Forms.CheckBox
+    Friend WithEvents __nc09b516b37a93ebab6dd484a As System.Windows.Forms.CheckBox
+    Friend WithEvents __nfe941df1147175d532b6ffc3 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n0e4a37d2f830abe9b9494c58 As System.Windows.Forms.CheckBox
+    Friend WithEvents __needeccbea64470c785a00225 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n347ef2977e2b0b98fee647e8 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n84dafba38439e915a16674c8 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n0c355341c4bf3ad2447cfb8b As System.Windows.Forms.CheckBox
+    Friend WithEvents __n4d9a63d93622350e0243b95e As System.Windows.Forms.CheckBox
+    Friend WithEvents __n9fd4c7267411c4ac680a26ed As System.Windows.Forms.CheckBox
+    Friend WithEvents __n8eb594f0f2a086eadb98ce66 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n2073afd4511719f52ebd23b7 As System.Windows.Forms.CheckBox
+    Friend WithEvents __n729af4c0a07af7c33b29955f As System.Windows.Forms.CheckBox
+    Friend WithEvents __n3cb211d338ddd9bfe56347c3 As System.Windows.Forms.TextBox
+    Friend WithEvents __n12cbadaf17b2525bd5fa8728 As System.Windows.Forms.TextBox
+    Friend WithEvents __n55e2e1158d2dfb275623ca27 As System.Windows.Forms.CheckBox
+    Friend WithEvents PicturesTab As System.Windows.Forms.TabPage
+    Friend WithEvents MouseNone As System.Windows.Forms.CheckBox
+    Friend WithEvents MouseImg As System.Windows.Forms.CheckBox
+    Friend WithEvents BearNone As System.Windows.Forms.CheckBox
+    Friend WithEvents BirdNone As System.Windows.Forms.CheckBox
+    Friend WithEvents CatNone As System.Windows.Forms.CheckBox
+    Friend WithEvents ClownfishNone As System.Windows.Forms.CheckBox
+    Friend WithEvents Doge As System.Windows.Forms.CheckBox
+    Friend WithEvents DolphinNone As System.Windows.Forms.CheckBox
+    Friend WithEvents FishNone As System.Windows.Forms.CheckBox
+    Friend WithEvents KittyImg As System.Windows.Forms.CheckBox
+    Friend WithEvents MonkeyNone As System.Windows.Forms.CheckBox
+    Friend WithEvents PandaNone As System.Windows.Forms.CheckBox
+    Friend WithEvents Watermarkcheck As System.Windows.Forms.CheckBox
+    Friend WithEvents NoneImg As System.Windows.Forms.CheckBox
+    Friend WithEvents NormalMover As System.Windows.Forms.CheckBox
+    Friend WithEvents WatermarkChecker As System.Windows.Forms.CheckBox
+    Friend WithEvents BrowseBtn As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
 End Class

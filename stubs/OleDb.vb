@@ -122,4 +122,18 @@ Namespace Global.System.Data.OleDb
         End Sub
     End Class
 
+    Public Class OleDbDataAdapter
+        Private ReadOnly command As OleDbCommand
+
+        Public Sub New(selectCommand As OleDbCommand)
+            command = selectCommand
+        End Sub
+
+        Public Function Fill(dataTable As DataTable) As Integer
+            Using adapter As New SqliteDataAdapter(command.Prepared())
+                Return adapter.Fill(dataTable)
+            End Using
+        End Function
+    End Class
+
 End Namespace

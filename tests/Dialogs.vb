@@ -1,16 +1,20 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' Runs an action that may open message boxes or modal screens, closes each one as it appears and
-''' returns their captions, so that no test waits on a dialog.
+''' returns what they said ("caption|message" for a message box, the caption for a screen), so that
+''' no test waits on a dialog.
 ''' </summary>
 Module Dialogs
-    Function Answering(action As Action, ParamArray keep As Form()) As List(Of String)
-        Dim captions As New List(Of String)
+    Function Answering(action As Action) As List(Of String)
+        Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick,
             Sub()
                 For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If open.Modal AndAlso Not keep.Contains(open) Then
-                        captions.Add(open.Text)
+                    If open.Modal Then
+                        Dim message = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        seen.Add(If(message Is Nothing, open.Text, open.Text & "|" & CStr(message.GetValue(open))))
                         open.Close()
                     End If
                 Next
@@ -22,6 +26,13 @@ Module Dialogs
             timer.Stop()
             timer.Dispose()
         End Try
-        Return captions
+        Return seen
     End Function
+
+    ''' <summary>
+    ''' A file beside the program (its start-up folder), removed so that the program makes it anew.
+    ''' </summary>
+    Sub Remove(fileName As String)
+        IO.File.Delete(IO.Path.Combine(Application.StartupPath, fileName))
+    End Sub
 End Module

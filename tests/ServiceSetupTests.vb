@@ -1,7 +1,7 @@
 Public Class ServiceSetupTests
     <Fact>
     Sub SavedCredentialsShowAgainEachInItsColumn()
-        IO.File.Delete(IO.Path.Combine(Application.StartupPath, "courierdb.accdb"))
+        Remove("courierdb.accdb")
         Dim screen As New ServiceSetup
         screen.Show()
         screen.txtFedexAuthorization.Text = "key1"

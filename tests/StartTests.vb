@@ -27,7 +27,7 @@ Public Class StartTests
             Next
             screen.cboHeight.SelectedIndex = 0
             Dim captions = Answering(Sub() screen.Button3.PerformClick())
-            Assert.Equal({"Invalid Entry"}, captions)
+            Assert.Equal("Invalid Entry", Assert.Single(captions).Split("|"c)(0))
             Assert.Equal(String.Empty, Globals.Company)
             Assert.NotEqual(DialogResult.OK, screen.DialogResult)
         End Using

@@ -8,7 +8,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.ElnoLin.NewFields
+            Me.MainForm = Global.ElnoLin.rR
         End Sub
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _

@@ -43,6 +43,16 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://ws.fedex.com:443/web-services")>  _
+        Public ReadOnly Property ElnoLin_FedExWebReference_RateService() As String
+            Get
+                Return CType(Me("ElnoLin_FedExWebReference_RateService"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

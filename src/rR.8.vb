@@ -1,0 +1,124 @@
+Imports System.IO
+Imports System.Management
+
+Partial Public Class rR
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The date the licence check compares against, from the time service or the local clock.
+    ''' </summary>
+    Private currentDate As Date
+
+    ''' <summary>
+    ''' The member row of chsort_member.accdb, as CheckFirstTime reads it.
+    ''' </summary>
+    Private memberNo As String = String.Empty
+    Private chinhAccount As String = String.Empty
+    Private chinhAccount1 As String = String.Empty
+    Private jobNo As String = String.Empty
+    Private jobNo1 As String = String.Empty
+    Private jobNo4 As String = String.Empty
+    Private jobNo7 As String = String.Empty
+    Private jobPeriod As String = String.Empty
+    Private jobPeriod4 As String = String.Empty
+    Private jobPeriod7 As String = String.Empty
+    Private jobPeriodWeek As String = String.Empty
+    Private jobPeriodWeek4 As String = String.Empty
+    Private jobPeriodWeek5 As String = String.Empty
+    Private jobPeriodWeek7 As String = String.Empty
+    Private checkJob As String = String.Empty
+    Private checkJob3 As String = String.Empty
+    Private checkJob4 As String = String.Empty
+    Private jobHeaderNo1 As String = String.Empty
+    Private jobHeaderNo2 As String = String.Empty
+    Private jobHeaderNo3 As String = String.Empty
+    Private jobHeader1 As String = String.Empty
+    Private jobHeader2 As String = String.Empty
+    Private jobHeader3 As String = String.Empty
+    Private jobCode As String = String.Empty
+    Private mailPassword As String = String.Empty
+    Private memberAddress As String = String.Empty
+    Private district As String = String.Empty
+    Private cityState As String = String.Empty
+    Private timeText As String = String.Empty
+    Private dateText As String = String.Empty
+    Private chosen As String = String.Empty
+    Private date2 As String = String.Empty
+    Private time2 As String = String.Empty
+    Private totalDate As String = String.Empty
+    Private extraField1 As String = String.Empty
+    Private extraField2 As String = String.Empty
+    Private extraField3 As String = String.Empty
+    Private extraField4 As String = String.Empty
+    Private extraField5 As String = String.Empty
+    Private extraField6 As String = String.Empty
+
+    ''' <summary>
+    ''' The account (no suffix) and list (suffix 1) charges that GetRateListRate reads.
+    ''' </summary>
+    Private dblBaseCharge, dblEarnedDisc, dblBonusDisc, dblPreferredDisc, dblFuelAmount, dblOtherAmount As Decimal
+    Private dblBaseCharge1, dblEarnedDisc1, dblBonusDisc1, dblPreferredDisc1, dblFuelAmount1, dblOtherAmount1 As Decimal
+
+    ''' <summary>
+    ''' UPS rating (acu, acw): the access licence, user id and password, and the lists it clears.
+    ''' </summary>
+    Private bk, bl, bm, bq As String
+    Private ce, cl, cm, cn, cp, cq, cr, cs, ct, cu, cv, cw, cx, cy, cz As New ArrayList
+
+    Private Function GetProcessorId() As String
+        Using searcher As New ManagementObjectSearcher("SELECT ProcessorId FROM Win32_Processor")
+            For Each item As ManagementObject In searcher.Get()
+                Return item("ProcessorId").ToString()
+            Next
+        End Using
+        Return String.Empty
+    End Function
+
+    ''' <summary>
+    ''' "hd" gives the first disk drive's serial number.
+    ''' </summary>
+    Private Function GetHardwareSerial(ByVal kind As String) As String
+        If kind = "hd" Then
+            Using searcher As New ManagementObjectSearcher("SELECT SerialNumber FROM Win32_DiskDrive")
+                For Each item As ManagementObject In searcher.Get()
+                    Return item("SerialNumber").ToString().Trim()
+                Next
+            End Using
+        End If
+        Return String.Empty
+    End Function
+
+    Private Function GetBoardSerial() As String
+        Using searcher As New ManagementObjectSearcher("SELECT SerialNumber FROM Win32_BaseBoard")
+            For Each item As ManagementObject In searcher.Get()
+                Return item("SerialNumber").ToString().Trim()
+            Next
+        End Using
+        Return String.Empty
+    End Function
+
+    ''' <summary>
+    ''' Shows the member's stored job sheet, its number and period, after the licence status.
+    ''' </summary>
+    Private Sub LoadJobSheet()
+        If jobNo <> String.Empty Then
+            StatusLabel.Text = (StatusLabel.Text & " Job Sheet " & jobNo & " " & jobPeriod).Trim()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The export file's header line gives the columns NewFields offers (ExportNames).
+    ''' </summary>
+    Private Sub LoadExportNames()
+        ExportNames.Clear()
+        Using reader As New StreamReader(FILEPATH)
+            Dim header As String = reader.ReadLine()
+            If header IsNot Nothing Then
+                For Each column As String In header.Split(","c)
+                    ExportNames.Add(column.Trim().Trim(""""c))
+                Next
+            End If
+        End Using
+    End Sub
+
+End Class
