@@ -247,6 +247,7 @@ Partial Public Class rR
 
     Public Function CreateRateRequest(ByVal city As String, ByVal state As String, ByVal zip As String, ByVal country As String, ByVal serviceType As String, ByVal packaging As String, ByVal shipdate As Date, ByVal weight As Decimal, ByVal ComRes As String, ByVal len As String, ByVal width As String, ByVal height As String) As RateRequest
         Dim request As New RateRequest()
+        LoadShipper()
         request.WebAuthenticationDetail = New WebAuthenticationDetail()
         request.WebAuthenticationDetail.UserCredential = New WebAuthenticationCredential()
         ' Key and Password come from upsAccountNumber and upsPackagingType, so those fields have

@@ -121,4 +121,32 @@ Partial Public Class rR
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The origin (frmSetup's Addresses row in Data.mdb) and the FedEx credentials (ServiceSetup's
+    ''' row in courierdb.accdb) that CreateRateRequest sends.
+    ''' </summary>
+    Private Sub LoadShipper()
+        Using db As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Data.mdb;")
+            db.Open()
+            Dim dr = New OleDb.OleDbCommand("SELECT Street1, City, State, Zip, Country FROM Addresses", db).ExecuteReader(CommandBehavior.SingleRow)
+            If dr.Read() Then
+                localAddress = dr("Street1").ToString()
+                localCity = dr("City").ToString()
+                localState = dr("State").ToString()
+                localZip = dr("Zip").ToString()
+                localCountry = dr("Country").ToString()
+            End If
+        End Using
+        Using db As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Application.StartupPath & "\courierdb.accdb;")
+            db.Open()
+            Dim dr = New OleDb.OleDbCommand("SELECT FedexAuthorization, FedexPassword, FedexAccount, FedexMeter FROM ServiceSetup", db).ExecuteReader(CommandBehavior.SingleRow)
+            If dr.Read() Then
+                upsAccountNumber = dr("FedexAuthorization").ToString()
+                upsPackagingType = dr("FedexPassword").ToString()
+                localAccountNumber = dr("FedexAccount").ToString()
+                localMeterNumber = dr("FedexMeter").ToString()
+            End If
+        End Using
+    End Sub
+
 End Class

@@ -218,6 +218,7 @@ Partial Public Class rR
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        System.Net.ServicePointManager.CertificatePolicy = New ServiceCertificatePolicy()
 
     End Sub
 
