@@ -1,5 +1,5 @@
 Public Class Dialog1
-    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
@@ -7,28 +7,28 @@ Public Class Dialog1
         ' CancelAsync throws InvalidOperationException when WorkerSupportsCancellation is False,
         ' hence that check. It only sets CancellationPending, so the work stops only if Form1's
         ' DoWork polls that flag.
-        If Form1.BackgroundWorker1.IsBusy Then
-            If Form1.BackgroundWorker1.WorkerSupportsCancellation Then
-                Form1.BackgroundWorker1.CancelAsync()
+        If rR.SortWorker.IsBusy Then
+            If rR.SortWorker.WorkerSupportsCancellation Then
+                rR.SortWorker.CancelAsync()
             End If
         End If
         ' The dialog closes at once, without waiting for Form1's worker to stop.
         Me.Close()
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If ProgressBar1.Value = 100 Then
-            Form1.Enabled = True
+            rR.Enabled = True
         Else
-            If Form1.BackgroundWorker1.IsBusy Then
-                If Form1.BackgroundWorker1.WorkerSupportsCancellation Then
-                    Form1.BackgroundWorker1.CancelAsync()
+            If rR.SortWorker.IsBusy Then
+                If rR.SortWorker.WorkerSupportsCancellation Then
+                    rR.SortWorker.CancelAsync()
                 End If
             End If
-            Form1.Enabled = True
+            rR.Enabled = True
         End If
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Form1.Enabled = False
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        rR.Enabled = False
         Cancel_Button.Enabled = True
         Button2.Visible = False
         BackgroundWorker1.RunWorkerAsync()

@@ -30,7 +30,7 @@ Partial Public Class frmSetup2
         ' OleDb binds ? placeholders by position and ignores parameter names, so values fill the
         ' columns in the order they are added. The statement has no WHERE clause, so every
         ' CustomerInfo row is overwritten.
-        Dim sql As String = "Update CustomerInfo Set cName1=?,Sender6=?,Sender5=?,Sender4=?,Sender3=?,cCompany=?,cAddress1=?,cCity=?,cState=?,cPostalCode=?"
+        Dim sql As String = "Update CustomerInfo Set cName1=?,Sender6=?,Sender5=?,cCompany=?,cAddress1=?,cCity=?,cState=?,cPostalCode=?,cCountry=?,Sender3=?,Sender4=?,Sender2=?"
         Dim cmd As New OleDbCommand(sql, cn)
         cmd.Parameters.AddWithValue("@p1", fileType.SelectedItem.ToString.Trim)
         cmd.Parameters.AddWithValue("@p2", defaultCharge.Text.Trim)
@@ -66,13 +66,13 @@ Partial Public Class frmSetup2
             cmd.Parameters.AddWithValue("@P12", "Per Load")
             ' frmMain is changed here, before ExecuteNonQuery, so it keeps the new choice even if
             ' the write then fails.
-            My.Forms.frmMain.RadioButton2.Checked = True
+            My.Forms.rR.radioUPSDaily.Checked = True
         ElseIf radioUPSOccasional.Checked = True Then
             cmd.Parameters.AddWithValue("@P12", "Once Daily")
-            My.Forms.frmMain.ExcelUPS.Checked = True
+            My.Forms.rR.radioUPSOccasional.Checked = True
         ElseIf RadioUPSRetail.Checked = True Then
             cmd.Parameters.AddWithValue("@P12", "Retail")
-            My.Forms.frmMain.ExcelUPSRetail.Checked = True
+            My.Forms.rR.radioUPSRetail.Checked = True
         End If
         cmd.ExecuteNonQuery()
 
@@ -84,10 +84,10 @@ Partial Public Class frmSetup2
         ' These steps run after the Try block, so frmMain follows the radio buttons even when the
         ' database write failed.
         If radioDaily.Checked = True Then
-            My.Forms.frmMain.RadioButton5.Checked = True
+            My.Forms.rR.radioRegularPickup.Checked = True
         End If
         If radioOccasional.Checked = True Then
-            My.Forms.frmMain.RadioButton8.Checked = True
+            My.Forms.rR.RadioOccasionialPickup.Checked = True
         End If
     End Sub
 
@@ -193,7 +193,7 @@ Partial Public Class frmSetup2
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        My.Forms.frmFileType.Show()
+        My.Forms.NewFields.Show()
     End Sub
 
     Private Sub fileType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fileType.SelectedIndexChanged
@@ -203,7 +203,7 @@ Partial Public Class frmSetup2
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Both forms drop TopMost so the browser opened next can come to the front.
         TopMost = False
-        My.Forms.frmMain.TopMost = False
+        My.Forms.rR.TopMost = False
         ' Slashes are removed from EditionType before it goes into the query string, so
         ' "1111/2222/3333" becomes "111122223333".
         System.Diagnostics.Process.Start("http://registration.example/customer/register.php?Edition=" & EditionType.Replace("/", String.Empty))
@@ -244,7 +244,7 @@ Partial Public Class frmSetup2
         Dim intNewClientID As Integer = 128
         strKey = String.Empty
         Try
-            strKey = Courier.blah(strKeyPieces, strClientID, strHash, strClientName, intClientIDBig, strOwner, intNewClientID)
+            strKey = Crypto.Cipher.Decrypt(strKeyPieces, strClientID, strHash, strClientName, intClientIDBig, strOwner, intNewClientID)
         Catch ex As Exception
             MessageBox.Show("This registration key is not valid")
             Exit Sub
@@ -292,7 +292,7 @@ SkipValidation:
         My.Computer.Registry.CurrentUser.CreateSubKey("Software\Courier")
         ' The registry value is built from the expiration date and the fixed arguments, not from
         ' the pasted key.
-        Dim SetKey As String = Courier.UseThisOneYo(MyNewDate.ToShortDateString, strClientID, strHash, strClientName, intClientIDBig, strOwner, intNewClientID)
+        Dim SetKey As String = Crypto.Cipher.Encrypt(MyNewDate.ToShortDateString, strClientID, strHash, strClientName, intClientIDBig, strOwner, intNewClientID)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Courier", "Key", SetKey)
 
         Dim strFolderPath As String = Application.StartupPath
@@ -352,7 +352,7 @@ Bypass:
         Try
             cn = New OleDbConnection("PROVIDER=Microsoft.Jet.OLEDB.4.0;Data Source='" & strFolderPath & "\CourierData.mdb';Jet OLEDB:Database Password='DB_PASSWORD_PLACEHOLDER';")
             cn.Open()
-            Dim sql As String = "Update CustomerInfo Set cName1=?,Sender6=?,Sender5=?,Sender4=?,Sender3=?,cCompany=?,cAddress1=?,cCity=?,cState=?,cPostalCode=?"
+            Dim sql As String = "Update CustomerInfo Set cName1=?,Sender6=?,Sender5=?,cCompany=?,cAddress1=?,cCity=?,cState=?,cPostalCode=?,cCountry=?,Sender3=?,Sender4=?,Sender2=?"
             cmd = New OleDbCommand(sql, cn)
             cmd.Parameters.AddWithValue("@p1", fileType.SelectedItem.ToString.Trim)
             cmd.Parameters.AddWithValue("@p2", defaultCharge.Text.Trim)
@@ -379,8 +379,8 @@ Bypass:
             ElseIf radioOccasional.Checked = True Then
                 cmd.Parameters.AddWithValue("@p10", "Once Daily")
             End If
-            If radioDaily.Checked = True Then My.Forms.frmMain.RadioButton5.Checked = True
-            If radioOccasional.Checked = True Then My.Forms.frmMain.RadioButton8.Checked = True
+            If radioDaily.Checked = True Then My.Forms.rR.radioRegularPickup.Checked = True
+            If radioOccasional.Checked = True Then My.Forms.rR.RadioOccasionialPickup.Checked = True
 
             If radioStartFedex.Checked = True Then
                 cmd.Parameters.AddWithValue("@P11", "G Rates")
@@ -390,13 +390,13 @@ Bypass:
 
             If radioUPSDaily.Checked = True Then
                 cmd.Parameters.AddWithValue("@P12", "Per Load")
-                My.Forms.frmMain.RadioButton2.Checked = True
+                My.Forms.rR.radioUPSDaily.Checked = True
             ElseIf radioUPSOccasional.Checked = True Then
                 cmd.Parameters.AddWithValue("@P12", "Once Daily")
-                My.Forms.frmMain.ExcelUPS.Checked = True
+                My.Forms.rR.radioUPSOccasional.Checked = True
             ElseIf RadioUPSRetail.Checked = True Then
                 cmd.Parameters.AddWithValue("@P12", "Retail")
-                My.Forms.frmMain.ExcelUPSRetail.Checked = True
+                My.Forms.rR.radioUPSRetail.Checked = True
             End If
             cmd.ExecuteNonQuery()
 
@@ -427,7 +427,7 @@ Bypass:
     End Sub
 
     Private Sub btnIntializeUPS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnIntializeUPS.Click
-        My.Forms.frmUPSSetup.Show()
+        My.Forms.upsAccessLic.Show()
     End Sub
 
     Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -438,8 +438,8 @@ Bypass:
 
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        My.Forms.frmAdminSetup.Show()
+    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        My.Forms.ServiceSetup.Show()
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
@@ -447,7 +447,7 @@ Bypass:
     End Sub
 
     Private Sub btnAddAcct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddAcct.Click
-        My.Forms.frmAddAccount.Show()
+        My.Forms.upsAddNegotiated.Show()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click

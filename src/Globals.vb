@@ -110,4 +110,22 @@ Module Globals
         End Get
     End Property
     Friend file_contents As String = String.Empty
+    ''' <summary>
+    ''' The registration screen's (frmSetup2) licence expiry and edition: the expiry and machine
+    ''' id that the main window's licence check works out.
+    ''' </summary>
+    Friend ReadOnly Property CurrentExpiration As Date
+        Get
+            Return AppGlobals.ExpiryDate
+        End Get
+    End Property
+    Friend ReadOnly Property EditionType As String
+        Get
+            Return AppGlobals.MachineId
+        End Get
+    End Property
+    ''' <summary>
+    ''' The folder the progress dialog (Dialog1) opens.
+    ''' </summary>
+    Friend DB_PATH As String = String.Empty
 End Module

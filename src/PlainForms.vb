@@ -24,3 +24,7 @@ End Class
 Public Class StartOverlayAlt
     Inherits Form
 End Class
+
+Public Class frmEditResponse
+    Inherits Form
+End Class

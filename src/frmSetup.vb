@@ -161,7 +161,7 @@ Public Class frmSetup
             objConnection.Open()
             ' With no WHERE clause the update applies to every row. The load reads only the first
             ' row, so the table is treated as a single settings row.
-            Dim strSQL As String = "UPDATE Addresses set Company=@Company,Line1=@Line1,Name=@Name,Street1=@Street1,Street2=@Street2,City=@City,State=@State,Zip=@Zip,Country=@Country"
+            Dim strSQL As String = "UPDATE Addresses set Name=@Name,Company=@Company,Street1=@Street1,Street2=@Street2,City=@City,State=@State,Zip=@Zip,Country=@Country,Weight=@ULetterWeight,ULetterLength=@ULetterLength,ULetterWidth=@ULetterWidth,ULetterHeight=@ULetterHeight,UTubeLength=@UTubeLength,UTubeWidth=@UTubeWidth,UTubeHeight=@UTubeHeight,UName=@UName,UCompany=@UCompany,UStreet1=@UStreet1,UStreet2=@UStreet2,UCity=@UCity,UState=@UState,UZip=@UZip,UCountry=@UCountry,UTubeWeight=@UTubeWeight"
             Dim objCommand As New OleDbCommand(strSQL, objConnection)
             objCommand.Parameters.AddWithValue("@Name", txtName.Text.Trim)
             objCommand.Parameters.AddWithValue("@Company", txtCo.Text.Trim)
@@ -384,7 +384,7 @@ Public Class frmSetup
     ''' when this form itself closes, and TopMost keeps it above the main window.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
-        frmMain.Show()
+        rR.Show()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -121,6 +121,22 @@ Partial Public Class rR
         End Using
     End Sub
 
+    Private Sub OptionsMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OptionsMenuItem.Click
+        My.Forms.frmSetup2.Show()
+    End Sub
+
+    Private Sub HelpTopicsMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HelpTopicsMenuItem.Click
+        My.Forms.frmHelpMap.Show()
+    End Sub
+
+    Private Sub GettingStartedMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GettingStartedMenuItem.Click
+        My.Forms.frmSetup.Show()
+    End Sub
+
+    Private Sub AboutMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AboutMenuItem.Click
+        My.Forms.formNew.Show()
+    End Sub
+
     ''' <summary>
     ''' The origin (frmSetup's Addresses row in Data.mdb) and the FedEx credentials (ServiceSetup's
     ''' row in courierdb.accdb) that CreateRateRequest sends.

@@ -2613,6 +2613,55 @@ Partial Class rR
         Me.GroupBox2.PerformLayout()
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage1.PerformLayout()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox
+        Me.radioUPSDaily = New System.Windows.Forms.RadioButton
+        Me.radioUPSOccasional = New System.Windows.Forms.RadioButton
+        Me.radioUPSRetail = New System.Windows.Forms.RadioButton
+        Me.GroupBox11.SuspendLayout()
+        '
+        'GroupBox11
+        '
+        Me.GroupBox11.Controls.Add(Me.radioUPSDaily)
+        Me.GroupBox11.Controls.Add(Me.radioUPSOccasional)
+        Me.GroupBox11.Controls.Add(Me.radioUPSRetail)
+        Me.GroupBox11.Location = New System.Drawing.Point(12, 215)
+        Me.GroupBox11.Name = "GroupBox11"
+        Me.GroupBox11.Size = New System.Drawing.Size(300, 95)
+        Me.GroupBox11.TabIndex = 0
+        Me.GroupBox11.Text = "UPS Pickup"
+        '
+        'radioUPSDaily
+        '
+        Me.radioUPSDaily.AutoSize = True
+        Me.radioUPSDaily.Location = New System.Drawing.Point(12, 20)
+        Me.radioUPSDaily.Name = "radioUPSDaily"
+        Me.radioUPSDaily.Size = New System.Drawing.Size(150, 17)
+        Me.radioUPSDaily.TabIndex = 1
+        Me.radioUPSDaily.Text = "Daily Pickup"
+        Me.radioUPSDaily.UseVisualStyleBackColor = True
+        '
+        'radioUPSOccasional
+        '
+        Me.radioUPSOccasional.AutoSize = True
+        Me.radioUPSOccasional.Location = New System.Drawing.Point(12, 43)
+        Me.radioUPSOccasional.Name = "radioUPSOccasional"
+        Me.radioUPSOccasional.Size = New System.Drawing.Size(150, 17)
+        Me.radioUPSOccasional.TabIndex = 2
+        Me.radioUPSOccasional.Text = "Occasional Pickup"
+        Me.radioUPSOccasional.UseVisualStyleBackColor = True
+        '
+        'radioUPSRetail
+        '
+        Me.radioUPSRetail.AutoSize = True
+        Me.radioUPSRetail.Location = New System.Drawing.Point(12, 66)
+        Me.radioUPSRetail.Name = "radioUPSRetail"
+        Me.radioUPSRetail.Size = New System.Drawing.Size(150, 17)
+        Me.radioUPSRetail.TabIndex = 3
+        Me.radioUPSRetail.Text = "Retail"
+        Me.radioUPSRetail.UseVisualStyleBackColor = True
+        Me.UpsRateTab.Controls.Add(Me.GroupBox11)
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
         '
         'rR
         '

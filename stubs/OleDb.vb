@@ -73,6 +73,7 @@ Namespace Global.System.Data.OleDb
             Dim sql = Regex.Replace(CommandText, "'[^']*'|\?|@\w+", Function(m) If(m.Value.StartsWith("'"), m.Value, "@p" & Threading.Interlocked.Increment(n)))
             Dim top = Regex.Match(sql, "^\s*SELECT\s+TOP\s+(\d+)\s+", RegexOptions.IgnoreCase)
             If top.Success Then sql = "SELECT " & sql.Substring(top.Length).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
+            If Parameters.Values.Count < n Then Throw New InvalidOperationException("No value given for one or more required parameters.")
             Dim command As New SqliteCommand(sql, Connection.Sqlite)
             For i = 0 To Math.Min(n, Parameters.Values.Count) - 1
                 command.Parameters.AddWithValue("@p" & (i + 1), Parameters.Values(i))
