@@ -128,4 +128,12 @@ Module Globals
     ''' The folder the progress dialog (Dialog1) opens.
     ''' </summary>
     Friend DB_PATH As String = String.Empty
+    ''' <summary>
+    ''' The id the extension request (frmExtension) sends and checks: this machine's id.
+    ''' </summary>
+    Friend ReadOnly Property CName As String
+        Get
+            Return AppGlobals.MachineId
+        End Get
+    End Property
 End Module

@@ -26,7 +26,7 @@ Public Class frmExtension
             Dim emailENCODED As String = System.Web.HttpUtility.UrlEncode(TextBox1.Text.Trim)
 
 
-            Dim URL As String = "http://activation.example/c/extension.php?idc=" & id & "&emailid=" & emailENCODED
+            Dim URL As String = My.Settings.ExtensionUrl & "?idc=" & id & "&emailid=" & emailENCODED
             Dim objRequest As HttpWebRequest = WebRequest.Create(URL)
             Dim objResponse As HttpWebResponse = objRequest.GetResponse()
             Dim sread As Stream = objResponse.GetResponseStream()
@@ -70,7 +70,7 @@ Public Class frmExtension
 
                 Dim strDecoded As String = String.Empty
                 Try
-                    strDecoded = Encryption.StringCrypto.Cipher.DecodeString64HexDynaReverse(strResponse, Key, "AES", "<SALT>", 7, "<INIT-VECTOR>", 128)
+                    strDecoded = Crypto.Cipher.Decrypt(strResponse, Key, "<SALT>", "AES", 7, "<INIT-VECTOR>", 128)
 
 
                 Catch ex As Exception
@@ -118,7 +118,7 @@ Public Class frmExtension
 
                 My.Computer.Registry.CurrentUser.CreateSubKey("software\winpro")
 
-                Dim str As String = Encryption.StringCrypto.Cipher.EncodeString64HexDynaReverse(sdate.ToShortDateString(), Key, "AES", "<SALT>", 7, "<INIT-VECTOR>", 128)
+                Dim str As String = Crypto.Cipher.Encrypt(sdate.ToShortDateString(), Key, "<SALT>", "AES", 7, "<INIT-VECTOR>", 128)
                 My.Computer.Registry.SetValue("HKEY_CURRENT_USER\software\winpro", "wpextrevhistory", str)
                 Dim path As String = Application.StartupPath
 

@@ -137,6 +137,10 @@ Partial Public Class rR
         My.Forms.formNew.Show()
     End Sub
 
+    Private Sub DonateMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DonateMenuItem.Click
+        My.Forms.frmExtension.Show()
+    End Sub
+
     ''' <summary>
     ''' The origin (frmSetup's Addresses row in Data.mdb) and the FedEx credentials (ServiceSetup's
     ''' row in courierdb.accdb) that CreateRateRequest sends.

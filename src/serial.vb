@@ -25,7 +25,7 @@ Public Class serial
                 Try
                     ' Any decoding failure is reported as an invalid key rather than surfacing the
                     ' exception.
-                    SHORT_key = rR.ag.ah.afm(EncodedSerial, sharedCover, sharedRune, sharedGrail, sharedPotion, sharedStaff, sharedRecipe)
+                    SHORT_key = Crypto.Cipher.Decrypt(EncodedSerial, sharedCover, sharedRune, sharedGrail, sharedPotion, sharedStaff, sharedRecipe)
                 Catch
                     MessageBox.Show("Registration keyword is invalid.")
                     Exit Sub
@@ -54,18 +54,18 @@ Public Class serial
                     Exit Sub
                 End Try
 
-                ' The key is accepted when the whole value matches c.aj or when any two of the
+                ' The key is accepted when the whole value matches AppGlobals.MachineId or when any two of the
                 ' three groups match.
-                If LongTime = c.aj Then
+                If LongTime = AppGlobals.MachineId Then
 
                 Else
-                    If LongTime.Substring(0, 4) = c.aj.Substring(0, 4) And LongTime.Substring(5, 4) = c.aj.Substring(5, 4) Then
+                    If LongTime.Substring(0, 4) = AppGlobals.MachineId.Substring(0, 4) And LongTime.Substring(5, 4) = AppGlobals.MachineId.Substring(5, 4) Then
 
                     Else
-                        If LongTime.Substring(0, 4) = c.aj.Substring(0, 4) And LongTime.Substring(10, 4) = c.aj.Substring(10, 4) Then
+                        If LongTime.Substring(0, 4) = AppGlobals.MachineId.Substring(0, 4) And LongTime.Substring(10, 4) = AppGlobals.MachineId.Substring(10, 4) Then
 
                         Else
-                            If LongTime.Substring(5, 4) = c.aj.Substring(5, 4) And LongTime.Substring(10, 4) = c.aj.Substring(10, 4) Then
+                            If LongTime.Substring(5, 4) = AppGlobals.MachineId.Substring(5, 4) And LongTime.Substring(10, 4) = AppGlobals.MachineId.Substring(10, 4) Then
 
                             Else
                                 MessageBox.Show("Registration keyword is invalid")
@@ -78,7 +78,7 @@ Public Class serial
                 My.Computer.Registry.CurrentUser.CreateSubKey(l.dw(-364682845))
                 ' The stored value is the short date re-encoded with the same parameters used for
                 ' decoding.
-                Dim AllThings As String = rR.ag.ah.afl(DateFoundBoy.ToShortDateString, sharedCover, sharedRune, sharedGrail, sharedPotion, sharedStaff, sharedRecipe)
+                Dim AllThings As String = Crypto.Cipher.Encrypt(DateFoundBoy.ToShortDateString, sharedCover, sharedRune, sharedGrail, sharedPotion, sharedStaff, sharedRecipe)
                 My.Computer.Registry.SetValue(l.dw(-364682835), l.dw(-364682871), AllThings)
 
                 Dim AppPath As String = Application.StartupPath

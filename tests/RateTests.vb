@@ -1,7 +1,7 @@
 Imports ElnoLin.FedExWebReference
 
+<Collection("StandIn")>
 Public Class RateTests
-    Implements IClassFixture(Of StandIn)
 
     Private Shared Function Charges(window As rR, ParamArray names As String()) As Decimal()
         Return names.Select(Function(n) CDec(StandIn.Field(window, n))).ToArray()

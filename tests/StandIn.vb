@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Starts the web-service stand-in (stubs/Services) in this process on the port that the program's
-''' settings point at, and stops it when the test class is done.
+''' settings point at, once for every test class of the "StandIn" collection, and stops it after them.
 ''' </summary>
 Public Class StandIn
     Implements IDisposable
@@ -22,4 +22,9 @@ Public Class StandIn
     Public Shared Function Field(screen As Object, name As String) As Object
         Return screen.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(screen)
     End Function
+End Class
+
+<CollectionDefinition("StandIn")>
+Public Class StandInCollection
+    Implements ICollectionFixture(Of StandIn)
 End Class

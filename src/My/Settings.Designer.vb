@@ -53,6 +53,24 @@ Namespace My
                 Return CType(Me("ElnoLin_FedExWebReference_RateService"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://activation.example/c/extension.php")>  _
+        Public ReadOnly Property ExtensionUrl() As String
+            Get
+                Return CType(Me("ExtensionUrl"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://registration.example/register1.php")>  _
+        Public ReadOnly Property RegistrationUrl() As String
+            Get
+                Return CType(Me("RegistrationUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

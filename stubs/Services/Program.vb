@@ -7,6 +7,11 @@ Imports System.Text
 
 Public Module Program
 
+    ''' <summary>
+    ''' Every request answered, as its path and query, in the order they came.
+    ''' </summary>
+    Public ReadOnly Requests As New List(Of String)
+
     Public Sub Main(args As String())
         Dim server = Start(Integer.Parse(args(0)))
         Console.WriteLine("Listening on " & server.Prefixes.First())
@@ -37,11 +42,20 @@ Public Module Program
             Using reader As New StreamReader(context.Request.InputStream, Encoding.UTF8)
                 body = reader.ReadToEnd()
             End Using
+            SyncLock Requests
+                Requests.Add(context.Request.Url.PathAndQuery)
+            End SyncLock
             Dim answer As String
             Dim contentType = "text/xml; charset=utf-8"
             Select Case context.Request.Url.AbsolutePath.ToLowerInvariant()
                 Case "/fedex/rate"
                     answer = FedExRate.Answer(body)
+                Case "/c/extension.php"
+                    contentType = "text/plain"
+                    answer = Sites.Extension(context.Request.QueryString)
+                Case "/register1.php"
+                    contentType = "text/html"
+                    answer = Sites.Registration(context.Request.QueryString)
                 Case Else
                     context.Response.StatusCode = 404
                     answer = String.Empty
