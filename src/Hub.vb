@@ -14,7 +14,7 @@ Partial Public Class Hub
 
 
 
-   Private Sub chkCOD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chkCOD_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCOD.CheckedChanged
       ' Only a newly checked COD box clears the transportation-charges box. Unchecking COD changes
       ' nothing else.
       If chkCOD.Checked = True Then
@@ -28,7 +28,7 @@ Partial Public Class Hub
    ''' only when its box becomes checked, so clearing them here does not call back into this
    ''' handler.
    ''' </summary>
-   Private Sub chkC_dltransportationcharges_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chkC_dltransportationcharges_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkC_dltransportationcharges.CheckedChanged
       If chkC_dltransportationcharges.Checked = True Then
          chkCOD.Checked = False
          chk_LabelBypassW_Rightjustify.Checked = False
@@ -52,6 +52,11 @@ Partial Public Class Hub
       As AddressValidationRequest
 
       Dim request As New AddressValidationRequest()
+      Dim stored = ServiceSetup.StoredFedex()
+      sFedexAPI = stored(0)
+      sFedexAPIPassword = stored(1)
+      sFedexAccountNumber = stored(2)
+      sFedexMeterNumber = stored(3)
 
       request.WebAuthenticationDetail = New WebAuthenticationDetail()
       request.WebAuthenticationDetail.UserCredential = New WebAuthenticationCredential()
@@ -156,7 +161,7 @@ Partial Public Class Hub
 #Region "Event Handlers"
 
 
-   Private Sub btn_BrowsePaperWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btn_BrowsePaperWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_BrowsePaperWeb.Click
       Dim dresult As New DialogResult
       dresult = FolderBrowserPrintPaperWeb.ShowDialog()
       ' Cancelling the dialog keeps the previous print location.
@@ -167,7 +172,7 @@ Partial Public Class Hub
 
 
 
-   Private Sub btn_AutoW_lrbCent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btn_AutoW_lrbCent_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_AutoW_lrbCent.Click
    End Sub
 
 
@@ -175,14 +180,14 @@ Partial Public Class Hub
    ''' This and the handlers below enforce one rule: a print or option box and the
    ''' transportation-charges box are never ticked together. Unchecking has no side effect.
    ''' </summary>
-   Private Sub chk_LabelBypassW_Rightjustify_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chk_LabelBypassW_Rightjustify_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_LabelBypassW_Rightjustify.CheckedChanged
       If chk_LabelBypassW_Rightjustify.Checked = True Then
          chkC_dltransportationcharges.Checked = False
       End If
    End Sub
 
 
-   Private Sub chk_sortedBypassW_leftcMarkInline_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chk_sortedBypassW_leftcMarkInline_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_sortedBypassW_LeftcPostalMarkHanging.CheckedChanged
       If chk_sortedBypassW_LeftcPostalMarkHanging.Checked = True Then
          chkC_dltransportationcharges.Checked = False
       End If
@@ -190,14 +195,14 @@ Partial Public Class Hub
    End Sub
 
 
-   Private Sub chk_sortedBypassW_Bold_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chk_sortedBypassW_Bold_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chk_sortedBypassW_Bold.CheckedChanged
       If chk_sortedBypassW_Bold.Checked = True Then
          chkC_dltransportationcharges.Checked = False
       End If
    End Sub
 
 
-   Private Sub chkCOL30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chkCOL30_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCOL30.CheckedChanged
       If chkCOL30.Checked = True Then
          chkC_dltransportationcharges.Checked = False
       End If
@@ -205,34 +210,34 @@ Partial Public Class Hub
    End Sub
 
 
-   Private Sub chkOption1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chkOption1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOption1.CheckedChanged
       If chkOption1.Checked = True Then
          chkC_dltransportationcharges.Checked = False
       End If
    End Sub
 
 
-   Private Sub chkOption2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chkOption2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOption2.CheckedChanged
       If chkOption2.Checked = True Then
          chkC_dltransportationcharges.Checked = False
       End If
    End Sub
 
 
-   Private Sub chkOption3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub chkOption3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkOption3.CheckedChanged
       If chkOption3.Checked = True Then
          chkC_dltransportationcharges.Checked = False
       End If
    End Sub
 
 
-   Private Sub btnAction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btnAction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAction.Click
    End Sub
 
 #End Region
 
 #Region "Properties"
-   Private Sub btnFedexTesting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub btnFedexTesting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFedexTesting.Click
       ' Opens the test tool non-modally, so this form stays usable.
       frmFedexTestTool.Show()
    End Sub

@@ -28,3 +28,7 @@ End Class
 Public Class frmEditResponse
     Inherits Form
 End Class
+
+Public Class frmFedexTestTool
+    Inherits Form
+End Class

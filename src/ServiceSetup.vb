@@ -192,4 +192,15 @@ Public Class ServiceSetup
         End Try
 
     End Sub
+    ''' <summary>
+    ''' The stored FedEx key, password, account and meter, for the screens that call FedEx.
+    ''' </summary>
+    Friend Shared Function StoredFedex() As String()
+        Using db As New OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Application.StartupPath & "\courierdb.accdb;")
+            db.Open()
+            Dim reader As OleDbDataReader = New OleDbCommand("SELECT FedexAuthorization, FedexPassword, FedexAccount, FedexMeter FROM ServiceSetup", db).ExecuteReader(CommandBehavior.SingleRow)
+            reader.Read()
+            Return {reader("FedexAuthorization").ToString(), reader("FedexPassword").ToString(), reader("FedexAccount").ToString(), reader("FedexMeter").ToString()}
+        End Using
+    End Function
 End Class

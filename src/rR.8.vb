@@ -157,16 +157,11 @@ Partial Public Class rR
                 localCountry = dr("Country").ToString()
             End If
         End Using
-        Using db As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & Application.StartupPath & "\courierdb.accdb;")
-            db.Open()
-            Dim dr = New OleDb.OleDbCommand("SELECT FedexAuthorization, FedexPassword, FedexAccount, FedexMeter FROM ServiceSetup", db).ExecuteReader(CommandBehavior.SingleRow)
-            If dr.Read() Then
-                upsAccountNumber = dr("FedexAuthorization").ToString()
-                upsPackagingType = dr("FedexPassword").ToString()
-                localAccountNumber = dr("FedexAccount").ToString()
-                localMeterNumber = dr("FedexMeter").ToString()
-            End If
-        End Using
+        Dim stored = ServiceSetup.StoredFedex()
+        upsAccountNumber = stored(0)
+        upsPackagingType = stored(1)
+        localAccountNumber = stored(2)
+        localMeterNumber = stored(3)
     End Sub
 
 End Class

@@ -56,6 +56,16 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://ws.fedex.com:443/web-services")>  _
+        Public ReadOnly Property ElnoLin_FedexAddress_AddressValidationService() As String
+            Get
+                Return CType(Me("ElnoLin_FedexAddress_AddressValidationService"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://activation.example/c/extension.php")>  _
         Public ReadOnly Property ExtensionUrl() As String
             Get
