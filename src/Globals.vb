@@ -136,4 +136,10 @@ Module Globals
             Return AppGlobals.MachineId
         End Get
     End Property
+    ''' <summary>
+    ''' The two halves of the UPS accounts' connection string (upsAccessLic), around the start-up
+    ''' path: UPSTable and UPSNewTable are in codb030.mdb.
+    ''' </summary>
+    Friend metroCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
+    Friend metroConEnd As String = "\codb030.mdb"
 End Module

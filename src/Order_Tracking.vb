@@ -56,7 +56,7 @@ Partial Public Class Order_Tracking
     ''' the shipment number. It copies one address set into Booking as the pickup, runs the
     ''' validation chain, and starts the background update.
     ''' </summary>
-    Private Sub Label218_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Label218_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label218.Click
         Dim selectcmd As OleDbCommand
         Dim selectQueryTxt As String
         Dim reader As OleDbDataReader
@@ -401,7 +401,14 @@ Partial Public Class Order_Tracking
             End If
             ' The progress window is shown whether the worker started, was already busy, or failed
             ' to start.
-            Progress_Form.Show()
+            Dialog1.Show()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The consignment number is read as typed, without surrounding spaces and in capitals.
+    ''' </summary>
+    Private Sub get_cnno()
+        TB_cnno.Text = TB_cnno.Text.Trim().ToUpper()
     End Sub
 End Class

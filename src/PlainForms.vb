@@ -32,3 +32,34 @@ End Class
 Public Class frmFedexTestTool
     Inherits Form
 End Class
+
+Public Class FrmCustomerLisenceInfo
+    Inherits Form
+End Class
+
+Public Class FrmSetupLisenceInfo
+    Inherits Form
+End Class
+
+Public Class FrmExeLisenceInfo
+    Inherits Form
+End Class
+
+''' <summary>
+''' Hands out the three licence-info screens that the UPS account screen opens as it closes.
+''' </summary>
+Public Class Core
+    Public Shared ReadOnly Property Instance As New Core
+
+    Public Function FrmCustomerLisenceInfo() As Form
+        Return New FrmCustomerLisenceInfo()
+    End Function
+
+    Public Function FrmSetupLisenceInfo() As Form
+        Return New FrmSetupLisenceInfo()
+    End Function
+
+    Public Function FrmExeLisenceInfo() As Form
+        Return New FrmExeLisenceInfo()
+    End Function
+End Class

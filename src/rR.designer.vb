@@ -2662,6 +2662,28 @@ Partial Class rR
         Me.UpsRateTab.Controls.Add(Me.GroupBox11)
         Me.GroupBox11.ResumeLayout(False)
         Me.GroupBox11.PerformLayout()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox
+        Me.ComboUPSAcct = New System.Windows.Forms.ComboBox
+        Me.GroupBox12.SuspendLayout()
+        '
+        'GroupBox12
+        '
+        Me.GroupBox12.Controls.Add(Me.ComboUPSAcct)
+        Me.GroupBox12.Location = New System.Drawing.Point(12, 318)
+        Me.GroupBox12.Name = "GroupBox12"
+        Me.GroupBox12.Size = New System.Drawing.Size(300, 55)
+        Me.GroupBox12.TabIndex = 0
+        Me.GroupBox12.Text = "UPS Account"
+        '
+        'ComboUPSAcct
+        '
+        Me.ComboUPSAcct.Location = New System.Drawing.Point(12, 20)
+        Me.ComboUPSAcct.Name = "ComboUPSAcct"
+        Me.ComboUPSAcct.Size = New System.Drawing.Size(270, 21)
+        Me.ComboUPSAcct.TabIndex = 1
+        Me.UpsRateTab.Controls.Add(Me.GroupBox12)
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
         '
         'rR
         '

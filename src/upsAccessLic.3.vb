@@ -41,33 +41,33 @@ Partial Public Class upsAccessLic
                     ' a numeric column shows as its plain string form. A column name the row does
                     ' not have throws here and lands in the Catch.
                     If IsDBNull(rdr("CustomerNumberQV")) Then
-                        txtCustomer.Text = String.Empty
+                        txt_shipperNumber.Text = String.Empty
                     Else
-                        txtCustomer.Text = rdr("CustomerNumberQV").ToString
+                        txt_shipperNumber.Text = rdr("CustomerNumberQV").ToString
                     End If
 
                     If IsDBNull(rdr("SecurityCodeQV")) Then
-                        txtSecurity.Text = String.Empty
+                        txt_accessKey.Text = String.Empty
                     Else
-                        txtSecurity.Text = rdr("SecurityCodeQV").ToString
+                        txt_accessKey.Text = rdr("SecurityCodeQV").ToString
                     End If
 
                     If IsDBNull(rdr("accesslicencenumberQV")) Then
-                        txtAccess.Text = String.Empty
+                        txt_accessLicNum.Text = String.Empty
                     Else
-                        txtAccess.Text = rdr("accesslicencenumberQV").ToString
+                        txt_accessLicNum.Text = rdr("accesslicencenumberQV").ToString
                     End If
 
                     If IsDBNull(rdr("UserIDQV")) Then
-                        txtUser.Text = String.Empty
+                        txt_userID.Text = String.Empty
                     Else
-                        txtUser.Text = rdr("UserIDQV").ToString
+                        txt_userID.Text = rdr("UserIDQV").ToString
                     End If
 
                     If IsDBNull(rdr("PasswordQV")) Then
-                        txtPassword.Text = String.Empty
+                        txt_password.Text = String.Empty
                     Else
-                        txtPassword.Text = rdr("PasswordQV").ToString
+                        txt_password.Text = rdr("PasswordQV").ToString
                     End If
 
                     ' Cleared even though a row was found. This branch reads no ConfirmPasswordQV,
@@ -77,7 +77,7 @@ Partial Public Class upsAccessLic
                     ' The company name comes from c.Sender, not from the row, upper-cased and
                     ' trimmed: "  abc ltd " becomes "ABC LTD". It is set only when a matching row
                     ' exists.
-                    txtCompanyName.Text = c.Sender.ToUpper.Trim
+                    txt_description.Text = c.Sender.ToUpper.Trim
 
                     If IsDBNull(rdr("Address1QV")) Then
                         txtAddress1.Text = String.Empty
@@ -92,15 +92,15 @@ Partial Public Class upsAccessLic
                     End If
 
                     If IsDBNull(rdr("CityQV")) Then
-                        txtCity.Text = String.Empty
+                        txt_city.Text = String.Empty
                     Else
-                        txtCity.Text = rdr("CityQV").ToString
+                        txt_city.Text = rdr("CityQV").ToString
                     End If
 
                     If IsDBNull(rdr("ProvinceQV")) Then
-                        txtState.Text = String.Empty
+                        txt_stateProv.Text = String.Empty
                     Else
-                        txtState.Text = rdr("ProvinceQV").ToString
+                        txt_stateProv.Text = rdr("ProvinceQV").ToString
                     End If
 
                     ' A null CountryQV leaves the combo selection untouched. Unlike an empty
@@ -112,7 +112,7 @@ Partial Public Class upsAccessLic
                         ' Each line is a separate If, not an ElseIf, so every comparison runs even
                         ' after a match. The stored names on the left are distinct, so at most one
                         ' target is chosen. Each right-hand string must equal an item already in
-                        ' bxcountryCodes, because SelectedItem can only select an entry that is in
+                        ' cbo_stateProv, because SelectedItem can only select an entry that is in
                         ' the combo's Items. The same list is repeated in the UPSNewTable branch.
                         ' A country added or renamed here must be changed there and in the combo's
                         ' items too.
@@ -373,7 +373,7 @@ Partial Public Class upsAccessLic
                 ' Runs on success and failure alike, including when Open never succeeded.
                 con.Close()
             End Try
-        ElseIf form1.CompanyComboBox.Items.Count = 0 Then
+        ElseIf rR.ComboUPSAcct.Items.Count = 0 Then
             Dim strAppPath As String = Application.StartupPath
             Dim con As New OleDb.OleDbConnection()
             Try
@@ -391,33 +391,33 @@ Partial Public Class upsAccessLic
                 Dim rdr As OleDb.OleDbDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
                 If rdr.Read() Then
                     If IsDBNull(rdr("CustomerNumberQV")) Then
-                        txtCustomer.Text = String.Empty
+                        txt_shipperNumber.Text = String.Empty
                     Else
-                        txtCustomer.Text = rdr("CustomerNumberQV").ToString
+                        txt_shipperNumber.Text = rdr("CustomerNumberQV").ToString
                     End If
 
                     If IsDBNull(rdr("SecurityCodeQV")) Then
-                        txtSecurity.Text = String.Empty
+                        txt_accessKey.Text = String.Empty
                     Else
-                        txtSecurity.Text = rdr("SecurityCodeQV").ToString
+                        txt_accessKey.Text = rdr("SecurityCodeQV").ToString
                     End If
 
                     If IsDBNull(rdr("accesslicencenumberQV")) Then
-                        txtAccess.Text = String.Empty
+                        txt_accessLicNum.Text = String.Empty
                     Else
-                        txtAccess.Text = rdr("accesslicencenumberQV").ToString
+                        txt_accessLicNum.Text = rdr("accesslicencenumberQV").ToString
                     End If
 
                     If IsDBNull(rdr("UserIDQV")) Then
-                        txtUser.Text = String.Empty
+                        txt_userID.Text = String.Empty
                     Else
-                        txtUser.Text = rdr("UserIDQV").ToString
+                        txt_userID.Text = rdr("UserIDQV").ToString
                     End If
 
                     If IsDBNull(rdr("PasswordQV")) Then
-                        txtPassword.Text = String.Empty
+                        txt_password.Text = String.Empty
                     Else
-                        txtPassword.Text = rdr("PasswordQV").ToString
+                        txt_password.Text = rdr("PasswordQV").ToString
                     End If
 
                     ' Only this branch loads a stored confirmation value; the first branch always
@@ -430,7 +430,7 @@ Partial Public Class upsAccessLic
 
                     ' Cleared even when a row is found. The first branch fills this box from
                     ' c.Sender instead.
-                    txtCompanyName.Text = String.Empty
+                    txt_description.Text = String.Empty
 
                     If IsDBNull(rdr("Address1QV")) Then
                         txtAddress1.Text = String.Empty
@@ -445,15 +445,15 @@ Partial Public Class upsAccessLic
                     End If
 
                     If IsDBNull(rdr("CityQV")) Then
-                        txtCity.Text = String.Empty
+                        txt_city.Text = String.Empty
                     Else
-                        txtCity.Text = rdr("CityQV").ToString
+                        txt_city.Text = rdr("CityQV").ToString
                     End If
 
                     If IsDBNull(rdr("ProvinceQV")) Then
-                        txtState.Text = String.Empty
+                        txt_stateProv.Text = String.Empty
                     Else
-                        txtState.Text = rdr("ProvinceQV").ToString
+                        txt_stateProv.Text = rdr("ProvinceQV").ToString
                     End If
 
                     ' A null CountryQV skips this whole block, including the label change and the
@@ -703,7 +703,7 @@ Partial Public Class upsAccessLic
                         ' they had.
                         If c.Country = "United States (US)" Then
                             lblPostal.Text = "Postal Code"
-                            lblState.Text = "State/Province/Region"
+                            lbl_stateProv.Text = "State/Province/Region"
                         End If
                         ' This runs after the country lookup and the blank check. Whenever a
                         ' UPSNewTable row has a non-null CountryQV, the combo therefore ends on
@@ -727,9 +727,9 @@ Partial Public Class upsAccessLic
             ' current text.
             If c.Country = "United States (US)" Then
                 lblPostal.Text = "Postal Code"
-                lblState.Text = "State/Province/Region"
+                lbl_stateProv.Text = "State/Province/Region"
             End If
-            ' If c.Country is not one of bxcountryCodes' items, the selection does not move to it.
+            ' If c.Country is not one of cbo_stateProv' items, the selection does not move to it.
             bxcountryCodes.SelectedItem = c.Country
         End If
     End Sub

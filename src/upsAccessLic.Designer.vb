@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class upsAccessLic
     Inherits System.Windows.Forms.Form
 
@@ -5,7 +6,7 @@ Partial Class upsAccessLic
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent() Handles Me.FormClosing
+    Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(upsAccessLic))
         Me.cmd_Save = New System.Windows.Forms.Button
         Me.cmd_Cancel = New System.Windows.Forms.Button
@@ -41,6 +42,10 @@ Partial Class upsAccessLic
         Me.txt_phone = New System.Windows.Forms.TextBox
         Me.lbl_accountTip = New System.Windows.Forms.Label
         CType(Me.pic_Warning, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.txtAddress1 = New System.Windows.Forms.TextBox
+        Me.txtAddress2 = New System.Windows.Forms.TextBox
+        Me.txtConfirmPassword = New System.Windows.Forms.TextBox
+        Me.lblPostal = New System.Windows.Forms.Label
         Me.SuspendLayout()
         '
         'cmd_Save
@@ -327,6 +332,35 @@ Partial Class upsAccessLic
         Me.lbl_accountTip.TabIndex = 74
         Me.lbl_accountTip.Text = "Phone:"
         '
+        'txtAddress1
+        '
+        Me.txtAddress1.Location = New System.Drawing.Point(119, 296)
+        Me.txtAddress1.Name = "txtAddress1"
+        Me.txtAddress1.Size = New System.Drawing.Size(167, 20)
+        Me.Controls.Add(Me.txtAddress1)
+        '
+        'txtAddress2
+        '
+        Me.txtAddress2.Location = New System.Drawing.Point(290, 296)
+        Me.txtAddress2.Name = "txtAddress2"
+        Me.txtAddress2.Size = New System.Drawing.Size(167, 20)
+        Me.Controls.Add(Me.txtAddress2)
+        '
+        'txtConfirmPassword
+        '
+        Me.txtConfirmPassword.Location = New System.Drawing.Point(317, 221)
+        Me.txtConfirmPassword.Name = "txtConfirmPassword"
+        Me.txtConfirmPassword.Size = New System.Drawing.Size(140, 20)
+        Me.Controls.Add(Me.txtConfirmPassword)
+        '
+        'lblPostal
+        '
+        Me.lblPostal.AutoSize = True
+        Me.lblPostal.Location = New System.Drawing.Point(265, 145)
+        Me.lblPostal.Name = "lblPostal"
+        Me.lblPostal.Size = New System.Drawing.Size(0, 13)
+        Me.Controls.Add(Me.lblPostal)
+        '
         'upsAccessLic
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -377,4 +411,41 @@ Partial Class upsAccessLic
 
     End Sub
 
+    Friend WithEvents cmd_Save As System.Windows.Forms.Button
+    Friend WithEvents cmd_Cancel As System.Windows.Forms.Button
+    Friend WithEvents cmd_Reset As System.Windows.Forms.Button
+    Friend WithEvents lbl_AddUPSAcctHint As System.Windows.Forms.Label
+    Friend WithEvents pic_Warning As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_accountDesc As System.Windows.Forms.Label
+    Friend WithEvents txt_description As System.Windows.Forms.TextBox
+    Friend WithEvents txt_shipperNumber As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_shipperNum As System.Windows.Forms.Label
+    Friend WithEvents txt_userID As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_userID As System.Windows.Forms.Label
+    Friend WithEvents txt_accessKey As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_accessKey As System.Windows.Forms.Label
+    Friend WithEvents txt_password As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_webserviceLogin As System.Windows.Forms.Label
+    Friend WithEvents txt_accessLicNum As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_accessLic As System.Windows.Forms.Label
+    Friend WithEvents txt_stateProv As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_stateProv As System.Windows.Forms.Label
+    Friend WithEvents cbo_stateProv As System.Windows.Forms.ComboBox
+    Friend WithEvents lbl_country As System.Windows.Forms.Label
+    Friend WithEvents txt_country As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_city As System.Windows.Forms.Label
+    Friend WithEvents txt_city As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_line3 As System.Windows.Forms.Label
+    Friend WithEvents txt_line3 As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_line2 As System.Windows.Forms.Label
+    Friend WithEvents lbl_line1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_pickupAddr As System.Windows.Forms.Label
+    Friend WithEvents lbl_phone As System.Windows.Forms.Label
+    Friend WithEvents lbl_botOR As System.Windows.Forms.Label
+    Friend WithEvents txt_phone As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_accountTip As System.Windows.Forms.Label
+    Friend WithEvents txtAddress1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtAddress2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtConfirmPassword As System.Windows.Forms.TextBox
+    Friend WithEvents lblPostal As System.Windows.Forms.Label
 End Class

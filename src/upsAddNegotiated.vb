@@ -54,7 +54,7 @@ Public Class upsAddNegotiated
     ''' </summary>
     Private Sub formclose(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If added = True Then
-            upsInternetShipping.Show()
+            upsValidation.Show()
         End If
     End Sub
 

@@ -21,7 +21,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Sub Open()
-            Dim source = Regex.Match(ConnectionString, "Data Source\s*=\s*'?([^';]*)", RegexOptions.IgnoreCase).Groups(1).Value.Trim().Replace("\", "/")
+            Dim found = Regex.Match(ConnectionString, "Data Source\s*=\s*'?([^';]*)", RegexOptions.IgnoreCase)
+            If Not found.Success Then Throw New ArgumentException("Format of the initialization string does not conform to specification starting at index 0.")
+            Dim source = found.Groups(1).Value.Trim().Replace("\", "/")
             Dim isNew = Not IO.File.Exists(source)
             If isNew AndAlso Not IO.File.Exists(source & ".sql") Then
                 Throw New IO.FileNotFoundException("Could not find file '" & source & "'.", source)

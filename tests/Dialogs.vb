@@ -35,4 +35,23 @@ Module Dialogs
     Sub Remove(fileName As String)
         IO.File.Delete(IO.Path.Combine(Application.StartupPath, fileName))
     End Sub
+
+    ''' <summary>
+    ''' Runs one statement on a database file beside the program, through the program's own OleDb
+    ''' (late bound: the framework's OleDb types have the same names).
+    ''' </summary>
+    Sub Execute(fileName As String, statement As String, ParamArray values As Object())
+        Dim program = GetType(rR).Assembly
+        Dim db As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(Application.StartupPath, fileName))
+        db.Open()
+        Try
+            Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), statement, db)
+            For Each value In values
+                command.Parameters.AddWithValue("?", value)
+            Next
+            command.ExecuteNonQuery()
+        Finally
+            db.Close()
+        End Try
+    End Sub
 End Module
