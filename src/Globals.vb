@@ -142,4 +142,22 @@ Module Globals
     ''' </summary>
     Friend metroCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source="
     Friend metroConEnd As String = "\codb030.mdb"
+    ''' <summary>
+    ''' The customer the UPS registration (upsValidation) sends, and its outcome.
+    ''' </summary>
+    Friend customerName As String = String.Empty
+    Friend customerPosition As String = String.Empty
+    Friend customerEmail As String = String.Empty
+    Friend customerAddress As String = String.Empty
+    Friend customerSuburb As String = String.Empty
+    Friend customerState As String = String.Empty
+    Friend customerPostcode As String = String.Empty
+    Friend customerPhone As String = String.Empty
+    Friend CountryCode As String = String.Empty
+    Friend accountExistsError As Boolean
+    ''' <summary>
+    ''' An existing UPS account manager's login; while it is empty the registration adds a user.
+    ''' </summary>
+    Friend existingAcctUsername As String = String.Empty
+    Friend existingAcctPassword As String = String.Empty
 End Module

@@ -10,4 +10,11 @@ Public Class Main
     ''' Copies monitored, shown on the splash screen.
     ''' </summary>
     Public Shared cCount As Integer = 0
+    Public Shared ReadOnly Property Instance As New Main
+    ''' <summary>
+    ''' The sign-out screen and the desktop, which the UPS registration screen brings forward as it
+    ''' closes.
+    ''' </summary>
+    Public ReadOnly Property SAOut As New SAOut
+    Public ReadOnly Property SADesktop As New SADesktop
 End Class

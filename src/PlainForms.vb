@@ -63,3 +63,15 @@ Public Class Core
         Return New FrmExeLisenceInfo()
     End Function
 End Class
+
+Public Class SAOut
+    Inherits Form
+End Class
+
+Public Class SADesktop
+    Inherits Form
+End Class
+
+Public Class AlwaysOnTop
+    Inherits Form
+End Class

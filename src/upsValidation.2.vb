@@ -8,10 +8,9 @@ Partial Public Class upsValidation
     Private exitTime As Boolean
 
     ''' <summary>
-    ''' This handler is listed for both FormClosing and Load, so it also runs when the window opens,
-    ''' not only when it closes.
+    ''' Runs as the window closes.
     ''' </summary>
-    Private Sub upsValidation_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing, MyBase.Load
+    Private Sub upsValidation_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If exitTime Then
             Main.Instance.SAOut.Show()
         Else

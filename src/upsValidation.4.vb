@@ -17,7 +17,7 @@ Partial Public Class upsValidation
     ''' flag decides at the very end whether the form closes, and the branches set and clear it
     ''' along the way.
     ''' </summary>
-    Private Sub BeginValintBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BeginValintBTN_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         'Gets the country code for the selected country
         If CountryTXTBox.Text.Trim = "Australia" Then
             CountryCode = "AU"
@@ -503,11 +503,11 @@ Partial Public Class upsValidation
                         Else
                             ' The uppercased account number becomes a choice in the UPS username
                             ' list.
-                            RegistrationData.THIS.pnlUpsConf.upsAccountUsername.Items.Add(AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                            rR.ComboUPSAcct.Items.Add(AccountNoTXTBox.Text.Trim.ToString.ToUpper)
                             ' Selects the first entry in the list, which is the entry just added
                             ' only when the list was empty before. The Add above guarantees that
                             ' Items(0) exists.
-                            RegistrationData.THIS.pnlUpsConf.upsAccountUsername.SelectedItem = RegistrationData.THIS.pnlUpsConf.upsAccountUsername.Items(0)
+                            rR.ComboUPSAcct.SelectedItem = rR.ComboUPSAcct.Items(0)
                             'Get the applicaiton path
                             Dim path11 As String = Application.StartupPath
                             ' Same pattern as the other branch: created empty so the Finally can

@@ -89,8 +89,14 @@ Namespace Global.System.Data.OleDb
             End Using
         End Function
 
+        ' The rows are read at once and the SQLite statement is finished, so that, as with Jet, a
+        ' reader left open does not keep other connections from writing.
         Public Function ExecuteReader(Optional behavior As CommandBehavior = CommandBehavior.Default) As OleDbDataReader
-            Return New OleDbDataReader(Prepared().ExecuteReader(behavior))
+            Dim rows As New DataTable
+            Using command = Prepared(), reader = command.ExecuteReader(behavior)
+                rows.Load(reader)
+            End Using
+            Return New OleDbDataReader(rows)
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -100,28 +106,28 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbDataReader
         Implements IDisposable
 
-        Private ReadOnly reader As SqliteDataReader
+        Private ReadOnly rows As DataTable
+        Private position As Integer = -1
 
-        Friend Sub New(reader As SqliteDataReader)
-            Me.reader = reader
+        Friend Sub New(rows As DataTable)
+            Me.rows = rows
         End Sub
 
         Public Function Read() As Boolean
-            Return reader.Read()
+            position += 1
+            Return position < rows.Rows.Count
         End Function
 
         Default Public ReadOnly Property Item(name As String) As Object
             Get
-                Return reader(name)
+                Return rows.Rows(position)(name)
             End Get
         End Property
 
         Public Sub Close()
-            reader.Close()
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
-            Close()
         End Sub
     End Class
 

@@ -54,4 +54,23 @@ Module Dialogs
             db.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' One column of the first row a query returns, or Nothing when it returns no row.
+    ''' </summary>
+    Function Read(fileName As String, statement As String, column As String, ParamArray values As Object()) As Object
+        Dim program = GetType(rR).Assembly
+        Dim db As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(Application.StartupPath, fileName))
+        db.Open()
+        Try
+            Dim command As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbCommand"), statement, db)
+            For Each value In values
+                command.Parameters.AddWithValue("?", value)
+            Next
+            Dim reader As Object = command.ExecuteReader()
+            Return If(reader.Read(), reader(column), Nothing)
+        Finally
+            db.Close()
+        End Try
+    End Function
 End Module

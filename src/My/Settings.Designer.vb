@@ -66,6 +66,16 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://onlinetools.ups.com/webservices/Registration")>  _
+        Public ReadOnly Property ElnoLin_RegistrationWSSample2_RegisterMgrAcctService() As String
+            Get
+                Return CType(Me("ElnoLin_RegistrationWSSample2_RegisterMgrAcctService"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("http://activation.example/c/extension.php")>  _
         Public ReadOnly Property ExtensionUrl() As String
             Get

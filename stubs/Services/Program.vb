@@ -47,19 +47,30 @@ Public Module Program
             End SyncLock
             Dim answer As String
             Dim contentType = "text/xml; charset=utf-8"
-            Select Case context.Request.Url.AbsolutePath.ToLowerInvariant()
-                Case "/fedex/rate"
-                    answer = FedExRate.Answer(body)
-                Case "/c/extension.php"
-                    contentType = "text/plain"
-                    answer = Sites.Extension(context.Request.QueryString)
-                Case "/register1.php"
-                    contentType = "text/html"
-                    answer = Sites.Registration(context.Request.QueryString)
-                Case Else
-                    context.Response.StatusCode = 404
-                    answer = String.Empty
-            End Select
+            Dim fault As Boolean
+            Try
+                Select Case context.Request.Url.AbsolutePath.ToLowerInvariant()
+                    Case "/fedex/rate"
+                        answer = FedExRate.Answer(body)
+                    Case "/ups/registration"
+                        answer = UpsRegistration.Answer(body, fault)
+                        If fault Then context.Response.StatusCode = 500
+                    Case "/c/extension.php"
+                        contentType = "text/plain"
+                        answer = Sites.Extension(context.Request.QueryString)
+                    Case "/register1.php"
+                        contentType = "text/html"
+                        answer = Sites.Registration(context.Request.QueryString)
+                    Case Else
+                        context.Response.StatusCode = 404
+                        answer = String.Empty
+                End Select
+            Catch ex As Exception
+                ' A request the stand-in cannot read is answered with the reason.
+                context.Response.StatusCode = 500
+                contentType = "text/plain"
+                answer = ex.Message
+            End Try
             Dim bytes = Encoding.UTF8.GetBytes(answer)
             context.Response.ContentType = contentType
             context.Response.ContentLength64 = bytes.Length
@@ -73,7 +84,7 @@ Public Module Program
     ''' </summary>
     Public Function Envelope(body As XElement) As String
         Dim soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
-        Return New XDocument(New XElement(soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", soap.NamespaceName), New XElement(soap + "Body", body))).ToString()
+        Return New XDocument(New XElement(soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", soap.NamespaceName), New XElement(soap + "Body", body))).ToString(SaveOptions.DisableFormatting)
     End Function
 
     ''' <summary>

@@ -1,0 +1,53 @@
+Imports ElnoLin.Services
+
+<Collection("StandIn")>
+Public Class UpsRegistrationTests
+    Private Shared Function Sent() As Integer
+        SyncLock Program.Requests
+            Return Program.Requests.Where(Function(r) r.StartsWith("/ups/registration")).Count()
+        End SyncLock
+    End Function
+
+    Private Shared Function Register(account As String, Optional invoice As String = "") As List(Of String)
+        Dim screen As New upsValidation
+        screen.Show()
+        screen.txtAcct.Text = account
+        screen.txtZip.Text = "78701"
+        screen.cboCountry.SelectedItem = "Canada"
+        If invoice <> "" Then
+            screen.txtInvoiceNum.Text = invoice
+            screen.dtInvoiceDate.Value = Date.Today.AddDays(-10)
+            screen.txtInvoiceAmount.Text = "125.50"
+            screen.cboCurrency.SelectedItem = "Australian Dollar"
+        End If
+        Try
+            Return Answering(Sub() screen.Button1.PerformClick())
+        Finally
+            screen.Dispose()
+        End Try
+    End Function
+
+    <Fact>
+    Sub AcceptedRegistrationMarksTheCustomerAndATakenNameTakesTheExistsPath()
+        Remove("elnolin.mdb")
+        Remove("Data/database.mdb")
+        Execute("Data/database.mdb", "INSERT INTO Customers ([Account No]) VALUES (?)", "A1B2C3")
+        Execute("Data/database.mdb", "INSERT INTO Customers ([Account No]) VALUES (?)", "D4E5F6")
+
+        Assert.Equal("UPS Registration Service Response|Account already exists.", Assert.Single(Register("A1B2C3", "INV1001")))
+        Assert.Equal("Yes", Read("Data/database.mdb", "SELECT * FROM Customers WHERE [Account No] = ?", "Is Registered with UPS", "A1B2C3"))
+
+        Dim said = Register("D4E5F6")
+        Assert.Equal("UPS Registration Service Response|Account already exists", Assert.Single(said))
+        Assert.Equal("Customer", Read("Data/database.mdb", "SELECT * FROM upsUsernameValidation WHERE [Account Number] = ?", "Entity Type", "D4E5F6"))
+        Assert.True(IsDBNull(Read("Data/database.mdb", "SELECT * FROM Customers WHERE [Account No] = ?", "Is Registered with UPS", "D4E5F6")))
+    End Sub
+
+    <Fact>
+    Sub EntryTheChecksRefuseSendsNothing()
+        Dim before = Sent()
+        Dim said = Register("12")
+        Assert.StartsWith("UPS Registration Service Response|Please review the following errors:", Assert.Single(said))
+        Assert.Equal(before, Sent())
+    End Sub
+End Class
