@@ -160,4 +160,10 @@ Module Globals
     ''' </summary>
     Friend existingAcctUsername As String = String.Empty
     Friend existingAcctPassword As String = String.Empty
+    ''' <summary>
+    ''' The UPS terms screen's (upsAgreement) country and language, and the terms text it showed.
+    ''' </summary>
+    Friend CurrentCountry As String = String.Empty
+    Friend CurrentLanguage As String = String.Empty
+    Friend CurrentText As String = String.Empty
 End Module

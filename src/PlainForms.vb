@@ -75,3 +75,23 @@ End Class
 Public Class AlwaysOnTop
     Inherits Form
 End Class
+
+Public Class Invoice
+    Inherits Form
+End Class
+
+''' <summary>
+''' The screens the UPS terms screen (upsAgreement) opens as it closes: the main window (UpsRate)
+''' after the terms are accepted, the invoice otherwise.
+''' </summary>
+Public Class Forms
+    Public Shared ReadOnly Property Instance As New Forms
+
+    Public ReadOnly Property UpsRate As rR
+        Get
+            Return My.Forms.rR
+        End Get
+    End Property
+
+    Public ReadOnly Property Invoice As New Invoice
+End Class

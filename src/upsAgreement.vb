@@ -353,7 +353,7 @@ Public Class upsAgreement
 
 #End Region
 
-        Dim request As WebRequest = WebRequest.Create("https://wwwcie.ups.com/ups.app/xml/Rate")
+        Dim request As WebRequest = WebRequest.Create(My.Settings.UpsTermsUrl)
 
         request.Method = "POST"
         request.ContentType = "application/x-www-form-urlencoded"
@@ -384,7 +384,6 @@ Public Class upsAgreement
         xmlWriter.Close()
 
         response.GetResponseStream.Close()
-        request.GetRequestStream.Close()
 
         Dim strReader As XmlDocument = New XmlDocument()
         strReader.XmlResolver = Nothing
@@ -415,7 +414,7 @@ Public Class upsAgreement
                 ' Exit Do at the end limits this to one pass, so only the first faultstring is
                 ' shown.
                 Do While (nodeReader.Name.ToString.ToLower = "fault")
-                    nodeReader.ReadStartElement("controlarea")
+                    nodeReader.ReadStartElement()
                     'find next Element whose name is faultstring
                     counter += 1
                     'we've search too hard

@@ -91,6 +91,15 @@ Namespace My
                 Return CType(Me("RegistrationUrl"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://wwwcie.ups.com/ups.app/xml/Rate")>  _
+        Public ReadOnly Property UpsTermsUrl() As String
+            Get
+                Return CType(Me("UpsTermsUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

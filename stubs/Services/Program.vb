@@ -55,6 +55,8 @@ Public Module Program
                     Case "/ups/registration"
                         answer = UpsRegistration.Answer(body, fault)
                         If fault Then context.Response.StatusCode = 500
+                    Case "/ups/terms"
+                        answer = UpsTerms.Answer(body)
                     Case "/c/extension.php"
                         contentType = "text/plain"
                         answer = Sites.Extension(context.Request.QueryString)
