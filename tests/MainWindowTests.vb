@@ -11,13 +11,6 @@ Public Class MainWindowTests
         Return Registry.GetValue("HKEY_CURRENT_USER\" & TrialKey, "Open", Nothing)
     End Function
 
-    Private Shared Sub CloseAll()
-        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-            open.Hide()
-            open.Dispose()
-        Next
-    End Sub
-
     <Fact>
     Sub FirstRunStartsATrialWithTheWindowEnabled()
         Remove("chsort_member.accdb")
@@ -58,8 +51,7 @@ Public Class MainWindowTests
         Dim file = IO.Path.Combine(folder, "orders.csv")
         IO.File.WriteAllText(file, """Ship To"",Company,Street,Weight" & vbCrLf & "Ann,Acme,1 Main St,4" & vbCrLf)
         Using window As New rR
-            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {file}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
-            GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(window.SpreadsheetTextBox, {drop})
+            DropFile(window, file)
             Assert.Equal(file, window.SpreadsheetTextBox.Text)
             Assert.Equal(folder, window.OutputFolderTextBox.Text)
             Assert.Equal({"Ship To", "Company", "Street", "Weight"}, Globals.ExportNames.Cast(Of String))

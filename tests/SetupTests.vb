@@ -1,13 +1,6 @@
 Imports Microsoft.Win32
 
 Public Class SetupTests
-    Private Shared Sub CloseAll()
-        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-            open.Hide()
-            open.Dispose()
-        Next
-    End Sub
-
     Private Shared Function AddressBoxes(screen As frmSetup) As TextBox()
         Return {screen.txtName, screen.txtCo, screen.txtStreet1, screen.txtStreet2, screen.txtCity, screen.txtState, screen.txtZip, screen.txtCountry,
                 screen.txtWeight, screen.txtLength, screen.txtWidth, screen.txtHeight, screen.txtUPSName, screen.txtUPSCo, screen.txtUPSStreet1,
@@ -88,8 +81,7 @@ Public Class SetupTests
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "elnolin-columns.csv")
         IO.File.WriteAllText(file, "Consignee,City,Kg" & vbCrLf)
         Try
-            Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {file}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
-            GetType(Control).GetMethod("OnDragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(My.Forms.rR.SpreadsheetTextBox, {drop})
+            DropFile(My.Forms.rR, file)
             AppGlobals.MachineId = "ab12-cd34-ef56"
             My.Forms.frmSetup2.Show()
             My.Forms.frmSetup2.Button1.PerformClick()

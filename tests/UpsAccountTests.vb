@@ -1,11 +1,4 @@
 Public Class UpsAccountTests
-    Private Shared Sub CloseAll()
-        For Each open As Form In Application.OpenForms.Cast(Of Form).ToList()
-            open.Hide()
-            open.Dispose()
-        Next
-    End Sub
-
     <Fact>
     Sub AccountScreenShowsTheStoredAccount()
         Remove("CourierData.mdb")
