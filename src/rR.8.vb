@@ -66,32 +66,28 @@ Partial Public Class rR
     Private ce, cl, cm, cn, cp, cq, cr, cs, ct, cu, cv, cw, cx, cy, cz As New ArrayList
 
     Private Function GetProcessorId() As String
-        Using searcher As New ManagementObjectSearcher("SELECT ProcessorId FROM Win32_Processor")
-            For Each item As ManagementObject In searcher.Get()
-                Return item("ProcessorId").ToString()
-            Next
-        End Using
-        Return String.Empty
+        Return FirstWmiValue("Win32_Processor", "ProcessorId")
     End Function
 
     ''' <summary>
     ''' "hd" gives the first disk drive's serial number.
     ''' </summary>
     Private Function GetHardwareSerial(ByVal kind As String) As String
-        If kind = "hd" Then
-            Using searcher As New ManagementObjectSearcher("SELECT SerialNumber FROM Win32_DiskDrive")
-                For Each item As ManagementObject In searcher.Get()
-                    Return item("SerialNumber").ToString().Trim()
-                Next
-            End Using
-        End If
+        If kind = "hd" Then Return FirstWmiValue("Win32_DiskDrive", "SerialNumber").Trim()
         Return String.Empty
     End Function
 
     Private Function GetBoardSerial() As String
-        Using searcher As New ManagementObjectSearcher("SELECT SerialNumber FROM Win32_BaseBoard")
+        Return FirstWmiValue("Win32_BaseBoard", "SerialNumber").Trim()
+    End Function
+
+    ''' <summary>
+    ''' The property of the first instance of that WMI class, or String.Empty when there is none.
+    ''' </summary>
+    Private Function FirstWmiValue(ByVal className As String, ByVal propertyName As String) As String
+        Using searcher As New ManagementObjectSearcher("SELECT " & propertyName & " FROM " & className)
             For Each item As ManagementObject In searcher.Get()
-                Return item("SerialNumber").ToString().Trim()
+                Return item(propertyName).ToString()
             Next
         End Using
         Return String.Empty

@@ -77,7 +77,7 @@ Namespace Global.System.Data.OleDb
             If top.Success Then sql = "SELECT " & sql.Substring(top.Length).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
             If Parameters.Values.Count < n Then Throw New InvalidOperationException("No value given for one or more required parameters.")
             Dim command As New SqliteCommand(sql, Connection.Sqlite)
-            For i = 0 To Math.Min(n, Parameters.Values.Count) - 1
+            For i = 0 To n - 1
                 command.Parameters.AddWithValue("@p" & (i + 1), Parameters.Values(i))
             Next
             Return command
