@@ -243,7 +243,6 @@ Partial Class rR
         Me.AboutMenuItem.Name = "AboutMenuItem"
         Me.AboutMenuItem.Size = New System.Drawing.Size(178, 22)
         Me.AboutMenuItem.Text = "About ElnoLin"
-        Me.AboutMenuItem.Visible = False
         '
         'DonateMenuItem
         '

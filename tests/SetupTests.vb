@@ -99,6 +99,7 @@ Public Class SetupTests
                 window.OptionsMenuItem.PerformClick()
                 window.HelpTopicsMenuItem.PerformClick()
                 window.GettingStartedMenuItem.PerformClick()
+                Assert.True(window.AboutMenuItem.Available)
                 window.AboutMenuItem.PerformClick()
                 Dim open = Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType()).ToList()
                 Assert.Subset(open.ToHashSet(), {GetType(frmSetup2), GetType(frmHelpMap), GetType(frmSetup), GetType(formNew)}.ToHashSet())
