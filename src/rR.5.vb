@@ -176,9 +176,8 @@ Partial Public Class rR
 
                     Dim Value_Open As String = AppGlobals.MachineId.Replace("-", String.Empty)
                     ' The licence plaintext is the 12-character machine id without dashes, then
-                    ' the short date, then a suffix. The decoding at 223 removes exactly one
-                    ' trailing character, so the date only parses if the suffix is one character
-                    ' long.
+                    ' the short date, then a suffix. The decoding at 223 removes that whole suffix
+                    ' again before it parses the date.
                     Dim Exp_Date As String = currentDate.AddDays(21).ToShortDateString() + "PLACEHOLDER_LICENSE_SUFFIX"
                     Dim Value_Act As String = Crypto.Cipher.Encrypt(Value_Open & Exp_Date, "PLACEHOLDER_PASSPHRASE", "PLACEHOLDER_SALT", "PLACEHOLDER_HASH_ALGORITHM", 7, "PLACEHOLDER_INIT_VECTOR", 128)
 
@@ -257,7 +256,7 @@ Partial Public Class rR
                     My.Forms.Form3.Show()
                 End Try
 
-                key = act_.Substring(0, act_.Length - 1)
+                key = act_.Substring(0, act_.Length - "PLACEHOLDER_LICENSE_SUFFIX".Length)
 
 
                 ' The first 12 characters are the machine id. Everything after them, up to the

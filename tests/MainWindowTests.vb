@@ -23,6 +23,13 @@ Public Class MainWindowTests
             Dim expiry = CDate(Crypto.Cipher.Decrypt(CStr(StoredTrial()), "PLACEHOLDER_PASSPHRASE", "PLACEHOLDER_SALT", "PLACEHOLDER_HASH_ALGORITHM", 7, "PLACEHOLDER_INIT_VECTOR", 128))
             Assert.Equal(Date.Today.AddDays(21), expiry)
             Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Form3)
+            CloseAll()
+            ' The second start, on the same data files, reads the licence that the first one wrote.
+            window = New rR
+            window.Show()
+            Assert.True(window.Enabled)
+            Assert.Equal(expiry, AppGlobals.ExpiryDate)
+            Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Form3)
         Finally
             CloseAll()
         End Try
@@ -39,6 +46,24 @@ Public Class MainWindowTests
             Dim activation = Application.OpenForms.OfType(Of Form3).Single()
             Assert.Equal(AppGlobals.MachineId, activation.Label6.Text)
             Assert.Matches("^\w{4}-\w{4}-\w{4}$", activation.Label6.Text)
+        Finally
+            CloseAll()
+        End Try
+    End Sub
+
+    <Theory>
+    <InlineData(3, True)>
+    <InlineData(-1, False)>
+    Sub StoredLicenceHoldsUntilItsDate(daysLeft As Integer, enabled As Boolean)
+        FirstRunStartsATrialWithTheWindowEnabled() ' the licence below replaces the one that the first run wrote
+        Dim expiry = Date.Today.AddDays(daysLeft).ToShortDateString()
+        Execute("chsort_member.accdb", "UPDATE chsort_member SET memberno=?", Encrypted(AppGlobals.MachineId.Replace("-", "") & expiry & "PLACEHOLDER_LICENSE_SUFFIX"))
+        Dim window As New rR
+        Try
+            window.Show()
+            Assert.Equal(enabled, window.Enabled)
+            Assert.Equal(Not enabled, Application.OpenForms.OfType(Of Form3).Any())
+            If enabled Then Assert.Contains("expiry date: " & expiry, window.StatusLabel.Text)
         Finally
             CloseAll()
         End Try
