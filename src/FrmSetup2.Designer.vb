@@ -639,7 +639,6 @@ Partial Class frmSetup2
         Me.Button3.TabIndex = 7
         Me.Button3.Text = "Administrator Setup"
         Me.Button3.UseVisualStyleBackColor = True
-        Me.Button3.Visible = False
         '
         'frmSetup2
         '

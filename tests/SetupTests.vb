@@ -32,9 +32,7 @@ Public Class SetupTests
         Try
             Dim screen As New frmSetup2
             screen.Show()
-            screen.fileType.SelectedItem = "Excel"
             screen.defaultCharge.Text = "12"
-            screen.radioList.Checked = True
             screen.txtCompany.Text = "Acme Freight"
             screen.txtStreet1.Text = "1 Dock Rd"
             screen.txtCity.Text = "Austin"
@@ -51,7 +49,7 @@ Public Class SetupTests
                 Assert.Equal("ab12-cd34-ef56", again.labelCurrentKey.Text)
                 Assert.Equal({"Excel", "12", "Acme Freight", "1 Dock Rd", "Austin", "TX", "78701", "US"},
                              {CStr(again.fileType.SelectedItem), again.defaultCharge.Text, again.txtCompany.Text, again.txtStreet1.Text, again.txtCity.Text, again.txtState.Text, again.txtZip.Text, again.txtCountry.Text})
-                Assert.Equal({True, True, True, True}, {again.radioList.Checked, again.radioOccasional.Checked, again.radioStartUPS.Checked, again.RadioUPSRetail.Checked})
+                Assert.Equal({True, True, True, True}, {again.radioBoth.Checked, again.radioOccasional.Checked, again.radioStartUPS.Checked, again.RadioUPSRetail.Checked})
             End Using
         Finally
             CloseAll()
@@ -70,10 +68,7 @@ Public Class SetupTests
             Next
             Assert.Null(Registry.GetValue("HKEY_CURRENT_USER\Software\Courier", "Key", Nothing))
         End Using
-        Using again As New frmSetup2
-            again.Show()
-            Assert.Null(again.fileType.SelectedItem)
-        End Using
+        Assert.Equal("Excel", Read("CourierData.mdb", "SELECT cName1 FROM CustomerInfo", "cName1"))
     End Sub
 
     <Fact>
@@ -104,6 +99,9 @@ Public Class SetupTests
                 Dim open = Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType()).ToList()
                 Assert.Subset(open.ToHashSet(), {GetType(frmSetup2), GetType(frmHelpMap), GetType(frmSetup), GetType(formNew)}.ToHashSet())
                 Assert.Equal("|Scoreboard is not available", Assert.Single(Answering(Sub() My.Forms.formNew.Button1.PerformClick())))
+                Assert.True(My.Forms.frmSetup2.Button3.Visible)
+                Answering(Sub() My.Forms.frmSetup2.Button3.PerformClick())
+                Assert.Contains(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is ServiceSetup)
             Finally
                 CloseAll()
             End Try
