@@ -74,6 +74,7 @@ Public Class comRes
         Dim E3 As New System.IO.StreamReader(E2, System.Text.Encoding.ASCII)
 
         Dim E4 = E3.ReadToEnd
+        E1.Close()
 
         ' Success is judged only by the reply containing "thank you", in any case; any other page,
         ' even an HTTP 200, is reported as a failure.

@@ -33,6 +33,7 @@ Public Class frmExtension
             Dim objReader As New StreamReader(sread, System.Text.ASCIIEncoding.ASCII)
 
             Dim strDoc As String = objReader.ReadToEnd()
+            objResponse.Close()
 
 
             If strDoc.ToLower.Contains("already donated") Then

@@ -36,20 +36,6 @@ Public Class RegistrationTests
         Assert.Equal(before, Sent("/c/extension.php"))
     End Sub
 
-    <Fact>
-    Sub ExtensionShowsTheActivationSitesRefusalAndWritesNothing()
-        Remove("db.dll")
-        AppGlobals.MachineId = "ab12-cd34-ef56"
-        Dim screen As New frmExtension
-        screen.Show()
-        screen.TextBox1.Text = "ann@example.com"
-        Assert.Equal("|Extension error!", Assert.Single(Answering(Sub() screen.Button1.PerformClick())))
-        Assert.Equal(1, Sent("/c/extension.php?idc=ab12cd34ef56&emailid=ann%40example.com"))
-        Assert.True(screen.IsDisposed)
-        Assert.Null(Registry.GetValue("HKEY_CURRENT_USER\software\winpro", "wpextrevhistory", Nothing))
-        Assert.False(IO.File.Exists(IO.Path.Combine(Application.StartupPath, "db.dll")))
-    End Sub
-
     Private Shared Function Filled() As comRes
         Dim screen As New comRes
         screen.Show()
@@ -74,11 +60,28 @@ Public Class RegistrationTests
         Assert.Equal(before, Sent("/register1.php"))
     End Sub
 
+    ''' <summary>
+    ''' Three requests in one session (two refused extensions, then a registration) are each answered.
+    ''' </summary>
     <Fact>
-    Sub CompleteRegistrationIsThanked()
-        Dim screen = Filled()
-        Assert.Equal("Success|Form Has been succesfully Submitted", Assert.Single(Answering(Sub() screen.Button1.PerformClick())))
-        Assert.True(screen.IsDisposed)
+    Sub ExtensionsAreRefusedAndARegistrationIsThanked()
+        Remove("db.dll")
+        AppGlobals.MachineId = "ab12-cd34-ef56"
+        Dim before = Sent("/c/extension.php?idc=ab12cd34ef56&emailid=ann%40example.com")
+        For attempt = 1 To 2
+            Dim screen As New frmExtension
+            screen.Show()
+            screen.TextBox1.Text = "ann@example.com"
+            Assert.Equal("|Extension error!", Assert.Single(Answering(Sub() screen.Button1.PerformClick())))
+            Assert.Equal(before + attempt, Sent("/c/extension.php?idc=ab12cd34ef56&emailid=ann%40example.com"))
+            Assert.True(screen.IsDisposed)
+        Next
+        Assert.Null(Registry.GetValue("HKEY_CURRENT_USER\software\winpro", "wpextrevhistory", Nothing))
+        Assert.False(IO.File.Exists(IO.Path.Combine(Application.StartupPath, "db.dll")))
+
+        Dim registration = Filled()
+        Assert.Equal("Success|Form Has been succesfully Submitted", Assert.Single(Answering(Sub() registration.Button1.PerformClick())))
+        Assert.True(registration.IsDisposed)
         SyncLock Program.Requests
             Assert.Contains("sname=Ann+Lee&sphone=5125550100&semail=ann%40example.com&scompany=Acme+Freight", Program.Requests.Last())
         End SyncLock

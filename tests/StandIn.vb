@@ -8,9 +8,6 @@ Public Class StandIn
     Private ReadOnly listener As Net.HttpListener
 
     Public Sub New()
-        ' The program's plain web requests (registration and activation sites) leave their responses
-        ' open; with every stand-in on one address they would use up the default two connections.
-        Net.ServicePointManager.DefaultConnectionLimit = 20
         listener = ElnoLin.Services.Program.Start(New Uri(My.MySettings.Default.ElnoLin_FedExWebReference_RateService).Port)
     End Sub
 
