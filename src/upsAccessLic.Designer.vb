@@ -334,23 +334,23 @@ Partial Class upsAccessLic
         '
         'txtAddress1
         '
-        Me.txtAddress1.Location = New System.Drawing.Point(119, 296)
+        Me.txtAddress1.Location = New System.Drawing.Point(119, 271)
         Me.txtAddress1.Name = "txtAddress1"
         Me.txtAddress1.Size = New System.Drawing.Size(167, 20)
         Me.Controls.Add(Me.txtAddress1)
         '
         'txtAddress2
         '
-        Me.txtAddress2.Location = New System.Drawing.Point(290, 296)
+        Me.txtAddress2.Location = New System.Drawing.Point(290, 271)
         Me.txtAddress2.Name = "txtAddress2"
         Me.txtAddress2.Size = New System.Drawing.Size(167, 20)
         Me.Controls.Add(Me.txtAddress2)
         '
         'txtConfirmPassword
         '
-        Me.txtConfirmPassword.Location = New System.Drawing.Point(317, 221)
+        Me.txtConfirmPassword.Location = New System.Drawing.Point(119, 313)
         Me.txtConfirmPassword.Name = "txtConfirmPassword"
-        Me.txtConfirmPassword.Size = New System.Drawing.Size(140, 20)
+        Me.txtConfirmPassword.Size = New System.Drawing.Size(100, 20)
         Me.Controls.Add(Me.txtConfirmPassword)
         '
         'lblPostal

@@ -8,7 +8,7 @@ Public Class UpsRegistrationTests
         End SyncLock
     End Function
 
-    Private Shared Function Register(account As String, Optional invoice As String = "") As List(Of String)
+    Private Shared Function Register(account As String, Optional invoice As String = "", Optional amount As String = "125.50") As List(Of String)
         Dim screen As New upsValidation
         screen.Show()
         screen.txtAcct.Text = account
@@ -17,7 +17,7 @@ Public Class UpsRegistrationTests
         If invoice <> "" Then
             screen.txtInvoiceNum.Text = invoice
             screen.dtInvoiceDate.Value = Date.Today.AddDays(-10)
-            screen.txtInvoiceAmount.Text = "125.50"
+            screen.txtInvoiceAmount.Text = amount
             screen.cboCurrency.SelectedItem = "Australian Dollar"
         End If
         Try
@@ -28,11 +28,15 @@ Public Class UpsRegistrationTests
     End Function
 
     <Fact>
-    Sub AcceptedRegistrationMarksTheCustomerAndATakenNameTakesTheExistsPath()
+    Sub WrongInvoiceAcceptedRegistrationAndTakenNameEachTakeTheirPath()
         Remove("elnolin.mdb")
         Remove("Data/database.mdb")
         Execute("Data/database.mdb", "INSERT INTO Customers ([Account No]) VALUES (?)", "A1B2C3")
         Execute("Data/database.mdb", "INSERT INTO Customers ([Account No]) VALUES (?)", "D4E5F6")
+
+        Assert.Equal("UPS Registration Service Response|Invalid customer information.", Assert.Single(Register("A1B2C3", "INV1000", "0")))
+        Assert.True(IsDBNull(Read("Data/database.mdb", "SELECT * FROM Customers WHERE [Account No] = ?", "Is Registered with UPS", "A1B2C3")))
+        Assert.Null(Read("Data/database.mdb", "SELECT * FROM upsUsernameValidation WHERE [Account Number] = ?", "Entity Type", "A1B2C3"))
 
         Assert.Equal("UPS Registration Service Response|Account already exists.", Assert.Single(Register("A1B2C3", "INV1001")))
         Assert.Equal("Yes", Read("Data/database.mdb", "SELECT * FROM Customers WHERE [Account No] = ?", "Is Registered with UPS", "A1B2C3"))

@@ -20,8 +20,11 @@ Public Module UpsRegistration
         fault = False
         SyncLock users
             If Not Regex.IsMatch(accountNumber, "^[A-Z0-9]{6}$") Then Return Status(manage, "0240146", "Invalid Account Number", Nothing)
+            ' A request that asks for a suggestion for a taken name gets one whatever its invoice
+            ' says: the invoice is judged on the request that registers a name.
+            Dim suggesting = Not manage AndAlso users.ContainsKey(username) AndAlso Value(request, "SuggestUsernameIndicator") = "Y"
             Dim invoice = Find(account, "InvoiceInfo")
-            If invoice IsNot Nothing AndAlso Not InvoiceIsRight(invoice) Then Return Status(manage, "0240189", "Invalid customer information", Nothing)
+            If invoice IsNot Nothing AndAlso Not suggesting AndAlso Not InvoiceIsRight(invoice) Then Return Status(manage, "0240189", "Invalid customer information", Nothing)
 
             If manage Then
                 ' A manager login adds the shipper account to that manager's user.
