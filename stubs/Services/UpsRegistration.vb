@@ -79,11 +79,10 @@ Public Module UpsRegistration
     Private Function SoapFault(message As String, detail As String) As String
         Dim soap As XNamespace = "http://schemas.xmlsoap.org/soap/envelope/"
         Dim err As XNamespace = "http://www.ups.com/XMLSchema/XOLTWS/Error/v1.1"
-        Return New XDocument(New XElement(soap + "Envelope", New XAttribute(XNamespace.Xmlns + "soap", soap.NamespaceName),
-            New XElement(soap + "Body", New XElement(soap + "Fault",
-                New XElement("faultcode", "soap:Client"), New XElement("faultstring", message),
-                New XElement("detail", New XElement(err + "Errors", New XElement(err + "ErrorDetail",
-                    New XElement(err + "Severity", "Hard"), New XElement(err + "Description", detail)))))))).ToString(SaveOptions.DisableFormatting)
+        Return Envelope(New XElement(soap + "Fault",
+            New XElement("faultcode", "soap:Client"), New XElement("faultstring", message),
+            New XElement("detail", New XElement(err + "Errors", New XElement(err + "ErrorDetail",
+                New XElement(err + "Severity", "Hard"), New XElement(err + "Description", detail))))))
     End Function
 
 End Module
