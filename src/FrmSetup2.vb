@@ -326,7 +326,7 @@ SkipValidation:
         Dim cn As New OleDbConnection
         Dim cmd As OleDbCommand
         Dim ErrorMsg As String = String.Empty
-        If txtCountry.Text.Trim.Length > 2 Then ErrorMsg &= vbCrLf & "State not more then two letters"
+        If txtState.Text.Trim.Length > 2 Then ErrorMsg &= vbCrLf & "State not more then two letters"
         If txtCompany.Text.Trim.Length < 2 Then ErrorMsg &= vbCrLf & "Company name not entered"
         If txtCity.Text.Trim.Length < 2 Then ErrorMsg &= vbCrLf & "Street1 not entered"
         If txtCountry.Text.Trim.Length < 2 Then ErrorMsg &= vbCrLf & "State not entered"

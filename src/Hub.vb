@@ -127,7 +127,8 @@ Partial Public Class Hub
       request.AddressesToValidate(0).Address = New Address()
 
 
-      ' multi line address 2
+      ' multi line address 2: no second line at all is sent as a blank one, so the first still goes.
+      If S2 Is Nothing Then S2 = String.Empty
       If S2 IsNot Nothing Then
          ' A blank or whitespace-only second line yields a one-element StreetLines array, so no
          ' empty street line is sent.

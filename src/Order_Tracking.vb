@@ -10,7 +10,7 @@ Partial Public Class Order_Tracking
     Dim Orderno As Boolean
     ''' <summary>
     ''' These fields are class-level, so each one keeps the value from the previous click until the
-    ''' row read below overwrites it.
+    ''' row read below overwrites it, or a click that finds no row clears the ones the checks test.
     ''' </summary>
     Dim accountname As String
     Dim s_coname As String
@@ -72,9 +72,10 @@ Partial Public Class Order_Tracking
         currentDate = today
         ' Going through the short date string drops the time of day, so only calendar dates are
         ' compared. For example, a pickup at 3:00 PM today parses back to today's date and is not
-        ' later than Date.Today. The message does not return, so the steps below still run.
+        ' later than Date.Today. A later date is refused and nothing below runs.
         If CDate(pickupText) > currentDate Then
             MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End If
 
         connstring = Application.StartupPath
@@ -86,8 +87,8 @@ Partial Public Class Order_Tracking
             connection.Open()
             selectQueryTxt = ""
             selectcmd = New OleDbCommand(selectQueryTxt, connection)
-            ' SingleRow means only the first matching row is read. If no row comes back, every
-            ' field keeps whatever an earlier click left in it.
+            ' SingleRow means only the first matching row is read. If no row comes back, the
+            ' fields the checks below test are cleared, so no earlier click's row is booked.
             reader = selectcmd.ExecuteReader(CommandBehavior.SingleRow)
             If reader.Read() Then
                 ' Each DBNull becomes String.Empty, so the later checks can compare against
@@ -294,9 +295,15 @@ Partial Public Class Order_Tracking
                 Else
                     r_alternative_no = reader("").ToString()
                 End If
+            Else
+                s_city = String.Empty
+                r_city = String.Empty
+                account_uninc = String.Empty
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message.ToString(), "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' The account could not be read, so the booking stops here; Finally still closes.
+            Exit Sub
         Finally
             ' Close runs on both success and failure, so the database file is released before the
             ' status lookup opens its own connection.

@@ -56,7 +56,7 @@ Public Class comRes
 
         ' Shipper fields go in the B* parameters and receiver fields in the R* ones; all data
         ' travels in the query string of a GET.
-        Dim WEB = My.Settings.RegistrationUrl & "?BL=" & name & "&BC=" & company & "&BCity=" & city & "&BP=" & state & "&BPhone=" & Ph & "&BEmail=" & Email_ & "&RS=" & scname & "&RC=" & sccompany & "&RCity=" & sccity & "&RP=" & scstate & "&sname=" & sname & "&sphone=" & Chphonetestbox & "&semail=" & Chemailtestbox & "&scompany=" & scompany & "&Instruction=" & instruction
+        Dim WEB = My.Settings.RegistrationUrl & "?BL=" & name & "&BC=" & company & "&BCity=" & city & "&BP=" & state & "&BPhone=" & Ph & "&BEmail=" & Email_ & "&RS=" & scname & "&RC=" & sccompany & "&RCity=" & sccity & "&RP=" & scstate & "&RPhone=" & scphone & "&REmail=" & scemail & "&sctext7=" & sctext7 & "&sctext8=" & sctext8 & "&sname=" & sname & "&sphone=" & Chphonetestbox & "&semail=" & Chemailtestbox & "&scompany=" & scompany & "&Instruction=" & instruction
 
         Dim E0 As Net.HttpWebRequest = Net.HttpWebRequest.Create(WEB)
         Dim E1 As Net.HttpWebResponse

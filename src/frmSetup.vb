@@ -11,8 +11,8 @@ Public Class frmSetup
 #Region "events"
 
     ''' <summary>
-    ''' Runs on every close, and it is the only place the settings are saved. Exit Sub does not set
-    ''' e.Cancel, so when a check below fails the form still closes and nothing is written.
+    ''' Runs on every close, and it is the only place the settings are saved. When a check below
+    ''' fails, e.Cancel keeps the form open, so the fields can be mended before it closes.
     ''' </summary>
     Private Sub frmSetup_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If txtStreet1.Text.Trim = String.Empty And txtUPSStreet1.Text.Trim = String.Empty Then
@@ -67,25 +67,25 @@ Public Class frmSetup
             txtUPSCo.Text = String.Empty
         End If
 
-        If txtUPSStreet1.Text = String.Empty Then
+        If txtUPSStreet1.Text.Trim = String.Empty Then
             txtUPSStreet1.Text = "Line"
         End If
-        If txtUPSStreet2.Text = String.Empty Then
+        If txtUPSStreet2.Text.Trim = String.Empty Then
             txtUPSStreet2.Text = String.Empty
         End If
-        If txtUPSCity.Text = String.Empty Then
+        If txtUPSCity.Text.Trim = String.Empty Then
             txtUPSCity.Text = "Enter your city."
         End If
-        If txtUPSState.Text = String.Empty Then
+        If txtUPSState.Text.Trim = String.Empty Then
             txtUPSState.Text = "Enter your state."
         End If
-        If txtUPSZip.Text = String.Empty Then
+        If txtUPSZip.Text.Trim = String.Empty Then
             txtUPSZip.Text = "Enter your zip code."
         End If
-        If txtUPSCountry.Text = String.Empty Then
+        If txtUPSCountry.Text.Trim = String.Empty Then
             txtUPSCountry.Text = "Country"
         End If
-        If txtUPSWeight.Text = String.Empty Then
+        If txtUPSWeight.Text.Trim = String.Empty Then
             txtUPSWeight.Text = "Enter the weight of the box here."
         End If
 
@@ -104,24 +104,29 @@ Public Class frmSetup
         If txtStreet1.Text.Trim = txtCity.Text.Trim Or txtStreet1.Text.Trim = txtState.Text.Trim Or txtStreet1.Text.Trim = txtZip.Text.Trim Or txtStreet1.Text.Trim = txtCountry.Text.Trim _
             Or txtStreet1.Text.Trim = txtWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         If txtCity.Text.Trim = txtState.Text.Trim Or txtCity.Text.Trim = txtZip.Text.Trim _
             Or txtCity.Text.Trim = txtCountry.Text.Trim Or txtCity.Text.Trim = txtWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         If txtState.Text.Trim = txtZip.Text.Trim Or txtState.Text.Trim = txtCountry.Text.Trim _
             Or txtState.Text.Trim = txtWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         If txtZip.Text.Trim = txtCountry.Text.Trim Or txtZip.Text.Trim = txtWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         If txtCountry.Text.Trim = txtWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
 
@@ -129,23 +134,28 @@ Public Class frmSetup
         ' pair stops the save for both tabs.
         If txtUPSStreet1.Text.Trim = txtUPSCity.Text.Trim Or txtUPSStreet1.Text.Trim = txtUPSState.Text.Trim Or txtUPSStreet1.Text.Trim = txtUPSZip.Text.Trim Or txtUPSStreet1.Text.Trim = txtUPSCountry.Text.Trim Or txtUPSStreet1.Text.Trim = txtUPSWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
 
         If txtUPSCity.Text.Trim = txtUPSState.Text.Trim Or txtUPSCity.Text.Trim = txtUPSZip.Text.Trim Or txtUPSCity.Text.Trim = txtUPSCountry.Text.Trim Or txtUPSCity.Text.Trim = txtUPSWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         If txtUPSState.Text.Trim = txtUPSZip.Text.Trim Or txtUPSState.Text.Trim = txtUPSCountry.Text.Trim Or txtUPSState.Text.Trim = txtUPSWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         If txtUPSZip.Text.Trim = txtUPSCountry.Text.Trim Or txtUPSZip.Text.Trim = txtUPSWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         If txtUPSCountry.Text.Trim = txtUPSWeight.Text.Trim Then
             MessageBox.Show("Name, Company, Street1, State, Zip, and City must be different.")
+            e.Cancel = True
             Exit Sub
         End If
         ' Get the path and assign it to a variable.

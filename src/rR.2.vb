@@ -118,8 +118,10 @@ Partial Public Class rR
                                     ' Package-level and shipment-level account rates write the
                                     ' same fields. If both come back, the later entry's base
                                     ' charge, earned, bonus and fuel amounts replace the earlier
-                                    ' ones.
+                                    ' ones, and its summed totals start again from zero.
                                     If (ratedShipmentDetail.ShipmentRateDetail.RateType = FedExWebReference.ReturnedRateType.PAYOR_ACCOUNT_PACKAGE) Or (ratedShipmentDetail.ShipmentRateDetail.RateType = FedExWebReference.ReturnedRateType.PAYOR_ACCOUNT_SHIPMENT) Then
+                                        dblPreferredDisc = 0.0
+                                        dblOtherAmount = 0.0
 
                                         If (ratedShipmentDetail.ShipmentRateDetail.TotalBaseCharge.AmountSpecified) Then
                                             dblBaseCharge = ratedShipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount
@@ -171,6 +173,8 @@ Partial Public Class rR
                                     ' fills the list-rate fields. Keep the two blocks in step when
                                     ' changing either.
                                     If (ratedShipmentDetail.ShipmentRateDetail.RateType = FedExWebReference.ReturnedRateType.PAYOR_LIST_PACKAGE) Or (ratedShipmentDetail.ShipmentRateDetail.RateType = FedExWebReference.ReturnedRateType.PAYOR_LIST_SHIPMENT) Then
+                                        dblPreferredDisc1 = 0.0
+                                        dblOtherAmount1 = 0.0
 
                                         If (ratedShipmentDetail.ShipmentRateDetail.TotalBaseCharge.AmountSpecified) Then
                                             dblBaseCharge1 = ratedShipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount

@@ -98,8 +98,10 @@ Partial Public Class rR
                                         ' Account rates fill manualCheck1 to manualCheck6 and list
                                         ' rates fill manualCheck7 to manualCheck12. Package and
                                         ' shipment rate types share the same fields, so when both
-                                        ' come back the plain assignments keep the last one read
-                                        ' while the += totals add both.
+                                        ' come back the last one read is kept: the += totals start
+                                        ' again from zero for each.
+                                        Me.manualCheck4 = 0
+                                        Me.manualCheck6 = 0
                                         If (shipmentDetail.ShipmentRateDetail.TotalBaseCharge.AmountSpecified) Then
                                             Me.manualCheck1 = shipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount
                                         End If
@@ -150,6 +152,8 @@ Partial Public Class rR
 
                                     '//Add Manual List Rates here 
                                     If shipmentDetail.ShipmentRateDetail.RateType = ReturnedRateType.PAYOR_LIST_PACKAGE Or shipmentDetail.ShipmentRateDetail.RateType = ReturnedRateType.PAYOR_LIST_SHIPMENT Then
+                                        Me.manualCheck10 = 0
+                                        Me.manualCheck12 = 0
 
                                         If shipmentDetail.ShipmentRateDetail.TotalBaseCharge.AmountSpecified Then
                                             Me.manualCheck7 = shipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount
@@ -430,10 +434,11 @@ Partial Public Class rR
     ''' Express COD sits at shipment level, with the same amount rules as CODGround.
     ''' </summary>
     Public Sub CODExpress(ByRef request As RateRequest)
-        ' This replaces any shipment special services set earlier, so when Saturday delivery and
-        ' express COD are both chosen the request carries COD only.
+        ' This replaces any shipment special services set earlier, so Saturday delivery, when
+        ' chosen, is named again beside express COD.
         request.RequestedShipment.SpecialServicesRequested = New ShipmentSpecialServicesRequested()
         request.RequestedShipment.SpecialServicesRequested.SpecialServiceTypes = New ShipmentSpecialServiceType() {ShipmentSpecialServiceType.COD}
+        If Me.CheckSaturday.Checked Then request.RequestedShipment.SpecialServicesRequested.SpecialServiceTypes = New ShipmentSpecialServiceType() {ShipmentSpecialServiceType.SATURDAY_DELIVERY, ShipmentSpecialServiceType.COD}
 
         request.RequestedShipment.SpecialServicesRequested.CodDetail = New CodDetail()
         request.RequestedShipment.SpecialServicesRequested.CodDetail.CodCollectionAmount = New Money()

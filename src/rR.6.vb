@@ -37,9 +37,9 @@ Partial Public Class rR
         vx = False
 
         vy = String.Empty
-        ' vz is emptied before it is used as the folder prefix below, so these file names resolve
-        ' against the process's current directory.
-        vz = String.Empty
+        ' vz is the folder prefix below: the program's own folder, where its data files are, so
+        ' these file names do not depend on the process's current directory.
+        vz = Application.StartupPath & "\"
         wa = String.Empty
 
         wb.Clear()
@@ -638,7 +638,7 @@ Partial Public Class rR
         xmlWriter.Flush()
         xmlWriter.Close()
         webResp.GetResponseStream().Close()
-        webReq.GetRequestStream().Close()
+        webResp.Close()
         resultDoc = New XmlDocument()
         resultDoc.XmlResolver = Nothing
         resultDoc.LoadXml(responseText.ToString())
@@ -695,9 +695,10 @@ Partial Public Class rR
                         innerCount += 1
                         If innerCount > 1000 Then Exit While
                     End While
-                    ' Each repeated element overwrites wr, so the last one wins. CDec parses with
-                    ' the current culture, e.g. "12.50" becomes 12.5 under en-US.
-                    wr = CDec(nodeReader.ReadElementString(""))
+                    ' Each repeated element overwrites wr, so the last one wins. The charge is
+                    ' parsed with the invariant culture, e.g. "12.50" becomes 12.5 whatever the
+                    ' machine's decimal separator.
+                    wr = Decimal.Parse(nodeReader.ReadElementString(""), System.Globalization.CultureInfo.InvariantCulture)
                     nodeReader.ReadEndElement()
                 End While
 
@@ -721,7 +722,7 @@ Partial Public Class rR
                         nodeReader.Read()
                     End While
                     ' As with wr, only the last matching element's value is kept in ws.
-                    ws = CDec(nodeReader.ReadElementString(""))
+                    ws = Decimal.Parse(nodeReader.ReadElementString(""), System.Globalization.CultureInfo.InvariantCulture)
                     nodeReader.ReadEndElement()
                 End While
             Else

@@ -705,11 +705,9 @@ Partial Public Class upsAccessLic
                             lblPostal.Text = "Postal Code"
                             lbl_stateProv.Text = "State/Province/Region"
                         End If
-                        ' This runs after the country lookup and the blank check. Whenever a
-                        ' UPSNewTable row has a non-null CountryQV, the combo therefore ends on
-                        ' c.Country, whatever the lookup chose. Changing which source wins means
-                        ' changing this order.
-                        bxcountryCodes.SelectedItem = c.Country
+                        ' This runs after the country lookup and the blank check, and only when
+                        ' neither selected a country, so the stored country wins over c.Country.
+                        If bxcountryCodes.SelectedItem Is Nothing Then bxcountryCodes.SelectedItem = c.Country
                     End If
 
                 End If

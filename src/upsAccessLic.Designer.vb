@@ -264,7 +264,7 @@ Partial Class upsAccessLic
         'txt_line3
         '
         Me.txt_line3.Location = New System.Drawing.Point(119, 168)
-        Me.txt_line3.MaxLength = 6
+        Me.txt_line3.MaxLength = 35
         Me.txt_line3.Name = "txt_line3"
         Me.txt_line3.Size = New System.Drawing.Size(338, 20)
         Me.txt_line3.TabIndex = 7

@@ -394,8 +394,8 @@ Public Class upsAgreement
         Dim nodeReader As XmlNodeReader = New XmlNodeReader(strReader)
 
         Try
-            'UPS responds with a Fault response
-            If strWriter.ToString.ToLower.Contains("fault") Then
+            'UPS responds with a Fault response: a Fault element, not a word such as "default"
+            If strWriter.ToString.ToLower.Contains("<fault") Then
                 closingChoiceB = True
                 Dim counter As Integer = 0
                 Dim returnReason As String = String.Empty

@@ -4,11 +4,9 @@ Partial Public Class upsValidation
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Handles both MyBase.Load and Me.FormClosing, so the whole read and region selection run once
-    ''' when the form opens and again as it closes. The closing run never touches e's Cancel, so the
-    ''' close always goes ahead.
+    ''' The whole read and region selection run once, when the form opens.
     ''' </summary>
-    Private Sub upsValidation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing, MyBase.Load
+    Private Sub upsValidation_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '-- Populate Unit Weight combo with Pounds
         unitWeightComboBox.SelectedItem = "Pounds"
@@ -59,8 +57,7 @@ Partial Public Class upsValidation
                     ' form.
                     companyTextBox.Text = rdr("company")
                 Else
-                    ' Clearing on null keeps the box from holding text from an earlier run of this
-                    ' handler.
+                    ' A null company leaves the box empty.
                     companyTextBox.Text = String.Empty
                 End If
 
@@ -122,7 +119,7 @@ Partial Public Class upsValidation
                 End If
 
                 '-- Company Type
-                If Not IsDBNull(rdr("company")) Then
+                If Not IsDBNull(rdr("c_type")) Then
                     Me.companyType = rdr("c_type").ToString
                 Else
                     Me.companyType = String.Empty
@@ -665,8 +662,8 @@ Partial Public Class upsValidation
         End If
 
         '-- Populate State
-        If Me.state = "State 95" Then
-            stateComboBox.SelectedItem = "S97"
+        If Me.state = "State 96" Then
+            stateComboBox.SelectedItem = "S96"
         End If
 
         '-- Populate State
@@ -1000,8 +997,8 @@ Partial Public Class upsValidation
         End If
 
         '-- Populate State
-        If Me.state = "State 162" Then
-            stateComboBox.SelectedItem = "S162"
+        If Me.state = "State 163" Then
+            stateComboBox.SelectedItem = "S163"
         End If
 
         '-- Populate State

@@ -304,10 +304,10 @@ Partial Public Class upsValidation
             errLst &= vbNewLine & "- Postcode Must be MAX: 6 Characters"
         End If
         ' A length rule applies only when the mapped country is AU, and it measures the untrimmed
-        ' text, so surrounding spaces count. "200 " is four characters and fails, while "2000 " is
-        ' five and passes. Only the length is tested, so "12a45" also passes.
-        If CountryCode = "AU" And PostcodeTxtBox.Text.Length < 5 Then
-            errLst &= vbNewLine & "- Postcode Must be MIN: 5 Numerical Characters"
+        ' text, so surrounding spaces count. "200" is three characters and fails, while "2000", an
+        ' Australian postcode, is four and passes. Only the length is tested, so "12a4" also passes.
+        If CountryCode = "AU" And PostcodeTxtBox.Text.Length < 4 Then
+            errLst &= vbNewLine & "- Postcode Must be MIN: 4 Numerical Characters"
         End If
         ' Reference, amount and currency are meant to be filled together. This check catches a
         ' reference given without an amount or without a currency.
@@ -504,10 +504,8 @@ Partial Public Class upsValidation
                             ' The uppercased account number becomes a choice in the UPS username
                             ' list.
                             rR.ComboUPSAcct.Items.Add(AccountNoTXTBox.Text.Trim.ToString.ToUpper)
-                            ' Selects the first entry in the list, which is the entry just added
-                            ' only when the list was empty before. The Add above guarantees that
-                            ' Items(0) exists.
-                            rR.ComboUPSAcct.SelectedItem = rR.ComboUPSAcct.Items(0)
+                            ' Selects the last entry in the list, which is the entry just added.
+                            rR.ComboUPSAcct.SelectedItem = rR.ComboUPSAcct.Items(rR.ComboUPSAcct.Items.Count - 1)
                             'Get the applicaiton path
                             Dim path11 As String = Application.StartupPath
                             ' Same pattern as the other branch: created empty so the Finally can
@@ -549,7 +547,7 @@ Partial Public Class upsValidation
                         End If
                     Catch readEx As Exception
                         'Throw the error message
-                        MessageBox.Show(ex.Message.ToString, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
+                        MessageBox.Show(readEx.Message.ToString, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                         ' Clearing the flag keeps the form open after a database error in the
                         ' account-exists path. The button is not re-enabled here, and execution
                         ' still continues into the invoice or no-invoice step below.
@@ -714,8 +712,8 @@ Partial Public Class upsValidation
                     If (CurrencyTXTBox.Text.Trim = "Lari") Then invoice2.CurrencyCode = "GEL"
                     If (CurrencyTXTBox.Text.Trim = "Cedi") Then invoice2.CurrencyCode = "GHS"
                     If (CurrencyTXTBox.Text.Trim = "Gibraltar Pound") Then invoice2.CurrencyCode = "GIP"
-                    If (CurrencyTXTBox.Text.Trim = "Dalasi") Then invoice2.CurrencyCode = "GNF"
-                    If (CurrencyTXTBox.Text.Trim = "Quetzal") Then invoice2.CurrencyCode = "GUQ"
+                    If (CurrencyTXTBox.Text.Trim = "Dalasi") Then invoice2.CurrencyCode = "GMD"
+                    If (CurrencyTXTBox.Text.Trim = "Quetzal") Then invoice2.CurrencyCode = "GTQ"
                     If (CurrencyTXTBox.Text.Trim = "Guyana Dollar") Then invoice2.CurrencyCode = "GYD"
                     If (CurrencyTXTBox.Text.Trim = "Hong Kong Dollar") Then invoice2.CurrencyCode = "HKD"
                     If (CurrencyTXTBox.Text.Trim = "Honduran Lempira") Then invoice2.CurrencyCode = "HNL"
@@ -980,8 +978,8 @@ Partial Public Class upsValidation
                                 If (CurrencyTXTBox.Text.Trim = "Lari") Then invoice3.CurrencyCode = "GEL"
                                 If (CurrencyTXTBox.Text.Trim = "Cedi") Then invoice3.CurrencyCode = "GHS"
                                 If (CurrencyTXTBox.Text.Trim = "Gibraltar Pound") Then invoice3.CurrencyCode = "GIP"
-                                If (CurrencyTXTBox.Text.Trim = "Dalasi") Then invoice3.CurrencyCode = "GNF"
-                                If (CurrencyTXTBox.Text.Trim = "Quetzal") Then invoice3.CurrencyCode = "GUQ"
+                                If (CurrencyTXTBox.Text.Trim = "Dalasi") Then invoice3.CurrencyCode = "GMD"
+                                If (CurrencyTXTBox.Text.Trim = "Quetzal") Then invoice3.CurrencyCode = "GTQ"
                                 If (CurrencyTXTBox.Text.Trim = "Guyana Dollar") Then invoice3.CurrencyCode = "GYD"
                                 If (CurrencyTXTBox.Text.Trim = "Hong Kong Dollar") Then invoice3.CurrencyCode = "HKD"
                                 If (CurrencyTXTBox.Text.Trim = "Honduran Lempira") Then invoice3.CurrencyCode = "HNL"
@@ -1407,8 +1405,8 @@ Partial Public Class upsValidation
                     If (CurrencyTXTBox.Text.Trim = "Lari") Then invoice98.CurrencyCode = "GEL"
                     If (CurrencyTXTBox.Text.Trim = "Cedi") Then invoice98.CurrencyCode = "GHS"
                     If (CurrencyTXTBox.Text.Trim = "Gibraltar Pound") Then invoice98.CurrencyCode = "GIP"
-                    If (CurrencyTXTBox.Text.Trim = "Dalasi") Then invoice98.CurrencyCode = "GNF"
-                    If (CurrencyTXTBox.Text.Trim = "Quetzal") Then invoice98.CurrencyCode = "GUQ"
+                    If (CurrencyTXTBox.Text.Trim = "Dalasi") Then invoice98.CurrencyCode = "GMD"
+                    If (CurrencyTXTBox.Text.Trim = "Quetzal") Then invoice98.CurrencyCode = "GTQ"
                     If (CurrencyTXTBox.Text.Trim = "Guyana Dollar") Then invoice98.CurrencyCode = "GYD"
                     If (CurrencyTXTBox.Text.Trim = "Hong Kong Dollar") Then invoice98.CurrencyCode = "HKD"
                     If (CurrencyTXTBox.Text.Trim = "Honduran Lempira") Then invoice98.CurrencyCode = "HNL"
@@ -1662,11 +1660,11 @@ Partial Public Class upsValidation
                             accountExistsError = False
                         End If
                     Catch ex As Exception
-                        ' This handler shows the message and re-enables the button, but leaves
-                        ' accountExistsError unchanged, so the final check may still close the
-                        ' form.
+                        ' This handler shows the message, re-enables the button and clears
+                        ' accountExistsError, so the final check keeps the form open.
                         MessageBox.Show("Error: UPS Registration Service Error(General Exception)" & ex.Message, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                         BeginValintBTN.Enabled = True
+                        accountExistsError = False
                     Finally
 
                     End Try

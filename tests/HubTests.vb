@@ -39,6 +39,7 @@ Public Class HubTests
             Dim plain = Assert.Single(hub.CreateAddressValidationRequest("1 Main St", "  ", "Memphis", "TN", "38118", " ").AddressesToValidate)
             Assert.Equal({"1 Main St"}, plain.Address.StreetLines)
             Assert.Null(plain.CompanyName)
+            Assert.Equal({"1 Main St"}, hub.CreateAddressValidationRequest("1 Main St", Nothing, "Memphis", "TN", "38118", "Acme").AddressesToValidate(0).Address.StreetLines)
         End Using
     End Sub
 End Class

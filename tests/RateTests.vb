@@ -11,10 +11,10 @@ Public Class RateTests
     Sub AccountAndListChargesComeBackFromAQuote()
         Using window As New rR
             Assert.True(window.GetRateListRate("Memphis", "TN", "38118", "US", "FEDEX_GROUND", "YOUR_PACKAGING", Date.Today, 5D, "Residential", 0, "0", "0", "0"))
-            Assert.Equal({12.3D, 1.23D, 1.05D, 4.05D, 12.3D, 0D}, Charges(window, "dblBaseCharge", "dblEarnedDisc", "dblFuelAmount", "dblOtherAmount", "dblBaseCharge1", "dblEarnedDisc1"))
+            Assert.Equal({12.3D, 1.23D, 1.05D, 4.05D, 12.3D, 0D, 4.05D}, Charges(window, "dblBaseCharge", "dblEarnedDisc", "dblFuelAmount", "dblOtherAmount", "dblBaseCharge1", "dblEarnedDisc1", "dblOtherAmount1"))
 
-            Assert.True(window.GetRateListRate2("Austin", "TX", "78701", "US", "FEDEX_2_DAY", "FEDEX_BOX", Date.Today, 2D, "Commercial", 0, "0", "0", "0"))
-            Assert.Equal({27.6D, 4.14D, 2.35D, 0D, 27.6D, 0D}, Charges(window, "manualCheck1", "manualCheck2", "manualCheck5", "manualCheck6", "manualCheck7", "manualCheck8"))
+            Assert.True(window.GetRateListRate2("Austin", "TX", "78701", "US", "FEDEX_2_DAY", "FEDEX_BOX", Date.Today, 2D, "Residential", 0, "0", "0", "0"))
+            Assert.Equal({27.6D, 4.14D, 2.35D, 4.05D, 27.6D, 0D, 4.05D}, Charges(window, "manualCheck1", "manualCheck2", "manualCheck5", "manualCheck6", "manualCheck7", "manualCheck8", "manualCheck12"))
         End Using
     End Sub
 
@@ -40,7 +40,7 @@ Public Class RateTests
             Assert.Equal(25D, ground.RequestedShipment.RequestedPackageLineItems(0).SpecialServicesRequested.CodDetail.CodCollectionAmount.Amount)
 
             Dim express = window.CreateRateRequest("Memphis", "TN", "38118", "US", "PRIORITY_OVERNIGHT", "FEDEX_PAK", Date.Today, 3D, "Commercial", "0", "0", "0")
-            Assert.Equal({ShipmentSpecialServiceType.COD}, express.RequestedShipment.SpecialServicesRequested.SpecialServiceTypes)
+            Assert.Equal({ShipmentSpecialServiceType.SATURDAY_DELIVERY, ShipmentSpecialServiceType.COD}, express.RequestedShipment.SpecialServicesRequested.SpecialServiceTypes)
             Assert.Equal(25D, express.RequestedShipment.SpecialServicesRequested.CodDetail.CodCollectionAmount.Amount)
         End Using
     End Sub

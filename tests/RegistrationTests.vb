@@ -79,11 +79,13 @@ Public Class RegistrationTests
         Assert.Null(Registry.GetValue("HKEY_CURRENT_USER\software\winpro", "wpextrevhistory", Nothing))
         Assert.False(IO.File.Exists(IO.Path.Combine(Application.StartupPath, "db.dll")))
 
+        Logic.Instance.Receiver.textbox5.Text = "5125550199"
+        Logic.Instance.Receiver.textbox6.Text = "bo@example.com"
         Dim registration = Filled()
         Assert.Equal("Success|Form Has been succesfully Submitted", Assert.Single(Answering(Sub() registration.Button1.PerformClick())))
         Assert.True(registration.IsDisposed)
         SyncLock Program.Requests
-            Assert.Contains("sname=Ann+Lee&sphone=5125550100&semail=ann%40example.com&scompany=Acme+Freight", Program.Requests.Last())
+            Assert.Contains("&RPhone=5125550199&REmail=bo%40example.com&sctext7=&sctext8=&sname=Ann+Lee&sphone=5125550100&semail=ann%40example.com&scompany=Acme+Freight", Program.Requests.Last())
         End SyncLock
     End Sub
 End Class

@@ -17,6 +17,10 @@ Public Class SetupTests
         For i = 0 To boxes.Length - 1
             boxes(i).Text = "value" & i
         Next
+        screen.txtCity.Text = screen.txtStreet1.Text
+        Assert.Equal("|Name, Company, Street1, State, Zip, and City must be different.", Assert.Single(Answering(Sub() screen.Close())))
+        Assert.True(screen.Visible)
+        screen.txtCity.Text = "value4"
         Assert.Empty(Answering(Sub() screen.Close()))
 
         Using again As New frmSetup
@@ -50,7 +54,10 @@ Public Class SetupTests
                 Assert.Equal({"Excel", "12", "Acme Freight", "1 Dock Rd", "Austin", "TX", "78701", "US"},
                              {CStr(again.fileType.SelectedItem), again.defaultCharge.Text, again.txtCompany.Text, again.txtStreet1.Text, again.txtCity.Text, again.txtState.Text, again.txtZip.Text, again.txtCountry.Text})
                 Assert.Equal({True, True, True, True}, {again.radioBoth.Checked, again.radioOccasional.Checked, again.radioStartUPS.Checked, again.RadioUPSRetail.Checked})
+                again.txtCountry.Text = "USA"
+                Assert.Empty(Answering(Sub() again.Button3.PerformClick()))
             End Using
+            Assert.Equal("USA", Read("CourierData.mdb", "SELECT cCountry FROM CustomerInfo", "cCountry"))
         Finally
             CloseAll()
         End Try

@@ -5,7 +5,7 @@ Public Class TermsTests
     <Fact>
     Sub LoadShowsTheTermsForTheRequestsCountryAndLanguage()
         Using terms As New upsAgreement
-            terms.Show()
+            Assert.Empty(Answering(Sub() terms.Show()))
             Assert.StartsWith("UPS Technology Agreement for shippers in United States, in English.", terms.ExtendedText1.Text)
             Assert.Equal(Globals.CurrentText, terms.ExtendedText1.Text)
         End Using
@@ -14,7 +14,7 @@ Public Class TermsTests
     <Fact>
     Sub AcceptingBeforeTheEndIsRefused()
         Using terms As New upsAgreement
-            terms.Show()
+            Answering(Sub() terms.Show())
             terms.CheckBox1.Checked = True
             Dim said = Assert.Single(Answering(Sub() terms.Button2.PerformClick()))
             Assert.Contains("Please scroll to the bottom before confirmation!", said)
@@ -25,7 +25,7 @@ Public Class TermsTests
     <Fact>
     Sub PrintingDrawsEveryPageOfTheTerms()
         Using terms As New upsAgreement
-            terms.Show()
+            Answering(Sub() terms.Show())
             Dim preview As New PreviewPrintController
             terms.PrintDocument1.PrintController = preview
             terms.PrintDocument1.Print()

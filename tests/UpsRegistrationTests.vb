@@ -8,12 +8,12 @@ Public Class UpsRegistrationTests
         End SyncLock
     End Function
 
-    Private Shared Function Register(account As String, Optional invoice As String = "", Optional amount As String = "125.50") As List(Of String)
+    Private Shared Function Register(account As String, Optional invoice As String = "", Optional amount As String = "125.50", Optional country As String = "Canada", Optional postcode As String = "78701") As List(Of String)
         Dim screen As New upsValidation
         screen.Show()
         screen.txtAcct.Text = account
-        screen.txtZip.Text = "78701"
-        screen.cboCountry.SelectedItem = "Canada"
+        screen.txtZip.Text = postcode
+        screen.cboCountry.SelectedItem = country
         If invoice <> "" Then
             screen.txtInvoiceNum.Text = invoice
             screen.dtInvoiceDate.Value = Date.Today.AddDays(-10)
@@ -52,6 +52,25 @@ Public Class UpsRegistrationTests
         Dim before = Sent()
         Dim said = Register("12")
         Assert.StartsWith("UPS Registration Service Response|Please review the following errors:", Assert.Single(said))
+        Assert.DoesNotContain("Postcode Must be MIN", Assert.Single(Register("12", country:="Australia", postcode:="2000")))
         Assert.Equal(before, Sent())
+    End Sub
+
+    <Fact>
+    Sub LoadSelectsTheStoredRegionAndClosingKeepsWhatWasTyped()
+        Remove("elnolin.mdb")
+        For Each region In {"95", "96", "163"}
+            Execute("elnolin.mdb", "UPDATE tbl_customer SET state = ?, c_type = ?", "State " & region, "Partnership")
+            Using screen As New upsValidation
+                screen.Show()
+                Assert.Equal("S" & region, screen.stateComboBox.SelectedItem)
+                Assert.Equal("Partnership", StandIn.Field(screen, "companyType"))
+            End Using
+        Next
+        Dim typed As New upsValidation
+        typed.Show()
+        typed.companyTextBox.Text = "Typed Co"
+        Assert.Empty(Answering(Sub() typed.Close()))
+        Assert.Equal("Typed Co", typed.companyTextBox.Text)
     End Sub
 End Class

@@ -1,5 +1,6 @@
 ' The FedEx rate service (getRates, Rate v13): a quote computed from the package's weight, the
-' service and the packaging, with an earned discount, a fuel surcharge and a residential surcharge.
+' service and the packaging, with an earned discount, a fuel surcharge and a residential surcharge,
+' each rate given for the package and, the same for a one-package shipment, for the shipment.
 Imports System.Globalization
 
 Public Module FedExRate
@@ -49,7 +50,9 @@ Public Module FedExRate
             New XElement(v13 + "Notifications", New XElement(v13 + "Message", "Request was successfully processed.")),
             New XElement(v13 + "RateReplyDetails",
                 Detail("PAYOR_ACCOUNT_PACKAGE", list, earned, fuel, residential),
-                Detail("PAYOR_LIST_PACKAGE", list, 0D, fuel, residential))))
+                Detail("PAYOR_ACCOUNT_SHIPMENT", list, earned, fuel, residential),
+                Detail("PAYOR_LIST_PACKAGE", list, 0D, fuel, residential),
+                Detail("PAYOR_LIST_SHIPMENT", list, 0D, fuel, residential))))
     End Function
 
     Private Function Detail(rateType As String, list As Decimal, earned As Decimal, fuel As Decimal, residential As Boolean) As XElement

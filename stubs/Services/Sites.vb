@@ -15,7 +15,7 @@ Public Module Sites
     ''' <summary>
     ''' The fields the registration form sends: shipper (B*), receiver (R*) and the sender's own.
     ''' </summary>
-    Private ReadOnly RegistrationFields As String() = {"BL", "BC", "BCity", "BP", "BPhone", "BEmail", "RS", "RC", "RCity", "RP", "sname", "sphone", "semail", "scompany", "Instruction"}
+    Private ReadOnly RegistrationFields As String() = {"BL", "BC", "BCity", "BP", "BPhone", "BEmail", "RS", "RC", "RCity", "RP", "RPhone", "REmail", "sctext7", "sctext8", "sname", "sphone", "semail", "scompany", "Instruction"}
 
     Public Function Registration(query As NameValueCollection) As String
         Dim missing = RegistrationFields.Where(Function(f) query(f) Is Nothing).ToList()

@@ -3,7 +3,7 @@
 Public Module UpsTerms
 
     Private ReadOnly Topics As String() = {"the shipping software", "rates and quotes", "tracking data", "labels printed with it",
-        "the shipper's account", "charges and payment", "claims for loss or damage", "the end of this agreement"}
+        "the shipper's account", "charges and payment", "late payment and default", "claims for loss or damage", "the end of this agreement"}
 
     Public Function Answer(body As String) As String
         Dim request As XDocument
