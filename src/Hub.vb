@@ -127,19 +127,16 @@ Partial Public Class Hub
       request.AddressesToValidate(0).Address = New Address()
 
 
-      ' multi line address 2: no second line at all is sent as a blank one, so the first still goes.
-      If S2 Is Nothing Then S2 = String.Empty
-      If S2 IsNot Nothing Then
-         ' A blank or whitespace-only second line yields a one-element StreetLines array, so no
-         ' empty street line is sent.
-         If S2.Trim = String.Empty Then
-            request.AddressesToValidate(0).Address.StreetLines = New String(0) {}
-            request.AddressesToValidate(0).Address.StreetLines(0) = S1
-         Else
-            request.AddressesToValidate(0).Address.StreetLines = New String(1) {}
-            request.AddressesToValidate(0).Address.StreetLines(0) = S1
-            request.AddressesToValidate(0).Address.StreetLines(1) = S2
-         End If
+      ' multi line address 2
+      ' A missing, blank or whitespace-only second line yields a one-element StreetLines array, so
+      ' the first line is sent and no empty street line is.
+      If S2 Is Nothing OrElse S2.Trim = String.Empty Then
+         request.AddressesToValidate(0).Address.StreetLines = New String(0) {}
+         request.AddressesToValidate(0).Address.StreetLines(0) = S1
+      Else
+         request.AddressesToValidate(0).Address.StreetLines = New String(1) {}
+         request.AddressesToValidate(0).Address.StreetLines(0) = S1
+         request.AddressesToValidate(0).Address.StreetLines(1) = S2
       End If
 
 
