@@ -5,14 +5,14 @@ Public Class Dialog1
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         ' CancelAsync throws InvalidOperationException when WorkerSupportsCancellation is False,
-        ' hence that check. It only sets CancellationPending, so the work stops only if Form1's
+        ' hence that check. It only sets CancellationPending, so the work stops only if rR's
         ' DoWork polls that flag.
         If rR.SortWorker.IsBusy Then
             If rR.SortWorker.WorkerSupportsCancellation Then
                 rR.SortWorker.CancelAsync()
             End If
         End If
-        ' The dialog closes at once, without waiting for Form1's worker to stop.
+        ' The dialog closes at once, without waiting for rR's worker to stop.
         Me.Close()
     End Sub
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing

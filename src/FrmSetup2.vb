@@ -14,7 +14,7 @@ Partial Public Class frmSetup2
 
     ''' <summary>
     ''' Settings are written on every close, including the closes issued by Button3 and Button4. The
-    ''' chosen radio buttons are also copied to frmMain.
+    ''' chosen radio buttons are also copied to rR, the main window.
     ''' </summary>
     Private Sub frmSetup2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim strFolderPath As String = Application.StartupPath
@@ -64,7 +64,7 @@ Partial Public Class frmSetup2
         End If
         If radioUPSDaily.Checked = True Then
             cmd.Parameters.AddWithValue("@P12", "Per Load")
-            ' frmMain is changed here, before ExecuteNonQuery, so it keeps the new choice even if
+            ' rR is changed here, before ExecuteNonQuery, so it keeps the new choice even if
             ' the write then fails.
             My.Forms.rR.radioUPSDaily.Checked = True
         ElseIf radioUPSOccasional.Checked = True Then
@@ -81,7 +81,7 @@ Partial Public Class frmSetup2
         Finally
             cn.Close()
         End Try
-        ' These steps run after the Try block, so frmMain follows the radio buttons even when the
+        ' These steps run after the Try block, so rR follows the radio buttons even when the
         ' database write failed.
         If radioDaily.Checked = True Then
             My.Forms.rR.radioRegularPickup.Checked = True

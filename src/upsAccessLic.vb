@@ -7,7 +7,7 @@ Partial Public Class upsAccessLic
     ''' warning.
     ''' </summary>
     Private Sub upsAccessLic_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
-        ' Accessing My.Forms.MainForm uses the VB default instance and creates one if none
+        ' Accessing My.Forms.rR uses the VB default instance and creates one if none
         ' exists yet. Both windows drop out of always-on-top first, so the warning box and any
         ' browser window opened below are not held underneath them.
         My.Forms.rR.TopMost = False
