@@ -5,30 +5,30 @@ Public Class Dialog1
     End Sub
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
         ' CancelAsync throws InvalidOperationException when WorkerSupportsCancellation is False,
-        ' hence that check. It only sets CancellationPending, so the work stops only if rR's
+        ' hence that check. It only sets CancellationPending, so the work stops only if frmMain's
         ' DoWork polls that flag.
-        If rR.SortWorker.IsBusy Then
-            If rR.SortWorker.WorkerSupportsCancellation Then
-                rR.SortWorker.CancelAsync()
+        If frmMain.SortWorker.IsBusy Then
+            If frmMain.SortWorker.WorkerSupportsCancellation Then
+                frmMain.SortWorker.CancelAsync()
             End If
         End If
-        ' The dialog closes at once, without waiting for rR's worker to stop.
+        ' The dialog closes at once, without waiting for frmMain's worker to stop.
         Me.Close()
     End Sub
     Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If ProgressBar1.Value = 100 Then
-            rR.Enabled = True
+            frmMain.Enabled = True
         Else
-            If rR.SortWorker.IsBusy Then
-                If rR.SortWorker.WorkerSupportsCancellation Then
-                    rR.SortWorker.CancelAsync()
+            If frmMain.SortWorker.IsBusy Then
+                If frmMain.SortWorker.WorkerSupportsCancellation Then
+                    frmMain.SortWorker.CancelAsync()
                 End If
             End If
-            rR.Enabled = True
+            frmMain.Enabled = True
         End If
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        rR.Enabled = False
+        frmMain.Enabled = False
         Cancel_Button.Enabled = True
         Button2.Visible = False
         BackgroundWorker1.RunWorkerAsync()

@@ -14,7 +14,7 @@ Partial Public Class frmSetup2
 
     ''' <summary>
     ''' Settings are written on every close, including the closes issued by Button3 and Button4. The
-    ''' chosen radio buttons are also copied to rR, the main window.
+    ''' chosen radio buttons are also copied to frmMain, the main window.
     ''' </summary>
     Private Sub frmSetup2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Dim strFolderPath As String = Application.StartupPath
@@ -64,15 +64,15 @@ Partial Public Class frmSetup2
         End If
         If radioUPSDaily.Checked = True Then
             cmd.Parameters.AddWithValue("@P12", "Per Load")
-            ' rR is changed here, before ExecuteNonQuery, so it keeps the new choice even if
+            ' frmMain is changed here, before ExecuteNonQuery, so it keeps the new choice even if
             ' the write then fails.
-            My.Forms.rR.radioUPSDaily.Checked = True
+            My.Forms.frmMain.radioUPSDaily.Checked = True
         ElseIf radioUPSOccasional.Checked = True Then
             cmd.Parameters.AddWithValue("@P12", "Once Daily")
-            My.Forms.rR.radioUPSOccasional.Checked = True
+            My.Forms.frmMain.radioUPSOccasional.Checked = True
         ElseIf RadioUPSRetail.Checked = True Then
             cmd.Parameters.AddWithValue("@P12", "Retail")
-            My.Forms.rR.radioUPSRetail.Checked = True
+            My.Forms.frmMain.radioUPSRetail.Checked = True
         End If
         cmd.ExecuteNonQuery()
 
@@ -81,13 +81,13 @@ Partial Public Class frmSetup2
         Finally
             cn.Close()
         End Try
-        ' These steps run after the Try block, so rR follows the radio buttons even when the
+        ' These steps run after the Try block, so frmMain follows the radio buttons even when the
         ' database write failed.
         If radioDaily.Checked = True Then
-            My.Forms.rR.radioRegularPickup.Checked = True
+            My.Forms.frmMain.radioRegularPickup.Checked = True
         End If
         If radioOccasional.Checked = True Then
-            My.Forms.rR.RadioOccasionialPickup.Checked = True
+            My.Forms.frmMain.RadioOccasionialPickup.Checked = True
         End If
     End Sub
 
@@ -203,7 +203,7 @@ Partial Public Class frmSetup2
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         ' Both forms drop TopMost so the browser opened next can come to the front.
         TopMost = False
-        My.Forms.rR.TopMost = False
+        My.Forms.frmMain.TopMost = False
         ' Slashes are removed from EditionType before it goes into the query string, so
         ' "1111/2222/3333" becomes "111122223333".
         System.Diagnostics.Process.Start("http://registration.example/customer/register.php?Edition=" & EditionType.Replace("/", String.Empty))
@@ -379,8 +379,8 @@ Bypass:
             ElseIf radioOccasional.Checked = True Then
                 cmd.Parameters.AddWithValue("@p10", "Once Daily")
             End If
-            If radioDaily.Checked = True Then My.Forms.rR.radioRegularPickup.Checked = True
-            If radioOccasional.Checked = True Then My.Forms.rR.RadioOccasionialPickup.Checked = True
+            If radioDaily.Checked = True Then My.Forms.frmMain.radioRegularPickup.Checked = True
+            If radioOccasional.Checked = True Then My.Forms.frmMain.RadioOccasionialPickup.Checked = True
 
             If radioStartFedex.Checked = True Then
                 cmd.Parameters.AddWithValue("@P11", "G Rates")
@@ -390,13 +390,13 @@ Bypass:
 
             If radioUPSDaily.Checked = True Then
                 cmd.Parameters.AddWithValue("@P12", "Per Load")
-                My.Forms.rR.radioUPSDaily.Checked = True
+                My.Forms.frmMain.radioUPSDaily.Checked = True
             ElseIf radioUPSOccasional.Checked = True Then
                 cmd.Parameters.AddWithValue("@P12", "Once Daily")
-                My.Forms.rR.radioUPSOccasional.Checked = True
+                My.Forms.frmMain.radioUPSOccasional.Checked = True
             ElseIf RadioUPSRetail.Checked = True Then
                 cmd.Parameters.AddWithValue("@P12", "Retail")
-                My.Forms.rR.radioUPSRetail.Checked = True
+                My.Forms.frmMain.radioUPSRetail.Checked = True
             End If
             cmd.ExecuteNonQuery()
 

@@ -87,9 +87,9 @@ End Class
 Public Class Forms
     Public Shared ReadOnly Property Instance As New Forms
 
-    Public ReadOnly Property UpsRate As rR
+    Public ReadOnly Property UpsRate As frmMain
         Get
-            Return My.Forms.rR
+            Return My.Forms.frmMain
         End Get
     End Property
 

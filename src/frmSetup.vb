@@ -390,11 +390,11 @@ Public Class frmSetup
     End Sub
 
     ''' <summary>
-    ''' Opens the default instance of rR, the main window, without closing this form. Settings are
+    ''' Opens the default instance of frmMain, the main window, without closing this form. Settings are
     ''' saved only when this form itself closes, and TopMost keeps it above the main window.
     ''' </summary>
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
-        rR.Show()
+        frmMain.Show()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -373,7 +373,7 @@ Partial Public Class upsAccessLic
                 ' Runs on success and failure alike, including when Open never succeeded.
                 con.Close()
             End Try
-        ElseIf rR.ComboUPSAcct.Items.Count = 0 Then
+        ElseIf frmMain.ComboUPSAcct.Items.Count = 0 Then
             Dim strAppPath As String = Application.StartupPath
             Dim con As New OleDb.OleDbConnection()
             Try

@@ -7,10 +7,10 @@ Partial Public Class upsAccessLic
     ''' warning.
     ''' </summary>
     Private Sub upsAccessLic_FormClosing(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosing
-        ' Accessing My.Forms.rR uses the VB default instance and creates one if none
+        ' Accessing My.Forms.frmMain uses the VB default instance and creates one if none
         ' exists yet. Both windows drop out of always-on-top first, so the warning box and any
         ' browser window opened below are not held underneath them.
-        My.Forms.rR.TopMost = False
+        My.Forms.frmMain.TopMost = False
         ' This clears the dialog's own always-on-top flag. Clearing only the main form's flag
         ' would leave this window above everything else until it is gone.
         TopMost = False

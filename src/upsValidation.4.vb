@@ -503,9 +503,9 @@ Partial Public Class upsValidation
                         Else
                             ' The uppercased account number becomes a choice in the UPS username
                             ' list.
-                            rR.ComboUPSAcct.Items.Add(AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                            frmMain.ComboUPSAcct.Items.Add(AccountNoTXTBox.Text.Trim.ToString.ToUpper)
                             ' Selects the last entry in the list, which is the entry just added.
-                            rR.ComboUPSAcct.SelectedItem = rR.ComboUPSAcct.Items(rR.ComboUPSAcct.Items.Count - 1)
+                            frmMain.ComboUPSAcct.SelectedItem = frmMain.ComboUPSAcct.Items(frmMain.ComboUPSAcct.Items.Count - 1)
                             'Get the applicaiton path
                             Dim path11 As String = Application.StartupPath
                             ' Same pattern as the other branch: created empty so the Finally can

@@ -49,7 +49,7 @@ Module Dialogs
     ''' <summary>
     ''' Drops one file on the main window's spreadsheet box, as a user dragging it from a file manager.
     ''' </summary>
-    Sub DropFile(window As rR, file As String)
+    Sub DropFile(window As frmMain, file As String)
         Dim drop As New DragEventArgs(New DataObject(DataFormats.FileDrop, New String() {file}), 0, 0, 0, DragDropEffects.All, DragDropEffects.All)
         GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(window.SpreadsheetTextBox, {drop})
     End Sub
@@ -74,7 +74,7 @@ Module Dialogs
     End Function
 
     Private Function Query(fileName As String, statement As String, values As Object(), use As Func(Of Object, Object)) As Object
-        Dim program = GetType(rR).Assembly
+        Dim program = GetType(frmMain).Assembly
         Dim db As Object = Activator.CreateInstance(program.GetType("System.Data.OleDb.OleDbConnection"), "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & IO.Path.Combine(Application.StartupPath, fileName))
         db.Open()
         Try

@@ -15,7 +15,7 @@ Public Class MainWindowTests
     Sub FirstRunStartsATrialWithTheWindowEnabled()
         Remove("chsort_member.accdb")
         Registry.CurrentUser.CreateSubKey(TrialKey).DeleteValue("Open", False)
-        Dim window As New rR
+        Dim window As New frmMain
         Try
             window.Show()
             Assert.True(window.Enabled)
@@ -25,7 +25,7 @@ Public Class MainWindowTests
             Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Form3)
             CloseAll()
             ' The second start, on the same data files, reads the licence that the first one wrote.
-            window = New rR
+            window = New frmMain
             window.Show()
             Assert.True(window.Enabled)
             Assert.Equal(expiry, AppGlobals.ExpiryDate)
@@ -39,7 +39,7 @@ Public Class MainWindowTests
     Sub ExpiredTrialDisablesTheWindowAndOpensActivation()
         Remove("chsort_member.accdb")
         Registry.SetValue("HKEY_CURRENT_USER\" & TrialKey, "Open", Encrypted(Date.Today.AddDays(-1).ToShortDateString()))
-        Dim window As New rR
+        Dim window As New frmMain
         Try
             window.Show()
             Assert.False(window.Enabled)
@@ -58,7 +58,7 @@ Public Class MainWindowTests
         FirstRunStartsATrialWithTheWindowEnabled() ' the licence below replaces the one that the first run wrote
         Dim expiry = Date.Today.AddDays(daysLeft).ToShortDateString()
         Execute("chsort_member.accdb", "UPDATE chsort_member SET memberno=?", Encrypted(AppGlobals.MachineId.Replace("-", "") & expiry & "PLACEHOLDER_LICENSE_SUFFIX"))
-        Dim window As New rR
+        Dim window As New frmMain
         Try
             window.Show()
             Assert.Equal(enabled, window.Enabled)
@@ -75,7 +75,7 @@ Public Class MainWindowTests
         IO.Directory.CreateDirectory(folder)
         Dim file = IO.Path.Combine(folder, "orders.csv")
         IO.File.WriteAllText(file, """Ship To"",Company,Street,Weight" & vbCrLf & "Ann,Acme,1 Main St,4" & vbCrLf)
-        Using window As New rR
+        Using window As New frmMain
             DropFile(window, file)
             Assert.Equal(file, window.SpreadsheetTextBox.Text)
             Assert.Equal(folder, window.OutputFolderTextBox.Text)

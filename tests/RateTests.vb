@@ -3,13 +3,13 @@ Imports ElnoLin.FedExWebReference
 <Collection("StandIn")>
 Public Class RateTests
 
-    Private Shared Function Charges(window As rR, ParamArray names As String()) As Decimal()
+    Private Shared Function Charges(window As frmMain, ParamArray names As String()) As Decimal()
         Return names.Select(Function(n) CDec(StandIn.Field(window, n))).ToArray()
     End Function
 
     <Fact>
     Sub AccountAndListChargesComeBackFromAQuote()
-        Using window As New rR
+        Using window As New frmMain
             Assert.True(window.GetRateListRate("Memphis", "TN", "38118", "US", "FEDEX_GROUND", "YOUR_PACKAGING", Date.Today, 5D, "Residential", 0, "0", "0", "0"))
             Assert.Equal({12.3D, 1.23D, 1.05D, 4.05D, 12.3D, 0D, 4.05D}, Charges(window, "dblBaseCharge", "dblEarnedDisc", "dblFuelAmount", "dblOtherAmount", "dblBaseCharge1", "dblEarnedDisc1", "dblOtherAmount1"))
 
@@ -20,7 +20,7 @@ Public Class RateTests
 
     <Fact>
     Sub RefusedQuoteReturnsFalseAndRecordsTheNotification()
-        Using window As New rR
+        Using window As New frmMain
             Assert.False(window.GetRateListRate("Memphis", "TN", "38118", "US", "FEDEX_GROUND", "YOUR_PACKAGING", Date.Today, 0D, "Commercial", 0, "0", "0", "0"))
             Assert.False(window.GetRateListRate2("Memphis", "TN", "38118", "US", "FEDEX_GROUND", "YOUR_PACKAGING", Date.Today, 0D, "Commercial", 6, "0", "0", "0"))
             Assert.Equal({"Weight is missing or not above zero."}, CType(StandIn.Field(window, "rrDescList"), ArrayList).Cast(Of String))
@@ -31,7 +31,7 @@ Public Class RateTests
 
     <Fact>
     Sub CodAndSaturdayOptionsReachTheRequest()
-        Using window As New rR
+        Using window As New frmMain
             window.checkCOD.Checked = True
             window.txtCODCollect.Text = "25"
             window.CheckSaturday.Checked = True

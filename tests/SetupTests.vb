@@ -83,7 +83,7 @@ Public Class SetupTests
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "elnolin-columns.csv")
         IO.File.WriteAllText(file, "Consignee,City,Kg" & vbCrLf)
         Try
-            DropFile(My.Forms.rR, file)
+            DropFile(My.Forms.frmMain, file)
             AppGlobals.MachineId = "ab12-cd34-ef56"
             My.Forms.frmSetup2.Show()
             My.Forms.frmSetup2.Button1.PerformClick()
@@ -96,7 +96,7 @@ Public Class SetupTests
 
     <Fact>
     Sub MenuOpensItsScreens()
-        Using window As New rR
+        Using window As New frmMain
             Try
                 window.OptionsMenuItem.PerformClick()
                 window.HelpTopicsMenuItem.PerformClick()
@@ -123,7 +123,7 @@ Public Class SetupTests
         guard.Start()
         Assert.Equal(DialogResult.OK, progress.ShowDialog())
         guard.Dispose()
-        Assert.True(My.Forms.rR.Enabled)
+        Assert.True(My.Forms.frmMain.Enabled)
         Assert.False(progress.Button2.Visible)
     End Sub
 End Class

@@ -1,10 +1,10 @@
-Partial Class rR
+Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rR))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMain))
         Me.MainMenu = New System.Windows.Forms.MenuStrip
         Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ExitMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -2684,7 +2684,7 @@ Partial Class rR
         Me.GroupBox12.ResumeLayout(False)
         Me.GroupBox12.PerformLayout()
         '
-        'rR
+        'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -2708,7 +2708,7 @@ Partial Class rR
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MainMenu
         Me.MaximizeBox = False
-        Me.Name = "rR"
+        Me.Name = "frmMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "ElnoLin"
         Me.MainMenu.ResumeLayout(False)

@@ -5,7 +5,7 @@ Imports System.Xml
 Imports System.Xml.XPath
 Imports System.Math
 
-Partial Public Class rR
+Partial Public Class frmMain
     Inherits Form
 
     ' for rate quote

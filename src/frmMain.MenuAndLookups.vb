@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Management
 
-Partial Public Class rR
+Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

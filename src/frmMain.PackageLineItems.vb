@@ -3,7 +3,7 @@ Imports ExtendedRichTextBox
 Imports System.IO.Path
 
 
-Partial Public Class rR
+Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Public Sub SetPackageLineItems(ByRef request As FedExWebReference.RateRequest, ByVal weight As Decimal, ByVal yourPackaging As Boolean, ByVal len As String, ByVal width As String, ByVal height As String)
@@ -90,10 +90,10 @@ Partial Public Class rR
 
     End Sub
 
-    Private Sub rR_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
+    Private Sub frmMain_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Enter
     End Sub
 
-    Private Sub rR_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Saved settings are not applied while the application is closing for an install.
         If AutomaticUpdater.ClosingForInstall Then

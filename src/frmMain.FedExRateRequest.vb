@@ -5,7 +5,7 @@ Imports System.Security.Cryptography
 Imports System.Web.Mail
 Imports System.Web
 
-Partial Public Class rR
+Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
 #Region "  Retrieve the Rates Object  "

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Data.OleDb
 
-Partial Public Class rR
+Partial Public Class frmMain
     Inherits Form
 
 #Region "First Time"

@@ -1,6 +1,6 @@
 Imports System.IO
 
-Partial Class rR
+Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
     Private FILEPATH As String

@@ -1,4 +1,4 @@
-Partial Class rR
+Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents sj As System.Windows.Forms.TabPage

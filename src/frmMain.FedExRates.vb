@@ -8,7 +8,7 @@ Imports System.Web.HttpUtility
 Imports System.Management
 Imports System.Runtime.InteropServices
 
-Partial Public Class rR
+Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
