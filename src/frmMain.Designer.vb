@@ -1615,10 +1615,10 @@ Partial Class frmMain
         Me.__n55a1ccfcd6970912a506db07 = New System.Windows.Forms.CheckBox
         Me.__n34076af207f959f0a3b08650 = New System.Windows.Forms.CheckBox
         Me.__n5304e0d40fe0fc9cc62b1019 = New System.Windows.Forms.CheckBox
-        Me.__n244dd52fc749bab4bcedadbb = New System.Windows.Forms.CheckBox
-        Me.__n4121206ecdab9362fe099453 = New System.Windows.Forms.TextBox
-        Me.__nf8bc3c1bdcd75648d56b18b4 = New System.Windows.Forms.TextBox
-        Me.__n6511238d5076cf7c8a828b12 = New System.Windows.Forms.TextBox
+        Me.upsCheckDimensions = New System.Windows.Forms.CheckBox
+        Me.txtUpsDimension1 = New System.Windows.Forms.TextBox
+        Me.txtUpsDimension2 = New System.Windows.Forms.TextBox
+        Me.txtUpsDimension3 = New System.Windows.Forms.TextBox
         Me.__n2044ceb4efae82bd5e0361af = New System.Windows.Forms.CheckBox
         Me.__nf650a220e2a5ead5ddeaba39 = New System.Windows.Forms.CheckBox
         Me.__n3609e86e30c5a5b25f6a7659 = New System.Windows.Forms.CheckBox
@@ -2099,10 +2099,10 @@ Partial Class frmMain
         Me.UpsRateTab.Controls.Add(Me.__n55a1ccfcd6970912a506db07)
         Me.UpsRateTab.Controls.Add(Me.__n34076af207f959f0a3b08650)
         Me.UpsRateTab.Controls.Add(Me.__n5304e0d40fe0fc9cc62b1019)
-        Me.UpsRateTab.Controls.Add(Me.__n244dd52fc749bab4bcedadbb)
-        Me.UpsRateTab.Controls.Add(Me.__n4121206ecdab9362fe099453)
-        Me.UpsRateTab.Controls.Add(Me.__nf8bc3c1bdcd75648d56b18b4)
-        Me.UpsRateTab.Controls.Add(Me.__n6511238d5076cf7c8a828b12)
+        Me.UpsRateTab.Controls.Add(Me.upsCheckDimensions)
+        Me.UpsRateTab.Controls.Add(Me.txtUpsDimension1)
+        Me.UpsRateTab.Controls.Add(Me.txtUpsDimension2)
+        Me.UpsRateTab.Controls.Add(Me.txtUpsDimension3)
         Me.UpsRateTab.Controls.Add(Me.__n2044ceb4efae82bd5e0361af)
         Me.UpsRateTab.Controls.Add(Me.__nf650a220e2a5ead5ddeaba39)
         Me.UpsRateTab.Controls.Add(Me.__n3609e86e30c5a5b25f6a7659)
@@ -2174,35 +2174,35 @@ Partial Class frmMain
         Me.__n5304e0d40fe0fc9cc62b1019.TabIndex = 47
         Me.__n5304e0d40fe0fc9cc62b1019.UseVisualStyleBackColor = True
         '
-        '__n244dd52fc749bab4bcedadbb
+        'upsCheckDimensions
         '
-        Me.__n244dd52fc749bab4bcedadbb.AutoSize = True
-        Me.__n244dd52fc749bab4bcedadbb.Location = New System.Drawing.Point(127, 40)
-        Me.__n244dd52fc749bab4bcedadbb.Name = "__n244dd52fc749bab4bcedadbb"
-        Me.__n244dd52fc749bab4bcedadbb.Size = New System.Drawing.Size(20, 17)
-        Me.__n244dd52fc749bab4bcedadbb.TabIndex = 48
-        Me.__n244dd52fc749bab4bcedadbb.UseVisualStyleBackColor = True
+        Me.upsCheckDimensions.AutoSize = True
+        Me.upsCheckDimensions.Location = New System.Drawing.Point(127, 40)
+        Me.upsCheckDimensions.Name = "upsCheckDimensions"
+        Me.upsCheckDimensions.Size = New System.Drawing.Size(20, 17)
+        Me.upsCheckDimensions.TabIndex = 48
+        Me.upsCheckDimensions.UseVisualStyleBackColor = True
         '
-        '__n4121206ecdab9362fe099453
+        'txtUpsDimension1
         '
-        Me.__n4121206ecdab9362fe099453.Location = New System.Drawing.Point(242, 40)
-        Me.__n4121206ecdab9362fe099453.Name = "__n4121206ecdab9362fe099453"
-        Me.__n4121206ecdab9362fe099453.Size = New System.Drawing.Size(100, 20)
-        Me.__n4121206ecdab9362fe099453.TabIndex = 49
+        Me.txtUpsDimension1.Location = New System.Drawing.Point(242, 40)
+        Me.txtUpsDimension1.Name = "txtUpsDimension1"
+        Me.txtUpsDimension1.Size = New System.Drawing.Size(100, 20)
+        Me.txtUpsDimension1.TabIndex = 49
         '
-        '__nf8bc3c1bdcd75648d56b18b4
+        'txtUpsDimension2
         '
-        Me.__nf8bc3c1bdcd75648d56b18b4.Location = New System.Drawing.Point(357, 40)
-        Me.__nf8bc3c1bdcd75648d56b18b4.Name = "__nf8bc3c1bdcd75648d56b18b4"
-        Me.__nf8bc3c1bdcd75648d56b18b4.Size = New System.Drawing.Size(100, 20)
-        Me.__nf8bc3c1bdcd75648d56b18b4.TabIndex = 50
+        Me.txtUpsDimension2.Location = New System.Drawing.Point(357, 40)
+        Me.txtUpsDimension2.Name = "txtUpsDimension2"
+        Me.txtUpsDimension2.Size = New System.Drawing.Size(100, 20)
+        Me.txtUpsDimension2.TabIndex = 50
         '
-        '__n6511238d5076cf7c8a828b12
+        'txtUpsDimension3
         '
-        Me.__n6511238d5076cf7c8a828b12.Location = New System.Drawing.Point(12, 68)
-        Me.__n6511238d5076cf7c8a828b12.Name = "__n6511238d5076cf7c8a828b12"
-        Me.__n6511238d5076cf7c8a828b12.Size = New System.Drawing.Size(100, 20)
-        Me.__n6511238d5076cf7c8a828b12.TabIndex = 51
+        Me.txtUpsDimension3.Location = New System.Drawing.Point(12, 68)
+        Me.txtUpsDimension3.Name = "txtUpsDimension3"
+        Me.txtUpsDimension3.Size = New System.Drawing.Size(100, 20)
+        Me.txtUpsDimension3.TabIndex = 51
         '
         '__n2044ceb4efae82bd5e0361af
         '
@@ -2918,10 +2918,10 @@ Partial Class frmMain
     Friend WithEvents __n55a1ccfcd6970912a506db07 As System.Windows.Forms.CheckBox
     Friend WithEvents __n34076af207f959f0a3b08650 As System.Windows.Forms.CheckBox
     Friend WithEvents __n5304e0d40fe0fc9cc62b1019 As System.Windows.Forms.CheckBox
-    Friend WithEvents __n244dd52fc749bab4bcedadbb As System.Windows.Forms.CheckBox
-    Friend WithEvents __n4121206ecdab9362fe099453 As System.Windows.Forms.TextBox
-    Friend WithEvents __nf8bc3c1bdcd75648d56b18b4 As System.Windows.Forms.TextBox
-    Friend WithEvents __n6511238d5076cf7c8a828b12 As System.Windows.Forms.TextBox
+    Friend WithEvents upsCheckDimensions As System.Windows.Forms.CheckBox
+    Friend WithEvents txtUpsDimension1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtUpsDimension2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtUpsDimension3 As System.Windows.Forms.TextBox
     Friend WithEvents __n2044ceb4efae82bd5e0361af As System.Windows.Forms.CheckBox
     Friend WithEvents __nf650a220e2a5ead5ddeaba39 As System.Windows.Forms.CheckBox
     Friend WithEvents __n3609e86e30c5a5b25f6a7659 As System.Windows.Forms.CheckBox

@@ -166,7 +166,7 @@ Partial Class frmMain
     End Sub
 
     Private Sub BrowseBtn_Click(sender As Object, e As System.EventArgs) Handles BrowseBtn.Click
-        acw()
+        ResetRateQuote()
     End Sub
 
     Private Sub OpenWebPage_Click(sender As Object, e As System.EventArgs)

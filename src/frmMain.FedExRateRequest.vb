@@ -35,8 +35,8 @@ Partial Public Class frmMain
     Private localZip As String
     Private localCountry As String
 
-    Private upsAccountNumber As String
-    Private upsPackagingType As String
+    Private fedexKey As String
+    Private fedexPassword As String
 
     Private localAccountNumber As String
     Private localMeterNumber As String
@@ -254,10 +254,10 @@ Partial Public Class frmMain
         LoadShipper()
         request.WebAuthenticationDetail = New WebAuthenticationDetail()
         request.WebAuthenticationDetail.UserCredential = New WebAuthenticationCredential()
-        ' Key and Password come from upsAccountNumber and upsPackagingType, so those fields have
+        ' Key and Password come from fedexKey and fedexPassword, so those fields have
         ' to be set before any request is built.
-        request.WebAuthenticationDetail.UserCredential.Key = upsAccountNumber
-        request.WebAuthenticationDetail.UserCredential.Password = upsPackagingType
+        request.WebAuthenticationDetail.UserCredential.Key = fedexKey
+        request.WebAuthenticationDetail.UserCredential.Password = fedexPassword
 
         'We'll need to get these values from a db or wherever relevant.
         request.ClientDetail = New ClientDetail()

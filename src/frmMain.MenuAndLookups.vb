@@ -60,10 +60,11 @@ Partial Public Class frmMain
     Private dblBaseCharge1, dblEarnedDisc1, dblBonusDisc1, dblPreferredDisc1, dblFuelAmount1, dblOtherAmount1 As Decimal
 
     ''' <summary>
-    ''' UPS rating (acu, acw): the access licence, user id and password, and the lists it clears.
+    ''' UPS rating (GetUpsRate, ResetRateQuote): the access licence, user id and password, and the
+    ''' lists it clears.
     ''' </summary>
-    Private bk, bl, bm, bq As String
-    Private ce, cl, cm, cn, cp, cq, cr, cs, ct, cu, cv, cw, cx, cy, cz As New ArrayList
+    Private upsAccessLicenseNumber, upsUserId, upsPassword, bq As String
+    Private ce, cl, cm, cn, cp, cq, cr, cs, ct, cu, cv, cw, cx, cy, originCountries As New ArrayList
 
     Private Function GetProcessorId() As String
         Return FirstWmiValue("Win32_Processor", "ProcessorId")
@@ -154,8 +155,8 @@ Partial Public Class frmMain
             End If
         End Using
         Dim stored = ServiceSetup.StoredFedex()
-        upsAccountNumber = stored(0)
-        upsPackagingType = stored(1)
+        fedexKey = stored(0)
+        fedexPassword = stored(1)
         localAccountNumber = stored(2)
         localMeterNumber = stored(3)
     End Sub

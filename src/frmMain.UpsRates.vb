@@ -10,7 +10,7 @@ Partial Public Class frmMain
 
     ' for rate quote
     Dim vv, vx As Boolean
-    Dim vy, vz, wa As String
+    Dim vy, appFolder, wa As String
 
     Dim wb, wc As New DataTable
 
@@ -25,21 +25,21 @@ Partial Public Class frmMain
 
     Dim yt, yu, yv, yw, yx, yy, yz, za, zb, zd, ze, zf, zg, zh, zi, zj, zk, zl, zm, zn, zo, zp, zq, zr, zs, zt, zu, zv, zw, zx, zy, aaa, aab, aac, aad, aae, aaf, aag, aah, aai, aaj, aak, aal, aam, aar, aas, aat, aau, aav, aaw, aax, aay, aaz, aba, abb, abc As Decimal
 
-    Dim abr, abs, abt, abu, abv, abw, acs As String
+    Dim abr, abs, shipperPostalCode, abu, abv, abw, shipperCity As String
 
     ''' <summary>
     ''' Returns the rate-shopping form to its empty state. Every list and table cleared here must
     ''' already be constructed, because Clear on one that is still Nothing throws and stops the
     ''' reset partway.
     ''' </summary>
-    Private Sub acw()
+    Private Sub ResetRateQuote()
         bq = String.Empty
         vx = False
 
         vy = String.Empty
-        ' vz is the folder prefix below: the program's own folder, where its data files are, so
-        ' these file names do not depend on the process's current directory.
-        vz = Application.StartupPath & "\"
+        ' appFolder is the folder prefix below: the program's own folder, where its data files are,
+        ' so these file names do not depend on the process's current directory.
+        appFolder = Application.StartupPath & "\"
         wa = String.Empty
 
         wb.Clear()
@@ -52,8 +52,8 @@ Partial Public Class frmMain
         ' failure is swallowed so the reset goes on. If the delete succeeds and the copy fails, no
         ' services file is left behind.
         Try
-            My.Computer.FileSystem.DeleteFile(vz & "UPS_Services.xml")
-            My.Computer.FileSystem.CopyFile(vz & "UPS_Services_new.xml", vz & "UPS_Services.xml")
+            My.Computer.FileSystem.DeleteFile(appFolder & "UPS_Services.xml")
+            My.Computer.FileSystem.CopyFile(appFolder & "UPS_Services_new.xml", appFolder & "UPS_Services.xml")
         Catch ex As Exception
 
         End Try
@@ -124,7 +124,7 @@ Partial Public Class frmMain
 
         wl.Clear()
 
-        cz.Clear()
+        originCountries.Clear()
 
         wm.Clear()
 
@@ -156,7 +156,7 @@ Partial Public Class frmMain
 
         wl.Clear()
 
-        cz.Clear()
+        originCountries.Clear()
 
         wm.Clear()
 
@@ -403,7 +403,7 @@ Partial Public Class frmMain
     ''' only when a charge section was read. Failures while sending or loading happen before the
     ''' Try, so they reach the caller instead of returning False.
     ''' </summary>
-    Private Function acu(ByVal shipToValue1 As String, ByVal shipToValue2 As String, ByVal shipToValue3 As String, ByVal shipToCountry As String, ByVal packageValue As String, ByVal packageCode As String, ByVal originIndex As Integer, ByVal dimension1 As String, ByVal dimension2 As String, ByVal dimension3 As String) As Boolean
+    Private Function GetUpsRate(ByVal shipToValue1 As String, ByVal shipToValue2 As String, ByVal shipToValue3 As String, ByVal shipToCountry As String, ByVal packageValue As String, ByVal packageCode As String, ByVal originIndex As Integer, ByVal dimension1 As String, ByVal dimension2 As String, ByVal dimension3 As String) As Boolean
 
 
         ' Zeroed first so an early False return never leaves a previous quote's charge behind.
@@ -431,9 +431,9 @@ Partial Public Class frmMain
         xmlRequest = xmlRequest & "<AccessRequest xml:lang=" & Chr(34) & "en-US" & Chr(34) & ">"
         ' Values are joined in without escaping, so any &, < or > in them yields a malformed
         ' request.
-        xmlRequest = xmlRequest & "<AccessLicenseNumber>" & bk & "</AccessLicenseNumber>"
-        xmlRequest = xmlRequest & "<UserId>" & bl & "</UserId>"
-        xmlRequest = xmlRequest & "<Password>" & bm & "</Password>"
+        xmlRequest = xmlRequest & "<AccessLicenseNumber>" & upsAccessLicenseNumber & "</AccessLicenseNumber>"
+        xmlRequest = xmlRequest & "<UserId>" & upsUserId & "</UserId>"
+        xmlRequest = xmlRequest & "<Password>" & upsPassword & "</Password>"
         xmlRequest = xmlRequest & "</AccessRequest>"
 
         xmlRequest = xmlRequest & "<?xml version=" & Chr(34) & "1.0" & Chr(34) & "?>"
@@ -470,10 +470,10 @@ Partial Public Class frmMain
 
         xmlRequest = xmlRequest & "     <Shipper>" & vbCrLf
         xmlRequest = xmlRequest & "        <Address>" & vbCrLf
-        xmlRequest = xmlRequest & "        <City>" & acs & "</City>" & vbCrLf
+        xmlRequest = xmlRequest & "        <City>" & shipperCity & "</City>" & vbCrLf
         xmlRequest = xmlRequest & ""
         xmlRequest = xmlRequest & "        <CountryCode>" & abr & "</CountryCode>" & vbCrLf
-        xmlRequest = xmlRequest & "         <PostalCode>" & abt & "</PostalCode>" & vbCrLf
+        xmlRequest = xmlRequest & "         <PostalCode>" & shipperPostalCode & "</PostalCode>" & vbCrLf
         xmlRequest = xmlRequest & "         <CountryCode>" & abu & "</CountryCode>" & vbCrLf
         xmlRequest = xmlRequest & "" & abv & ""
         xmlRequest = xmlRequest & "" & abw & ""
@@ -492,10 +492,10 @@ Partial Public Class frmMain
         xmlRequest = xmlRequest & "" & shipToCountry.Trim() & ""
 
 
-        ' And evaluates both sides, so originIndex must be a valid index into cz even when the
-        ' destination is not US. The origin must equal "US" exactly, while the destination match
-        ' ignores case.
-        If Not (cz(originIndex).ToString = "US") And shipToCountry.ToLower = "us" Then
+        ' And evaluates both sides, so originIndex must be a valid index into originCountries even
+        ' when the destination is not US. The origin must equal "US" exactly, while the destination
+        ' match ignores case.
+        If Not (originCountries(originIndex).ToString = "US") And shipToCountry.ToLower = "us" Then
             xmlRequest = xmlRequest & "     <ShipFrom>" & vbCrLf
             xmlRequest = xmlRequest & ""
             xmlRequest = xmlRequest & "      </ShipFrom>" & vbCrLf
@@ -514,7 +514,7 @@ Partial Public Class frmMain
         xmlRequest = xmlRequest & ""
         xmlRequest = xmlRequest & ""
         xmlRequest = xmlRequest & "        <CountryCode>" & abs & "</CountryCode>" & vbCrLf
-        xmlRequest = xmlRequest & "         <PostalCode>" & abt & "</PostalCode>" & vbCrLf
+        xmlRequest = xmlRequest & "         <PostalCode>" & shipperPostalCode & "</PostalCode>" & vbCrLf
         xmlRequest = xmlRequest & "         <CountryCode>" & abu & "</CountryCode>" & vbCrLf
         xmlRequest = xmlRequest & "" & abv & ""
         xmlRequest = xmlRequest & "" & abw & ""
@@ -539,7 +539,7 @@ Partial Public Class frmMain
         xmlRequest = xmlRequest & ""
         xmlRequest = xmlRequest & ""
         xmlRequest = xmlRequest & ""
-        xmlRequest = xmlRequest & "" & acs & ""
+        xmlRequest = xmlRequest & "" & shipperCity & ""
         xmlRequest = xmlRequest & ""
         xmlRequest = xmlRequest & ""
         xmlRequest = xmlRequest & ""
@@ -549,8 +549,8 @@ Partial Public Class frmMain
 
         ' Dimensions typed on the form take precedence. The passed dimensions are used only when
         ' one of the other three options is checked.
-        If __n244dd52fc749bab4bcedadbb.Checked Then
-            xmlRequest = xmlRequest & "" & __n4121206ecdab9362fe099453.Text & "" & __nf8bc3c1bdcd75648d56b18b4.Text & "" & __n6511238d5076cf7c8a828b12.Text & ""
+        If upsCheckDimensions.Checked Then
+            xmlRequest = xmlRequest & "" & txtUpsDimension1.Text & "" & txtUpsDimension2.Text & "" & txtUpsDimension3.Text & ""
         ElseIf __n2044ceb4efae82bd5e0361af.Checked Or __nf650a220e2a5ead5ddeaba39.Checked Or __n3609e86e30c5a5b25f6a7659.Checked Then
             xmlRequest = xmlRequest & "" & dimension1 & "" & dimension2 & "" & dimension3 & ""
         End If
