@@ -11,24 +11,24 @@ Partial Public Class frmMain
 #Region "  Retrieve the Rates Object  "
 
     ''' <summary>
-    ''' rrList23, rrDescList and rrListServiceType have to be created before GetRateListRate2 meets
-    ''' an error reply, since it calls Add on them.
+    ''' rrListRecordNo, rrDescList and rrListServiceType have to be created before GetRateListRate2
+    ''' meets an error reply, since it calls Add on them.
     ''' </summary>
-    Private rrList23 As New ArrayList
+    Private rrListRecordNo As New ArrayList
     Private rrDescList As New ArrayList
     Private rrListServiceType As New ArrayList
-    Private manualCheck1 As Decimal
-    Private manualCheck2 As Decimal
-    Private manualCheck3 As Decimal
-    Private manualCheck4 As Decimal
-    Private manualCheck5 As Decimal
-    Private manualCheck6 As Decimal
-    Private manualCheck7 As Decimal
-    Private manualCheck8 As Decimal
-    Private manualCheck9 As Decimal
-    Private manualCheck10 As Decimal
-    Private manualCheck11 As Decimal
-    Private manualCheck12 As Decimal
+    Private singleAccountBaseCharge As Decimal
+    Private singleAccountEarnedDisc As Decimal
+    Private singleAccountBonusDisc As Decimal
+    Private singleAccountPreferredDisc As Decimal
+    Private singleAccountFuelAmount As Decimal
+    Private singleAccountOtherAmount As Decimal
+    Private singleListBaseCharge As Decimal
+    Private singleListEarnedDisc As Decimal
+    Private singleListBonusDisc As Decimal
+    Private singleListPreferredDisc As Decimal
+    Private singleListFuelAmount As Decimal
+    Private singleListOtherAmount As Decimal
     Private localAddress As String
     Private localCity As String
     Private localState As String
@@ -54,18 +54,18 @@ Partial Public Class frmMain
 
         ' These fields outlive the call and several of them are summed with +=, so they are reset
         ' here; otherwise totals from the previous record would carry into this one.
-        manualCheck1 = 0
-        manualCheck2 = 0
-        manualCheck3 = 0
-        manualCheck4 = 0
-        manualCheck5 = 0
-        manualCheck6 = 0
-        manualCheck7 = 0
-        manualCheck8 = 0
-        manualCheck9 = 0
-        manualCheck10 = 0
-        manualCheck11 = 0
-        manualCheck12 = 0
+        singleAccountBaseCharge = 0
+        singleAccountEarnedDisc = 0
+        singleAccountBonusDisc = 0
+        singleAccountPreferredDisc = 0
+        singleAccountFuelAmount = 0
+        singleAccountOtherAmount = 0
+        singleListBaseCharge = 0
+        singleListEarnedDisc = 0
+        singleListBonusDisc = 0
+        singleListPreferredDisc = 0
+        singleListFuelAmount = 0
+        singleListOtherAmount = 0
 
         Dim request As RateRequest = CreateRateRequest(city, state, zip, country, serviceType, packaging, shipDate, weight, ComRes, len, width, height)
         Dim service As New RateService()
@@ -95,15 +95,15 @@ Partial Public Class frmMain
                                     '// add manual Server Rates Here for Package rates
                                     If shipmentDetail.ShipmentRateDetail.RateType = ReturnedRateType.PAYOR_ACCOUNT_PACKAGE Or shipmentDetail.ShipmentRateDetail.RateType = ReturnedRateType.PAYOR_ACCOUNT_SHIPMENT Then
 
-                                        ' Account rates fill manualCheck1 to manualCheck6 and list
-                                        ' rates fill manualCheck7 to manualCheck12. Package and
+                                        ' Account rates fill the singleAccount fields and list
+                                        ' rates the singleList fields. Package and
                                         ' shipment rate types share the same fields, so when both
                                         ' come back the last one read is kept: the += totals start
                                         ' again from zero for each.
-                                        Me.manualCheck4 = 0
-                                        Me.manualCheck6 = 0
+                                        Me.singleAccountPreferredDisc = 0
+                                        Me.singleAccountOtherAmount = 0
                                         If (shipmentDetail.ShipmentRateDetail.TotalBaseCharge.AmountSpecified) Then
-                                            Me.manualCheck1 = shipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount
+                                            Me.singleAccountBaseCharge = shipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount
                                         End If
 
                                         '//Retrieve the ratings
@@ -119,13 +119,13 @@ Partial Public Class frmMain
                                                     If (Discount.RateDiscountType = RateDiscountType.EARNED) Then
                                                         ' A plain assignment, so if several EARNED discounts
                                                         ' arrive only the last is kept; discounts of any
-                                                        ' other type are summed into manualCheck4.
-                                                        Me.manualCheck2 = Discount.Amount.Amount
+                                                        ' other type are summed into singleAccountPreferredDisc.
+                                                        Me.singleAccountEarnedDisc = Discount.Amount.Amount
                                                     ElseIf (Discount.RateDiscountType = RateDiscountType.BONUS) Then
-                                                        Me.manualCheck3 = Discount.Amount.Amount
+                                                        Me.singleAccountBonusDisc = Discount.Amount.Amount
                                                     Else
                                                         'Something would need to be added we need to come up with a price
-                                                        Me.manualCheck4 += Discount.Amount.Amount
+                                                        Me.singleAccountPreferredDisc += Discount.Amount.Amount
                                                     End If
                                                 End If
                                             Next
@@ -139,11 +139,11 @@ Partial Public Class frmMain
                                                 If (Surcharge.SurchargeTypeSpecified) Then
                                                     If (Surcharge.SurchargeType = SurchargeType.FUEL) Then
                                                         ' Only the last FUEL surcharge is kept; every other
-                                                        ' typed surcharge is added into manualCheck6, so two
+                                                        ' typed surcharge is added into singleAccountOtherAmount, so two
                                                         ' of them at 3.10 and 1.25 give 4.35.
-                                                        Me.manualCheck5 = Surcharge.Amount.Amount
+                                                        Me.singleAccountFuelAmount = Surcharge.Amount.Amount
                                                     Else
-                                                        Me.manualCheck6 += Surcharge.Amount.Amount
+                                                        Me.singleAccountOtherAmount += Surcharge.Amount.Amount
                                                     End If
                                                 End If
                                             Next
@@ -152,11 +152,11 @@ Partial Public Class frmMain
 
                                     '//Add Manual List Rates here 
                                     If shipmentDetail.ShipmentRateDetail.RateType = ReturnedRateType.PAYOR_LIST_PACKAGE Or shipmentDetail.ShipmentRateDetail.RateType = ReturnedRateType.PAYOR_LIST_SHIPMENT Then
-                                        Me.manualCheck10 = 0
-                                        Me.manualCheck12 = 0
+                                        Me.singleListPreferredDisc = 0
+                                        Me.singleListOtherAmount = 0
 
                                         If shipmentDetail.ShipmentRateDetail.TotalBaseCharge.AmountSpecified Then
-                                            Me.manualCheck7 = shipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount
+                                            Me.singleListBaseCharge = shipmentDetail.ShipmentRateDetail.TotalBaseCharge.Amount
                                         End If
 
                                         '//Retrieve the ratings
@@ -166,18 +166,18 @@ Partial Public Class frmMain
                                             For count = 0 To shipmentDetail.ShipmentRateDetail.FreightDiscounts.Length - 1
 
                                                 ' Same mapping as the account block: EARNED to
-                                                ' manualCheck8, BONUS to manualCheck9, all other
-                                                ' types summed into manualCheck10.
+                                                ' singleListEarnedDisc, BONUS to singleListBonusDisc, all other
+                                                ' types summed into singleListPreferredDisc.
                                                 Discount = shipmentDetail.ShipmentRateDetail.FreightDiscounts(count)
 
                                                 If (Discount.RateDiscountTypeSpecified) Then
                                                     If (Discount.RateDiscountType = RateDiscountType.EARNED) Then
-                                                        Me.manualCheck8 = Discount.Amount.Amount
+                                                        Me.singleListEarnedDisc = Discount.Amount.Amount
                                                     ElseIf (Discount.RateDiscountType = RateDiscountType.BONUS) Then
-                                                        Me.manualCheck9 = Discount.Amount.Amount
+                                                        Me.singleListBonusDisc = Discount.Amount.Amount
                                                     Else
                                                         'Something would need to be added we need to come up with a price
-                                                        Me.manualCheck10 += Discount.Amount.Amount
+                                                        Me.singleListPreferredDisc += Discount.Amount.Amount
                                                     End If
                                                 End If
                                             Next count
@@ -190,12 +190,12 @@ Partial Public Class frmMain
                                                 Surcharge = shipmentDetail.ShipmentRateDetail.Surcharges(count)
                                                 If (Surcharge.SurchargeTypeSpecified) Then
                                                     If (Surcharge.SurchargeType = SurchargeType.FUEL) Then
-                                                        ' FUEL goes to manualCheck11 and all other
-                                                        ' surcharges are summed into manualCheck12,
+                                                        ' FUEL goes to singleListFuelAmount and all other
+                                                        ' surcharges are summed into singleListOtherAmount,
                                                         ' mirroring the account block.
-                                                        Me.manualCheck11 = Surcharge.Amount.Amount
+                                                        Me.singleListFuelAmount = Surcharge.Amount.Amount
                                                     Else
-                                                        Me.manualCheck12 += Surcharge.Amount.Amount
+                                                        Me.singleListOtherAmount += Surcharge.Amount.Amount
                                                     End If
                                                 End If
                                             Next count
@@ -213,11 +213,11 @@ Partial Public Class frmMain
 
                 For Each Notification As Notification In reply.Notifications
                     ' The "no valid services" notice is not logged. Every other message adds one
-                    ' entry to each of the three lists, so index i in rrDescList, rrList23 and
+                    ' entry to each of the three lists, so index i in rrDescList, rrListRecordNo and
                     ' rrListServiceType describes the same notification.
                     If Not Notification.Message.ToString.ToLower.Contains("there are no valid services available.") Then
                         Me.rrDescList.Add(Notification.Message.ToString())
-                        Me.rrList23.Add(recNo.ToString)
+                        Me.rrListRecordNo.Add(recNo.ToString)
                         Me.rrListServiceType.Add(serviceType.ToString)
                     End If
                 Next Notification
@@ -227,15 +227,15 @@ Partial Public Class frmMain
         Catch ex As Exception
 
             ' Exceptions from the call or from reading the reply go to the caller, and the
-            ' manualCheck fields then hold whatever was read before the failure.
+            ' single* charge fields then hold whatever was read before the failure.
             Throw ex
 
         End Try
 
-        ' Returns False unless both the account base charge (manualCheck1) and the list base
-        ' charge (manualCheck7) came back non-zero; a reply with only one rate type, an error
-        ' reply, or a zero base charge all give False.
-        If Me.manualCheck1.ToString() = 0 Or Me.manualCheck7.ToString() = 0 Then
+        ' Returns False unless both the account base charge (singleAccountBaseCharge) and the list
+        ' base charge (singleListBaseCharge) came back non-zero; a reply with only one rate type, an
+        ' error reply, or a zero base charge all give False.
+        If Me.singleAccountBaseCharge.ToString() = 0 Or Me.singleListBaseCharge.ToString() = 0 Then
             Return False
         Else
             Return True

@@ -14,7 +14,7 @@ Public Class RateTests
             Assert.Equal({12.3D, 1.23D, 1.05D, 4.05D, 12.3D, 0D, 4.05D}, Charges(window, "dblBaseCharge", "dblEarnedDisc", "dblFuelAmount", "dblOtherAmount", "dblBaseCharge1", "dblEarnedDisc1", "dblOtherAmount1"))
 
             Assert.True(window.GetRateListRate2("Austin", "TX", "78701", "US", "FEDEX_2_DAY", "FEDEX_BOX", Date.Today, 2D, "Residential", 0, "0", "0", "0"))
-            Assert.Equal({27.6D, 4.14D, 2.35D, 4.05D, 27.6D, 0D, 4.05D}, Charges(window, "manualCheck1", "manualCheck2", "manualCheck5", "manualCheck6", "manualCheck7", "manualCheck8", "manualCheck12"))
+            Assert.Equal({27.6D, 4.14D, 2.35D, 4.05D, 27.6D, 0D, 4.05D}, Charges(window, "singleAccountBaseCharge", "singleAccountEarnedDisc", "singleAccountFuelAmount", "singleAccountOtherAmount", "singleListBaseCharge", "singleListEarnedDisc", "singleListOtherAmount"))
         End Using
     End Sub
 
@@ -24,7 +24,7 @@ Public Class RateTests
             Assert.False(window.GetRateListRate("Memphis", "TN", "38118", "US", "FEDEX_GROUND", "YOUR_PACKAGING", Date.Today, 0D, "Commercial", 0, "0", "0", "0"))
             Assert.False(window.GetRateListRate2("Memphis", "TN", "38118", "US", "FEDEX_GROUND", "YOUR_PACKAGING", Date.Today, 0D, "Commercial", 6, "0", "0", "0"))
             Assert.Equal({"Weight is missing or not above zero."}, CType(StandIn.Field(window, "rrDescList"), ArrayList).Cast(Of String))
-            Assert.Equal({"7"}, CType(StandIn.Field(window, "rrList23"), ArrayList).Cast(Of String))
+            Assert.Equal({"7"}, CType(StandIn.Field(window, "rrListRecordNo"), ArrayList).Cast(Of String))
             Assert.Equal({"FEDEX_GROUND"}, CType(StandIn.Field(window, "rrListServiceType"), ArrayList).Cast(Of String))
         End Using
     End Sub
