@@ -15,7 +15,7 @@ Public Class Dialog1
         ' The dialog closes at once, without waiting for frmMain's worker to stop.
         Me.Close()
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Dialog1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If ProgressBar1.Value = 100 Then
             frmMain.Enabled = True
         Else

@@ -8,7 +8,7 @@ Public Class NewFields
     ''' Every list starts with a blank item and then all export columns in ExportNames order, so one
     ''' column may be picked for several fields.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub NewFields_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         cboName.Items.Add("")
         cboCompany.Items.Add("")
         cboStreet1.Items.Add("")
@@ -111,83 +111,83 @@ Public Class NewFields
 
         ' The combo Text is tested, not the selected item, so typed text that matches no column
         ' still passes as long as it is not blank.
-        If cboName.Text.ToString = String.Empty Or cboCompany.Text.ToString = String.Empty Or cboStreet1.Text.ToString = String.Empty Or cboStreet2.Text.ToString = String.Empty Or cboCity.Text.ToString = String.Empty Or cboState.Text.ToString = String.Empty Or cboZip.Text.ToString = String.Empty Or cboCountry.Text.ToString = String.Empty Or cboWeight.Text.ToString = String.Empty Or cboWeight.Text.ToString = String.Empty Or cboLen.Text.ToString = String.Empty Or cboWid.Text.ToString = String.Empty Or cboHeight.Text.ToString = String.Empty Then
+        If cboName.Text = String.Empty Or cboCompany.Text = String.Empty Or cboStreet1.Text = String.Empty Or cboStreet2.Text = String.Empty Or cboCity.Text = String.Empty Or cboState.Text = String.Empty Or cboZip.Text = String.Empty Or cboCountry.Text = String.Empty Or cboWeight.Text = String.Empty Or cboWeight.Text = String.Empty Or cboLen.Text = String.Empty Or cboWid.Text = String.Empty Or cboHeight.Text = String.Empty Then
             MessageBox.Show("Please select which field in the export file will correspond to each attribute.", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
         ' All twelve values are written to the shared settings only after every check has passed,
         ' so a rejected entry changes nothing.
-        If cboName.Text.ToString = "" Then
+        If cboName.Text = "" Then
             Globals.Name = String.Empty
         Else
-            Globals.Name = cboName.Text.ToString
+            Globals.Name = cboName.Text
         End If
 
-        If cboCompany.Text.ToString = "" Then
+        If cboCompany.Text = "" Then
             Company = String.Empty
         Else
-            Company = cboCompany.Text.ToString
+            Company = cboCompany.Text
         End If
 
-        If cboStreet1.Text.ToString = "" Then
+        If cboStreet1.Text = "" Then
             Street1 = String.Empty
         Else
-            Street1 = cboStreet1.Text.ToString
+            Street1 = cboStreet1.Text
         End If
 
-        If cboStreet2.Text.ToString = "" Then
+        If cboStreet2.Text = "" Then
             Street2 = String.Empty
         Else
-            Street2 = cboStreet2.Text.ToString
+            Street2 = cboStreet2.Text
         End If
 
-        If cboCity.Text.ToString = "" Then
+        If cboCity.Text = "" Then
             City = String.Empty
         Else
-            City = cboCity.Text.ToString
+            City = cboCity.Text
         End If
 
-        If cboState.Text.ToString = "" Then
+        If cboState.Text = "" Then
             State = String.Empty
         Else
-            State = cboState.Text.ToString
+            State = cboState.Text
         End If
 
-        If cboZip.Text.ToString = "" Then
+        If cboZip.Text = "" Then
             Zip = String.Empty
         Else
-            Zip = cboZip.Text.ToString
+            Zip = cboZip.Text
         End If
 
-        If cboCountry.Text.ToString = "" Then
+        If cboCountry.Text = "" Then
             Country = String.Empty
         Else
-            Country = cboCountry.Text.ToString
+            Country = cboCountry.Text
         End If
 
-        If cboWeight.Text.ToString = "" Then
+        If cboWeight.Text = "" Then
             Weight = String.Empty
         Else
-            Weight = cboWeight.Text.ToString
+            Weight = cboWeight.Text
         End If
 
-        If cboLen.Text.ToString = "" Then
+        If cboLen.Text = "" Then
             Globals.Len = String.Empty
         Else
-            Globals.Len = cboLen.Text.ToString
+            Globals.Len = cboLen.Text
         End If
 
-        If cboWid.Text.ToString = "" Then
+        If cboWid.Text = "" Then
             Wid = String.Empty
         Else
-            Wid = cboWid.Text.ToString
+            Wid = cboWid.Text
         End If
 
-        If cboHeight.Text.ToString = "" Then
+        If cboHeight.Text = "" Then
             Globals.Height = String.Empty
         Else
-            Globals.Height = cboHeight.Text.ToString
+            Globals.Height = cboHeight.Text
         End If
         ' Set after the settings are written so a caller that sees OK can read the new mapping.
         Me.DialogResult = Windows.Forms.DialogResult.OK

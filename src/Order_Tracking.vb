@@ -301,7 +301,7 @@ Partial Public Class Order_Tracking
                 account_uninc = String.Empty
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString(), "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' The account could not be read, so the booking stops here; Finally still closes.
             Exit Sub
         Finally
@@ -333,7 +333,7 @@ Partial Public Class Order_Tracking
                 End If
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString(), "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show(ex.Message, "", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             statusconnection.Close()
         End Try
@@ -403,7 +403,7 @@ Partial Public Class Order_Tracking
                 Try
                     Check_update_button.RunWorkerAsync()
                 Catch ex As Exception
-                    MessageBox.Show(ex.Message.ToString())
+                    MessageBox.Show(ex.Message)
                 End Try
             End If
             ' The progress window is shown whether the worker started, was already busy, or failed

@@ -37,7 +37,7 @@ Public Class ServiceSetup
             cmd1.ExecuteNonQuery()
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         Finally
             con1.Close()
         End Try
@@ -74,7 +74,7 @@ Public Class ServiceSetup
             cmd1.ExecuteNonQuery()
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         Finally
             sqlConnection1.Close()
 
@@ -158,7 +158,7 @@ Public Class ServiceSetup
             End If
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         Finally
             sqlConnection12.Close()
         End Try

@@ -30,7 +30,7 @@ Partial Class frmMain
                             FILENAME = Path.GetFileName(FILEPATH)
                             LoadExportNames()
                         Catch ex As Exception
-                            MessageBox.Show(ex.Message.ToString, l.dw(-364686298), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            MessageBox.Show(ex.Message, l.dw(-364686298), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
 
                         OutputFolderTextBox.Text = FOLDER
@@ -207,7 +207,7 @@ Partial Class frmMain
             End Try
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, l.dw(-364679517), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
+            MessageBox.Show(ex.Message, l.dw(-364679517), MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
         Finally
             ' Finally closes the connection even when Open failed.
             dbConn.Close()

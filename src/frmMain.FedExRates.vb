@@ -52,10 +52,10 @@ Partial Public Class frmMain
         Catch ex As Exception
             ' This is the message thrown for an empty path. It is ignored so that cancelling the
             ' dialog shows no error.
-            If (ex.Message.ToString.Contains("The path is not of a legal form.")) Then
+            If (ex.Message.Contains("The path is not of a legal form.")) Then
 
             Else
-                MessageBox.Show(ex.Message.ToString(), "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         End Try
         ' After a cancel this shows the folder from the previous selection, because

@@ -204,8 +204,8 @@ Public Class frmSetup
         Catch ex As Exception
             ' Exceptions whose message contains this text are dropped without a message box. Any
             ' other failure is shown, and the form closes unsaved.
-            If Not ex.Message.ToString.ToLower.Contains("the oledbconnection's datasource") Then
-                MessageBox.Show(ex.Message.ToString)
+            If Not ex.Message.ToLower.Contains("the oledbconnection's datasource") Then
+                MessageBox.Show(ex.Message)
             End If
         Finally
             ' Closing a connection that never opened is allowed, so this is safe to reach from any
@@ -374,8 +374,8 @@ Public Class frmSetup
         Catch ex As Exception
             ' Same filter as in FormClosing. A matching failure leaves the form empty without any
             ' message.
-            If Not ex.Message.ToString.ToLower.Contains("the oledbconnection's datasource") Then
-                MessageBox.Show(ex.Message.ToString, ex.GetType.ToString, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Not ex.Message.ToLower.Contains("the oledbconnection's datasource") Then
+                MessageBox.Show(ex.Message, ex.GetType.ToString, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Finally
 

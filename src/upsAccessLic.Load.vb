@@ -368,7 +368,7 @@ Partial Public Class upsAccessLic
                 ' Any failure in the Try, such as a failed Open or an unknown column, is reported
                 ' by message only. Boxes filled before the failing step keep their new text and
                 ' the rest keep their old text. The load then finishes normally.
-                MessageBox.Show(ex.Message.ToString)
+                MessageBox.Show(ex.Message)
             Finally
                 ' Runs on success and failure alike, including when Open never succeeded.
                 con.Close()
@@ -714,7 +714,7 @@ Partial Public Class upsAccessLic
             Catch ex As Exception
                 ' As in the first branch, a failure shows its message and leaves partly filled
                 ' boxes as they are.
-                MessageBox.Show(ex.Message.ToString)
+                MessageBox.Show(ex.Message)
             Finally
                 ' Runs on success and failure alike.
                 con.Close()

@@ -42,7 +42,7 @@ Public Class upsAddNegotiated
                 added = False
             End If
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
         Finally
             cn.Close()
         End Try

@@ -168,7 +168,7 @@ Partial Public Class upsValidation
 
         Catch ex As Exception
             ' Only the exception message is shown; the exception type and stack trace are dropped.
-            Dim result As String = ex.Message.ToString
+            Dim result As String = ex.Message
             ' ServiceNotification shows the box on the active desktop with no owner window, so it
             ' is not tied to this form.
             MessageBox.Show(result, "Error Resolved!", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)

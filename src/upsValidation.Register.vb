@@ -473,7 +473,7 @@ Partial Public Class upsValidation
                                 ' The parameters below follow the column order exactly.
                                 Dim cmtext11 As String = "INSERT INTO upsUsernameValidation ([Account Number], [Date Created], [Entity Type], [Customer Full Name], [Customer Position], [Customer Company Name], [Customer Email Address], [Customer Phone Number], [B Address], [B Suburb], [B State], [B Postcode], [B Country]) VALUES (@accnum, @DateCreated, @EntityType, @CustomerName, @CustomerPosition, @CompanyName, @CustomerEmailAddress, @CustomerPhoneNumber, @BillingAddress, @BillingSuburb, @BillingState, @BillingPostcode, @BillingCountry)"
                                 query11 = New OleDbCommand(cmtext11, connection11)
-                                query11.Parameters.AddWithValue("@accnum", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                query11.Parameters.AddWithValue("@accnum", AccountNoTXTBox.Text.Trim.ToUpper)
                                 ' The timestamp is stored as text in the current culture's format,
                                 ' so its layout depends on the machine's regional settings.
                                 query11.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
@@ -503,7 +503,7 @@ Partial Public Class upsValidation
                         Else
                             ' The uppercased account number becomes a choice in the UPS username
                             ' list.
-                            frmMain.ComboUPSAcct.Items.Add(AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                            frmMain.ComboUPSAcct.Items.Add(AccountNoTXTBox.Text.Trim.ToUpper)
                             ' Selects the last entry in the list, which is the entry just added.
                             frmMain.ComboUPSAcct.SelectedItem = frmMain.ComboUPSAcct.Items(frmMain.ComboUPSAcct.Items.Count - 1)
                             'Get the applicaiton path
@@ -522,7 +522,7 @@ Partial Public Class upsValidation
                                 ' fourth as well.
                                 Dim cmtext11 As String = "INSERT INTO upsUsernameValidation ([Account Number], [Date Created], [Entity Type], [Is Registered with UPS], [Customer Full Name], [Customer Position], [Customer Company Name], [Customer Email Address], [Customer Phone Number], [B Address], [B Suburb], [B State], [B Postcode], [B Country]) VALUES (@accnum, @DateCreated, @EntityType, @isregisteredwithups, @CustomerName, @CustomerPosition, @CompanyName, @CustomerEmailAddress, @CustomerPhoneNumber, @BillingAddress, @BillingSuburb, @BillingState, @BillingPostcode, @BillingCountry)"
                                 query11 = New OleDbCommand(cmtext11, connection11)
-                                query11.Parameters.AddWithValue("@accnum", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                query11.Parameters.AddWithValue("@accnum", AccountNoTXTBox.Text.Trim.ToUpper)
                                 query11.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
                                 query11.Parameters.AddWithValue("@EntityType", "Customer")
                                 ' The parameter name's case differs from the placeholder. This has
@@ -547,7 +547,7 @@ Partial Public Class upsValidation
                         End If
                     Catch readEx As Exception
                         'Throw the error message
-                        MessageBox.Show(readEx.Message.ToString, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
+                        MessageBox.Show(readEx.Message, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                         ' Clearing the flag keeps the form open after a database error in the
                         ' account-exists path. The button is not re-enabled here, and execution
                         ' still continues into the invoice or no-invoice step below.
@@ -565,7 +565,7 @@ Partial Public Class upsValidation
                     ' fault detail. Others show the fault message. In both cases the button is
                     ' re-enabled, the flag cleared, and Return skips the remaining steps and the
                     ' final Close.
-                    If ex.Message.ToString.ToLower.Contains("inactive") Then
+                    If ex.Message.ToLower.Contains("inactive") Then
                         ' The text shown is the fixed prefix followed by the inner text of the
                         ' last child of the fault detail.
                         MessageBox.Show("UPS Account Number is " & ex.Detail.LastChild.InnerText, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
@@ -575,7 +575,7 @@ Partial Public Class upsValidation
                     Else
                         ' Shows the SOAP fault message for any fault that is neither
                         ' account-exists nor inactive.
-                        MessageBox.Show(ex.Message.ToString, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
+                        MessageBox.Show(ex.Message, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                         BeginValintBTN.Enabled = True
                         accountExistsError = False
                         Return
@@ -1177,7 +1177,7 @@ Partial Public Class upsValidation
                                             query2.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
                                             ' An account number with no Customers row updates
                                             ' nothing, and no error is raised.
-                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToUpper)
                                             continu1 = query2.ExecuteNonQuery()
                                             ' Set again after the Try as well, so the flag is True
                                             ' whenever this branch gets past both updates.
@@ -1245,7 +1245,7 @@ Partial Public Class upsValidation
                                             'Adds the variables required for form
                                             query2.Parameters.AddWithValue("@isRegisteredwithups", "Yes")
                                             query2.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
-                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToUpper)
                                             ' Same Customers update as above, marking the account
                                             ' "Yes".
                                             continu1 = query2.ExecuteNonQuery()
@@ -1277,7 +1277,7 @@ Partial Public Class upsValidation
                                 Catch ex As SoapException
                                     ' Faults from the third request are split only on whether the
                                     ' message contains "inactive", compared in lower case.
-                                    If ex.Message.ToString.ToLower.Contains("inactive") Then
+                                    If ex.Message.ToLower.Contains("inactive") Then
                                         MessageBox.Show("Error: Account Manager Username is invalid as don't have a Manager Account; please see UPS. " & ex.Detail.LastChild.InnerText, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                                         BeginValintBTN.Enabled = True
                                         accountExistsError = False
@@ -1305,13 +1305,13 @@ Partial Public Class upsValidation
                     Catch ex As SoapException
                         ' Handles SOAP faults from the second request. Other exception types from
                         ' that call are not caught here.
-                        If (ex.Message.ToString.ToLower.Contains("inactive")) Then
+                        If (ex.Message.ToLower.Contains("inactive")) Then
                             MessageBox.Show("Error: Account Manager Username is invalid as don't have a Manager Account; please see UPS. " & ex.Detail.LastChild.InnerText, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                             BeginValintBTN.Enabled = True
                             accountExistsError = False
                         Else
                             ' Shows the bare fault message and leaves the form open.
-                            MessageBox.Show(ex.Message.ToString, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
+                            MessageBox.Show(ex.Message, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                             BeginValintBTN.Enabled = True
                             accountExistsError = False
                         End If
@@ -1568,7 +1568,7 @@ Partial Public Class upsValidation
                                 query1.Parameters.AddWithValue("@isRegisteredwithups", "Yes")
                                 ' Stored as text in the current culture's format, as elsewhere.
                                 query1.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
-                                query1.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                query1.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToUpper)
 
                                 query1.ExecuteNonQuery()
 
@@ -1620,7 +1620,7 @@ Partial Public Class upsValidation
                                 'Adds the variables required for form
                                 query1.Parameters.AddWithValue("@isRegisteredwithups", "Yes")
                                 query1.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
-                                query1.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                query1.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToUpper)
                                 query1.ExecuteNonQuery()
                             Catch ex As Exception
                                 'Throw the error message
@@ -1650,7 +1650,7 @@ Partial Public Class upsValidation
                         End If
                     Catch ex As SoapException
                         ' Same lower-case "inactive" split as the other fault handlers.
-                        If ex.Message.ToString.ToLower.Contains("inactive") Then
+                        If ex.Message.ToLower.Contains("inactive") Then
                             MessageBox.Show("Error: Account Manager Username is invalid as don't have a Manager Account; please see UPS. " & ex.Detail.LastChild.InnerText, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                             BeginValintBTN.Enabled = True
                             accountExistsError = False
@@ -1851,7 +1851,7 @@ Partial Public Class upsValidation
                                             'Adds the variables required for form
                                             query2.Parameters.AddWithValue("@isRegisteredwithups", "No")
                                             query2.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
-                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToUpper)
                                             query2.ExecuteNonQuery()
                                         Catch ex As Exception
                                             'Throw the error message
@@ -1909,7 +1909,7 @@ Partial Public Class upsValidation
                                             'Adds the variables required for form
                                             query2.Parameters.AddWithValue("@isRegisteredwithups", "No")
                                             query2.Parameters.AddWithValue("@DateCreated", Date.Now.ToString)
-                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToString.ToUpper)
+                                            query2.Parameters.AddWithValue("@customeraccountnumber", AccountNoTXTBox.Text.Trim.ToUpper)
                                             query2.ExecuteNonQuery()
                                         Catch ex As Exception
                                             'Throw the error message
@@ -1935,7 +1935,7 @@ Partial Public Class upsValidation
                                 Catch ex As SoapException
                                     ' Same lower-case "inactive" split. The message uses the
                                     ' account-number prefix and the fault detail.
-                                    If ex.Message.ToString.ToLower.Contains("inactive") Then
+                                    If ex.Message.ToLower.Contains("inactive") Then
                                         MessageBox.Show("UPS Account Number is " & ex.Detail.LastChild.InnerText, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                                         BeginValintBTN.Enabled = True
                                         accountExistsError = False
@@ -1958,13 +1958,13 @@ Partial Public Class upsValidation
                     Catch ex As SoapException
                         ' Handles SOAP faults from the first request of this path. Other exception
                         ' types are not caught here.
-                        If (ex.Message.ToString.ToLower.Contains("inactive")) Then
+                        If (ex.Message.ToLower.Contains("inactive")) Then
                             MessageBox.Show("UPS Account Number is " & ex.Detail.LastChild.InnerText, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                             BeginValintBTN.Enabled = True
                             accountExistsError = False
                         Else
                             ' Shows the bare fault message and leaves the form open.
-                            MessageBox.Show(ex.Message.ToString, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
+                            MessageBox.Show(ex.Message, "UPS Registration Service Response", MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, MessageBoxOptions.ServiceNotification)
                             BeginValintBTN.Enabled = True
                             accountExistsError = False
                         End If
