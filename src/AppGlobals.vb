@@ -20,7 +20,7 @@ End Class
 ''' The UPS account screen's (upsAccessLic) company and country: the sender's company and country
 ''' stored with the report export settings (frmSetup2's CustomerInfo in CourierData.mdb).
 ''' </summary>
-Public Class c
+Public Class Customer
     ''' <summary>
     ''' True while the account screen is reopened for a company just added; nothing in this code
     ''' sets it.

@@ -176,7 +176,7 @@ Partial Public Class frmMain
 
                     Dim Value_Open As String = AppGlobals.MachineId.Replace("-", String.Empty)
                     ' The licence plaintext is the 12-character machine id without dashes, then
-                    ' the short date, then a suffix. The decoding at 223 removes that whole suffix
+                    ' the short date, then a suffix. The decoding below removes that whole suffix
                     ' again before it parses the date.
                     Dim Exp_Date As String = currentDate.AddDays(21).ToShortDateString() + "PLACEHOLDER_LICENSE_SUFFIX"
                     Dim Value_Act As String = Crypto.Cipher.Encrypt(Value_Open & Exp_Date, "PLACEHOLDER_PASSPHRASE", "PLACEHOLDER_SALT", "PLACEHOLDER_HASH_ALGORITHM", 7, "PLACEHOLDER_INIT_VECTOR", 128)
@@ -248,7 +248,7 @@ Partial Public Class frmMain
                 key = String.Empty
 
                 Try
-                    ' If decryption fails, act_ stays empty. Substring at 223 then throws, and the
+                    ' If decryption fails, act_ stays empty. The Substring below then throws, and the
                     ' outer handler also disables the form.
                     act_ = Crypto.Cipher.Decrypt(memberNo, "PLACEHOLDER_PASSPHRASE", "PLACEHOLDER_SALT", "PLACEHOLDER_HASH_ALGORITHM", 7, "PLACEHOLDER_INIT_VECTOR", 128)
                 Catch ex As Exception

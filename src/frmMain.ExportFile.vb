@@ -25,7 +25,7 @@ Partial Class frmMain
                         Try
                             FILEPATH = SpreadsheetTextBox.Text
                             ' If the path cannot be split, the error is shown but FOLDER keeps its
-                            ' previous value, and TextBox3 still receives it below.
+                            ' previous value, and OutputFolderTextBox still receives it below.
                             FOLDER = Path.GetDirectoryName(FILEPATH)
                             FILENAME = Path.GetFileName(FILEPATH)
                             LoadExportNames()
@@ -53,8 +53,8 @@ Partial Class frmMain
     End Sub
 
     Private Sub RegisterOnline_Click(sender As System.Object, e As System.EventArgs)
-        ' Every occurrence of the l.dw separator is removed from c.aj before it is appended to the
-        ' string passed to Process.Start.
+        ' Every occurrence of the l.dw separator is removed from MachineId before it is appended to
+        ' the string passed to Process.Start.
         Process.Start(l.dw(-364683155) + AppGlobals.MachineId.Replace(l.dw(-364682653), String.Empty))
     End Sub
 

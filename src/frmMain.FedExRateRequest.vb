@@ -414,7 +414,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' Ground COD is attached to the first package line item rather than to the shipment. CDec
-    ''' throws InvalidCastException when txtCODAmount is empty or not a number, and the amount is
+    ''' throws InvalidCastException when txtCODCollect is empty or not a number, and the amount is
     ''' always sent in USD.
     ''' </summary>
     Public Sub CODGround(ByRef request As RateRequest)
@@ -485,7 +485,7 @@ Partial Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' Nothing is added unless cbxCODFee is checked. Only FEDEX_GROUND and GROUND_HOME_DELIVERY
+    ''' Nothing is added unless checkCOD is checked. Only FEDEX_GROUND and GROUND_HOME_DELIVERY
     ''' take the package-level path; every other string, unlisted ones included, goes to CODExpress.
     ''' </summary>
     Public Sub SetCOD(ByRef request As RateRequest, ByVal rateservice As String)

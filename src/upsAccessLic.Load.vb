@@ -3,14 +3,14 @@ Partial Public Class upsAccessLic
 
     ''' <summary>
     ''' Fills the carrier account and shipper address fields when the form loads. Each branch sets
-    ''' only what it reads. The postal and state labels change only where c.Country is tested, which
+    ''' only what it reads. The postal and state labels change only where Customer.Country is tested, which
     ''' never happens in the first branch.
     ''' </summary>
     Private Sub upsAccessLic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Three exclusive sources, tested in this order. The flag wins even when the company list
         ' is empty. An empty company list reads UPSNewTable. Otherwise nothing is read from the
-        ' database and only c.Country is applied.
-        If c.ReturningFromAddNewCompany = True Then
+        ' database and only Customer.Country is applied.
+        If Customer.ReturningFromAddNewCompany = True Then
             Dim strAppPath As String = Application.StartupPath
             ' An unopened connection exists before the Try, so the Finally block always has an
             ' object to Close even if the connection string, the constructor or Open throws. Close
@@ -29,7 +29,7 @@ Partial Public Class upsAccessLic
                 ' OLE DB binds parameters by position, not by name, so this value fills the only
                 ' placeholder. Any parameter added to the query must be added in placeholder
                 ' order.
-                cmd.Parameters.AddWithValue("@Sender", c.Sender)
+                cmd.Parameters.AddWithValue("@Sender", Customer.Sender)
                 Dim rdr As OleDb.OleDbDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
                 ' With no matching row nothing on the form changes here. The credential, address
                 ' and company name boxes keep their current text, and no country is selected.
@@ -74,10 +74,10 @@ Partial Public Class upsAccessLic
                     ' unlike the UPSNewTable branch.
                     txtConfirmPassword.Text = String.Empty
 
-                    ' The company name comes from c.Sender, not from the row, upper-cased and
+                    ' The company name comes from Customer.Sender, not from the row, upper-cased and
                     ' trimmed: "  abc ltd " becomes "ABC LTD". It is set only when a matching row
                     ' exists.
-                    txt_description.Text = c.Sender.ToUpper.Trim
+                    txt_description.Text = Customer.Sender.ToUpper.Trim
 
                     If IsDBNull(rdr("Address1QV")) Then
                         txtAddress1.Text = String.Empty
@@ -104,7 +104,7 @@ Partial Public Class upsAccessLic
                     End If
 
                     ' A null CountryQV leaves the combo selection untouched. Unlike an empty
-                    ' string, it does not fall back to c.Country.
+                    ' string, it does not fall back to Customer.Country.
                     If IsDBNull(rdr("CountryQV")) Then
 
                     Else
@@ -357,10 +357,10 @@ Partial Public Class upsAccessLic
                         If companyCounty = "Zambia" Then bxcountryCodes.SelectedItem = "Zambia (ZM)"
                         If companyCounty = "Zimbabwe" Then bxcountryCodes.SelectedItem = "Zimbabwe (ZW)"
                         ' This is the only fallback for a non-null value: a CountryQV that is
-                        ' empty or whitespace after Trim selects c.Country. The lookup above
+                        ' empty or whitespace after Trim selects Customer.Country. The lookup above
                         ' compares untrimmed text. So " Canada" with a leading space matches no
                         ' line and is not blank either, and the selection stays as it was.
-                        If companyCounty.Trim = String.Empty Then bxcountryCodes.SelectedItem = c.Country
+                        If companyCounty.Trim = String.Empty Then bxcountryCodes.SelectedItem = Customer.Country
                     End If
 
                 End If
@@ -380,12 +380,12 @@ Partial Public Class upsAccessLic
                 con = New OleDb.OleDbConnection(metroCon & strAppPath & metroConEnd)
                 con.Open()
 
-                ' Reads UPSNewTable, not UPSTable, with the same c.Sender key and the same
+                ' Reads UPSNewTable, not UPSTable, with the same Customer.Sender key and the same
                 ' positional parameter binding.
                 Dim sql As String = "SELECT * FROM UPSNewTable WHERE CompanyName =@Sender"
 
                 Dim cmd As New OleDb.OleDbCommand(sql, con)
-                cmd.Parameters.AddWithValue("@Sender", c.Sender)
+                cmd.Parameters.AddWithValue("@Sender", Customer.Sender)
                 ' As in the first branch, at most one row is used. No row leaves every box, both
                 ' labels and the country selection as they were.
                 Dim rdr As OleDb.OleDbDataReader = cmd.ExecuteReader(CommandBehavior.SingleRow)
@@ -429,7 +429,7 @@ Partial Public Class upsAccessLic
                     End If
 
                     ' Cleared even when a row is found. The first branch fills this box from
-                    ' c.Sender instead.
+                    ' Customer.Sender instead.
                     txt_description.Text = String.Empty
 
                     If IsDBNull(rdr("Address1QV")) Then
@@ -457,7 +457,7 @@ Partial Public Class upsAccessLic
                     End If
 
                     ' A null CountryQV skips this whole block, including the label change and the
-                    ' c.Country selection below, so both stay as they were.
+                    ' Customer.Country selection below, so both stay as they were.
                     If IsDBNull(rdr("CountryQV")) Then
 
                     Else
@@ -696,18 +696,18 @@ Partial Public Class upsAccessLic
                         If companyCounty = "Yemen" Then bxcountryCodes.SelectedItem = "Yemen (YE)"
                         If companyCounty = "Zambia" Then bxcountryCodes.SelectedItem = "Zambia (ZM)"
                         If companyCounty = "Zimbabwe" Then bxcountryCodes.SelectedItem = "Zimbabwe (ZW)"
-                        If companyCounty.Trim = String.Empty Then bxcountryCodes.SelectedItem = c.Country
+                        If companyCounty.Trim = String.Empty Then bxcountryCodes.SelectedItem = Customer.Country
 
-                        ' The labels change only when c.Country is exactly "United States (US)".
+                        ' The labels change only when Customer.Country is exactly "United States (US)".
                         ' Nothing here sets them for any other country, so they keep whatever text
                         ' they had.
-                        If c.Country = "United States (US)" Then
+                        If Customer.Country = "United States (US)" Then
                             lblPostal.Text = "Postal Code"
                             lbl_stateProv.Text = "State/Province/Region"
                         End If
                         ' This runs after the country lookup and the blank check, and only when
-                        ' neither selected a country, so the stored country wins over c.Country.
-                        If bxcountryCodes.SelectedItem Is Nothing Then bxcountryCodes.SelectedItem = c.Country
+                        ' neither selected a country, so the stored country wins over Customer.Country.
+                        If bxcountryCodes.SelectedItem Is Nothing Then bxcountryCodes.SelectedItem = Customer.Country
                     End If
 
                 End If
@@ -721,14 +721,14 @@ Partial Public Class upsAccessLic
             End Try
         Else
             ' With companies present and no flag, the database is not read. Only the labels and
-            ' the country come from c.Country, and the credential and address boxes keep their
+            ' the country come from Customer.Country, and the credential and address boxes keep their
             ' current text.
-            If c.Country = "United States (US)" Then
+            If Customer.Country = "United States (US)" Then
                 lblPostal.Text = "Postal Code"
                 lbl_stateProv.Text = "State/Province/Region"
             End If
-            ' If c.Country is not one of cbo_stateProv' items, the selection does not move to it.
-            bxcountryCodes.SelectedItem = c.Country
+            ' If Customer.Country is not one of cbo_stateProv' items, the selection does not move to it.
+            bxcountryCodes.SelectedItem = Customer.Country
         End If
     End Sub
 End Class
