@@ -1,5 +1,5 @@
 Imports System.Windows.Forms.PrintPreviewDialog
-Imports ExtendedRichTextBox
+Imports ExtendedRichText.WindowsFormsApplication1
 Imports System.IO.Path
 
 

@@ -375,7 +375,7 @@ Public Class upsAgreement
         doc.Load(response.GetResponseStream())
 
         ' The response is serialised back to a string so it can be searched as text below and
-        ' reloaded into strReader for the node reader.
+        ' reloaded into resultDoc for the node reader.
         Dim strWriter As StringWriter = New StringWriter()
         Dim xmlWriter As XmlTextWriter = New XmlTextWriter(strWriter)
         doc.WriteTo(xmlWriter)
@@ -385,13 +385,13 @@ Public Class upsAgreement
 
         response.GetResponseStream.Close()
 
-        Dim strReader As XmlDocument = New XmlDocument()
-        strReader.XmlResolver = Nothing
+        Dim resultDoc As XmlDocument = New XmlDocument()
+        resultDoc.XmlResolver = Nothing
 
-        strReader.LoadXml(strWriter.ToString())
+        resultDoc.LoadXml(strWriter.ToString())
 
         ' The reader starts before the first node, so Name is empty until the first Read.
-        Dim nodeReader As XmlNodeReader = New XmlNodeReader(strReader)
+        Dim nodeReader As XmlNodeReader = New XmlNodeReader(resultDoc)
 
         Try
             'UPS responds with a Fault response: a Fault element, not a word such as "default"
